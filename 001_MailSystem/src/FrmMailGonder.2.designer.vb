@@ -1,0 +1,61 @@
+Partial Class FrmMailGonder
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents tabMail As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tabMailGonder As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabGonderilenMailler As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents txtMailKonu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmdDosyaEkle As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grdDosyalar As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdDosyalarList As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Images As System.Windows.Forms.ImageList
+    Friend WithEvents cmdIptal As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents grdMailGrup As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdMailGrupList As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents cmdSendMail As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chk_Secim As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents tabMailRapor As DevExpress.XtraTab.XtraTabPage
+    Public WithEvents txtMailHTML As SpiceLogic.WinHTMLEditor.WinForm.WinFormHtmlEditor
+    Public WithEvents cmdMailList As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmdGonderimListesi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grdGonderilmisListe As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdGonderilmisListeList As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents cmdGonderiKontrol As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents MailImages As DevExpress.XtraEditors.Repository.RepositoryItemImageEdit
+    Friend WithEvents GroupControl9 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmdHataliMailList As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grdHataliMailList As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents cmdGonderimDurum As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grdDetayliMailDurumlari As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents cmdExcelGonderilenExport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHataliMailYazdir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdDetayliMailYazdir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdGrupSil As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents KrBitTarih As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents KrBasTarih As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmdMailGetir As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents editfile As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents MailSeviye As System.Windows.Forms.ImageList
+    Friend WithEvents cmdYeniSablon As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdYeniImza As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grdDetayliHataliMailList As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdDetayliHataliMailListDetay As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents cmdRedLine As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmd2SeviyeSil As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents ProgressBarHatali As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents ProgressBarControl1 As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents cmdOzelAlan5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdOzelAlan4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdOzelAlan3 As DevExpress.XtraEditors.SimpleButton
+
+End Class

@@ -1,0 +1,308 @@
+Imports System.Xml
+
+Module ModuleSmsGonder
+    Public Function Fc_SmsHataMesaji(ByVal lcKod As String) As String
+        Fc_SmsHataMesaji = String.Empty
+
+        Select Case lcKod
+            Case "20"
+                Fc_SmsHataMesaji = "20: Post edilen xml eksik veya hatalı."
+            Case "21"
+                Fc_SmsHataMesaji = "20: Post edilen xml eksik veya hatalı."
+            Case "22"
+                fc_smsHataMesaji = "22:     Kontörünüz yetersiz"
+            Case "23"
+                Fc_SmsHataMesaji = "23: Kullanıcı adı ya da parolanız hatalı."
+            Case "24"
+                fc_smsHataMesaji = "24: Şu anda size ait başka bir işlem aktif."
+            Case "25"
+                fc_smsHataMesaji = "25: SMSC Stopped (Bu hatayı alırsanız, işlemi 1-2 dk sonra tekrar deneyin)"
+            Case "30"
+                fc_smsHataMesaji = "30: Hesap Aktivasyonu sağlanmamış"
+        End Select
+    End Function
+
+    Public Function XMLPOST(ByVal PostAddress As String, _
+     ByVal xmlData As String) As String
+        On Error GoTo L0
+        Dim objWebClient As New System.Net.WebClient
+        Dim resultData() As Byte ' The result from the POST adress
+        Dim encoding As New System.Text.UTF8Encoding
+        Dim byteArray() As Byte = System.Text.Encoding.UTF8.GetBytes(xmlData)
+        resultData = objWebClient.UploadData(PostAddress, "POST", _
+        byteArray)
+        Dim postResponse As String = System.Text.Encoding.UTF8.GetString(resultData)
+        Return postResponse
+L0:
+        If Err.Number = -2146697211 Then
+            MsgBox("Lütfen internet bağlantınızı kontrol ediniz.", MsgBoxStyle.Information, "Uyarı")
+            Exit Function
+        End If
+        Return Err.Number
+    End Function
+
+    Public Function FcMesajKarakterDuzelt(ByVal LcMesaj As String) As String
+        Dim LcDuzeltilmisMesaj As String
+
+        LcDuzeltilmisMesaj = LcMesaj
+
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("Ü", "U")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("ü", "u")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("Ö", "O")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("ö", "o")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("İ", "I")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("ı", "i")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("Ş", "S")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("ş", "s")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("Ğ", "G")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("ğ", "g")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("Ç", "C")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("ç", "c")
+        LcDuzeltilmisMesaj = LcDuzeltilmisMesaj.Replace("'", " ")
+
+        FcMesajKarakterDuzelt = LcDuzeltilmisMesaj
+    End Function
+
+    Public Function FCOrjinatorlerKontrol(ByVal LcKullanicix As String, ByVal LcSifrex As String) As String
+        Dim LcXML As String
+        LcXML = "<?xml version='1.0' encoding='UTF-8'?>" & _
+                      "<smsorig ka='" & LcKullanicix & "' pwd='" & LcSifrex & "' />"
+        Dim LcReturnData As String
+        LcReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtorgex", LcXML)
+        Return LcReturnData
+    End Function
+
+
+    Public Function FcSmsGonder(ByVal LcMesaj As String, ByVal LcCepTel As String, ByVal LcBasTarih As DateTime, ByVal LcOrjinator As String, ByVal LcBitisTarih As String, ByVal LcSmsTip As Integer) As String
+
+        LcMesaj = FcMesajKarakterDuzelt(LcMesaj)
+
+        Dim LcSendingXML As String
+
+        Dim LcBaslamaTarihStr As String = Format(LcBasTarih, "yyyy").ToString & "-" & Format(LcBasTarih, "MM").ToString & "-" & Format(LcBasTarih, "dd").ToString _
+               & " " & Format(LcBasTarih, "HH:mm:00").ToString
+
+        If LcSmsTip = 1 Then
+            LcSendingXML = "<?xml version='1.0' encoding='UTF-8'?>" & _
+                      "<smspack ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' org='" & LcOrjinator & "' tarih='" & LcBaslamaTarihStr & "'>" & _
+                      "<mesaj><metin>" & _
+                      xmlEncode(LcMesaj) & _
+                      "</metin><nums>" & _
+                      LcCepTel & _
+                      "</nums></mesaj>" & _
+                      "</smspack>"
+        Else
+            LcSendingXML = "<?xml version='1.0' encoding='UTF-8'?>" & _
+                     "<smspack ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' org='" & LcOrjinator & "' tarih='" & LcBaslamaTarihStr & "' charset='unicode'>" & _
+                     "<mesaj><metin>" & _
+                     xmlEncode(LcMesaj) & _
+                     "</metin><nums>" & _
+                     LcCepTel & _
+                     "</nums></mesaj>" & _
+                     "</smspack>"
+        End If
+
+        Dim LcReturnData As String
+        LcReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcSendingXML)
+        Return LcReturnData
+    End Function
+
+    Public Function KonturSayisi() As String
+        Dim reqstr As String
+
+        reqstr = "<?xml version='1.0' encoding='UTF-8'?>" & _
+                 "<smskredi ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' />"
+
+        Dim ReturnData As String
+        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtcrdtex", reqstr)
+
+        Return ReturnData.Substring(1, ReturnData.Length - 3)
+    End Function
+
+    Public Function Orjinatorler() As String
+        Dim reqstr As String
+
+        reqstr = "<?xml version='1.0' encoding='UTF-8'?>" & _
+                 "<smsorig ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' />"
+
+        Dim ReturnData As String
+
+        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtorgex", reqstr)
+
+        Return ReturnData
+    End Function
+
+    Public Function FcSmsIptal(ByVal LcIptalID As String) As String
+        Dim LcRequest As String
+
+
+        LcRequest = "<?xml version='1.0' encoding='UTF-8'?>" & _
+                     "<smsiptal ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' id='" & LcIptalID & "' />"
+
+        Dim ReturnData As String
+
+        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/cnclblkex", LcRequest)
+
+        Return ReturnData
+    End Function
+
+    Public Function PbGelenMesaj(ByVal LcTelefon As String) As String
+        Dim LcRequest As String
+
+        LcRequest = "<?xml version='1.0' encoding='UTF-8'?>" & _
+                     "<increport aboneno='9" & LcTelefon & "' pwd='" & _
+                     GLCODE.LcSmsSifre & "' startdate='2014-04-01 14:30' enddate='2020-04-22 15:20' />"
+
+
+        Dim ReturnData As String
+
+        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtincmngapi", LcRequest)
+
+        Return ReturnData
+
+    End Function
+
+
+    Public Function SmsDurumRaporu(ByVal LcBasTarih As String, ByVal LcBitTarih As String) As String
+        Dim LcRequest As String
+
+        LcRequest = "<?xml version='1.0' encoding='UTF-8'?>" & _
+         "<gonrapor ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' tarih='" & LcBasTarih & "' bitis='" & LcBitTarih & "' />"
+
+        Dim ReturnData As String
+
+        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtsummaryex", LcRequest)
+
+        Return ReturnData
+
+    End Function
+
+
+    Public Function SmsPaketDurumRapor(ByVal LcPaketId As String) As String
+        Dim LcRequest As String
+
+        LcRequest = "<?xml version='1.0' encoding='UTF-8'?>" & _
+          "<smsrapor ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' id='" & LcPaketId & "' />"
+
+
+        Dim ReturnData As String
+
+        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtblkrprtex", LcRequest)
+
+        Return ReturnData
+
+    End Function
+
+    Public Function xmlEncode(ByVal s As String) As String
+        s = s.Replace("&", "&amp;")
+        s = s.Replace("<", "&lt;")
+        s = s.Replace(">", "&gt;")
+        s = s.Replace("'", "&apos;")
+        s = s.Replace("""", "&quot;")
+        Return s
+    End Function
+
+    Public Function FcSMSDurum(ByVal LcDurum As String) As String
+        Dim LcDuurmu As String
+        LcDuurmu = 0
+
+        Select Case LcDurum
+
+            Case "2"
+
+                LcDuurmu = "BEKLEMEDE"
+
+            Case "3"
+
+                LcDuurmu = "GÖNDERİLDİ"
+
+            Case "4"
+
+                LcDuurmu = "İPTAL EDİLDİ"
+
+        End Select
+
+        FcSMSDurum = LcDuurmu
+
+    End Function
+    Public Function FcSMSDetayDurum(ByVal LcDurum As String) As String
+
+        Dim LcDuurmu As String
+        LcDuurmu = 0
+
+        Select Case LcDurum
+
+            Case "0"
+
+                LcDuurmu = "GONDERILMEDI"
+
+            Case "1"
+
+                LcDuurmu = "ISLENIYOR"
+
+            Case "2"
+
+                LcDuurmu = "GONDERILDI"
+
+            Case "3"
+
+                LcDuurmu = "BASARILI"
+
+            Case "4"
+
+                LcDuurmu = "BEKLEMEDE"
+
+            Case "5"
+
+                LcDuurmu = "ZAMANASIMI"
+
+            Case "6"
+
+                LcDuurmu = "BASARISIZ"
+
+            Case "7"
+
+                LcDuurmu = "REDDEDILDI"
+
+            Case "11"
+
+                LcDuurmu = "BILINMIYOR"
+
+            Case "12"
+
+                LcDuurmu = "HATYOK"
+
+            Case "13"
+
+                LcDuurmu = "HATALI"
+
+            Case "15"
+
+                LcDuurmu = "KULLANILMAYAN NUMARA"
+
+            Case "16"
+
+                LcDuurmu = "SMS ALMAYA KAPALI"
+
+            Case "17"
+
+                LcDuurmu = "MESAJ HAFIZASI DOLU"
+
+            Case "18"
+
+                LcDuurmu = "ROAMING"
+
+            Case "19"
+
+                LcDuurmu = "TELESERVİS KAPALI"
+
+            Case "20"
+
+                LcDuurmu = "TAŞINACAK NUMARA"
+
+        End Select
+
+        FcSMSDetayDurum = LcDuurmu
+    End Function
+
+End Module
