@@ -104,7 +104,7 @@ Public Class FormUYSHataliMailKontrol
         coll.Add("username", GLCODE.GlApiKey)
         coll.Add("api_key", GLCODE.GlApiKey)
         ' Send HTTP request.
-        Dim resp As Byte() = Syn.UploadValues("https://api.elasticemail.com/mailer/list/bounced?api_key=" & GLCODE.GlApiKey, coll)
+        Dim resp As Byte() = Syn.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/bounced?api_key=" & GLCODE.GlApiKey, coll)
         Dim result As String = System.Text.Encoding.UTF8.GetString(resp)
         ' Parse XML.
         Dim reader As XmlTextReader = New XmlTextReader(New StringReader(result))
@@ -138,7 +138,7 @@ Public Class FormUYSHataliMailKontrol
         reader.Close()
         ' The same client and parameters are reused. All three lists go into one table, so an
         ' address found in two lists appears twice with different reasons.
-        Dim resp1 As Byte() = Syn.UploadValues("https://api.elasticemail.com/mailer/list/complaint?api_key=" & GLCODE.GlApiKey, coll)
+        Dim resp1 As Byte() = Syn.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/complaint?api_key=" & GLCODE.GlApiKey, coll)
         Dim result1 As String = System.Text.Encoding.UTF8.GetString(resp1)
         ' Parse XML.
         Dim reader1 As XmlTextReader = New XmlTextReader(New StringReader(result1))
@@ -169,7 +169,7 @@ Public Class FormUYSHataliMailKontrol
         End While
         reader1.Close()
         grdHataliMailList.DataSource = DtHatali
-        Dim resp2 As Byte() = Syn.UploadValues("https://api.elasticemail.com/mailer/list/unsubscribed?api_key=" & GLCODE.GlApiKey, coll)
+        Dim resp2 As Byte() = Syn.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/unsubscribed?api_key=" & GLCODE.GlApiKey, coll)
         Dim result2 As String = System.Text.Encoding.UTF8.GetString(resp2)
         ' Parse XML.
         Dim reader2 As XmlTextReader = New XmlTextReader(New StringReader(result2))

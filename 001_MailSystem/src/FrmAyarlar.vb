@@ -174,7 +174,7 @@ Public Class FrmAyarlar
         Dim strPost As String
         Dim strSifre As String
         strOrgKontrol = "<?xml version='1.0' encoding='UTF-8'?><smsorig ka='" & txtSmsKullanici.Text & "' pwd='" & txtSmsSifre.Text & "'/>"
-        strPost = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtorgex", strOrgKontrol)
+        strPost = GLCODE.XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtorgex", strOrgKontrol)
 
         strSifre = FCOrjinatorlerKontrol(txtSmsKullanici.Text.ToString, txtSmsSifre.Text.ToString)
         If strSifre.Length = 2 Then

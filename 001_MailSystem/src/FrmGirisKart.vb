@@ -69,7 +69,7 @@ Hata:
 
     Public Function AdslIpAdres() As String
         Try
-            Const cURL As String = "http://www.sunucu.example/sunu/TurboSMTP.aspx"
+            Dim cURL As String = My.Settings.BaglantiAdresi & "/sunu/TurboSMTP.aspx"
 
             Dim IPAdres As String = String.Empty
 

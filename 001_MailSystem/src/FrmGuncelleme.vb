@@ -24,7 +24,7 @@ Public Class FrmGuncelleme
         AddHandler client.DownloadProgressChanged, AddressOf client_ProgressChanged
         AddHandler client.DownloadFileCompleted, AddressOf client_DownloadCompleted
 
-        client.DownloadFileAsync(New Uri("http://www.torrano.example/dosyalar/TurboSMTPGuncel.exe"), "C:\Torrano_Y\TurboSMTPGuncel.exe")
+        client.DownloadFileAsync(New Uri(My.Settings.GuncellemeAdresi & "/dosyalar/TurboSMTPGuncel.exe"), "C:\Torrano_Y\TurboSMTPGuncel.exe")
         lbAciklama.Text = "Güncelleme Dosyası İndirilmeye Başlanıyor..."
         btnStartDownload.Text = "Güncelleme Dosyası İndiriliyor."
         btnStartDownload.Enabled = False

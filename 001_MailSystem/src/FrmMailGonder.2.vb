@@ -293,7 +293,7 @@ Partial Public Class FrmMailGonder
             Dim ms As MemoryStream = New MemoryStream(Encoding.UTF8.GetBytes(sAlan))
             ' The CSV goes up like an attachment. The service's response text is then passed on as
             ' data_source.
-            Dim req As WebRequest = WebRequest.Create(Convert.ToString("https://api.elasticemail.com/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=") & fileName)
+            Dim req As WebRequest = WebRequest.Create(Convert.ToString(My.Settings.MailApiAdresi & "/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=") & fileName)
             req.Method = "PUT"
             req.ContentLength = ms.Length
             Dim dStream As Stream = req.GetRequestStream()
@@ -345,7 +345,7 @@ Partial Public Class FrmMailGonder
             values.Add("attachments", sDosya)
         End If
 
-        Dim response As Byte() = wClient.UploadValues("https://api.elasticemail.com/mailer/send", values)
+        Dim response As Byte() = wClient.UploadValues(My.Settings.MailApiAdresi & "/mailer/send", values)
         ' The log stores the editor's HTML as typed, without the prepended link block, along with
         ' the raw service response.
         PbGonderilenler(txtMailKonu.Text, txtMailHTML.BodyHtml, sDosya, Encoding.UTF8.GetString(response))
@@ -364,7 +364,7 @@ Partial Public Class FrmMailGonder
 
         Dim filestream As FileStream = System.IO.File.OpenRead(filepath)
 
-        req = WebRequest.Create(Convert.ToString("https://api.elasticemail.com/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=") & filename)
+        req = WebRequest.Create(Convert.ToString(My.Settings.MailApiAdresi & "/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=") & filename)
         req.Method = "PUT"
         ' ContentLength has to be set before GetRequestStream, because the body is written with a
         ' fixed length.

@@ -92,7 +92,7 @@ Partial Public Class FrmMailGonder
 
         ' status is the stored DurumKod, placed in the URL path. showstats=true asks for the
         ' per-recipient counters that are parsed by the caller.
-        Dim response() As Byte = wc.UploadValues("https://api.elasticemail.com/mailer/status/" & status & "?showstats=true", vals)
+        Dim response() As Byte = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/status/" & status & "?showstats=true", vals)
 
         DurumEmail = Encoding.UTF8.GetString(response)
     End Function
@@ -197,7 +197,7 @@ Partial Public Class FrmMailGonder
         vals.Add("api_key", GlApiKey)
 
         'Get the response of 'bounced' list:
-        Dim response() As Byte = wc.UploadValues("https://api.elasticemail.com/mailer/list/bounced?api_key=" + GlApiKey, vals)
+        Dim response() As Byte = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/bounced?api_key=" + GlApiKey, vals)
 
         'Translates response into a string
         Dim responseString As String = Encoding.UTF8.GetString(response)
@@ -235,7 +235,7 @@ Partial Public Class FrmMailGonder
 
         ' This request reuses the same client and form values and appends complaint addresses to
         ' the same table.
-        Dim response2() As Byte = wc.UploadValues("https://api.elasticemail.com/mailer/list/complaint?api_key=" + GlApiKey, vals)
+        Dim response2() As Byte = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/complaint?api_key=" + GlApiKey, vals)
 
         'Translates response into a string
         responseString = Encoding.UTF8.GetString(response2)
@@ -267,7 +267,7 @@ Partial Public Class FrmMailGonder
 
         grdHataliMailList.DataSource = DtHatali
 
-        Dim response3() As Byte = wc.UploadValues("https://api.elasticemail.com/mailer/list/unsubscribed?api_key=" + GlApiKey, vals)
+        Dim response3() As Byte = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/unsubscribed?api_key=" + GlApiKey, vals)
 
         'Translates response into a string
         responseString = Encoding.UTF8.GetString(response3)
@@ -322,7 +322,7 @@ Partial Public Class FrmMailGonder
 
         ' Credentials travel in both the query string and the form values. The date range comes
         ' from the two DateEdit values.
-        Dim url As String = "https://api.elasticemail.com/mailer/status/log?format=csv&compress=false&username=" & GlApiKey & "&api_key=" & GlApiKey & "&status=0&from=" & KrBasTarih.EditValue & "&to=" & KrBitTarih.EditValue
+        Dim url As String = My.Settings.MailApiAdresi & "/mailer/status/log?format=csv&compress=false&username=" & GlApiKey & "&api_key=" & GlApiKey & "&status=0&from=" & KrBasTarih.EditValue & "&to=" & KrBitTarih.EditValue
 
         Dim response() As Byte = wc.UploadValues(url, vals)
         Dim responseString As String = Encoding.UTF8.GetString(response)
@@ -400,15 +400,15 @@ Partial Public Class FrmMailGonder
     End Function
 
     Private Sub cmdExcelGonderilenExport_Click(sender As Object, e As EventArgs) Handles cmdExcelGonderilenExport.Click
-        GridRenkliYazdir(grdGonderilmisListe, "Mail Listesi")
+        ClsGridControlTools.GridRenkliYazdir(grdGonderilmisListe, "Mail Listesi")
     End Sub
 
     Private Sub cmdHataliMailYazdir_Click(sender As Object, e As EventArgs) Handles cmdHataliMailYazdir.Click
-        GridRenkliYazdir(grdHataliMailList, "Hatalı Mail Listesi")
+        ClsGridControlTools.GridRenkliYazdir(grdHataliMailList, "Hatalı Mail Listesi")
     End Sub
 
     Private Sub cmdDetayliMailYazdir_Click(sender As Object, e As EventArgs) Handles cmdDetayliMailYazdir.Click
-        GridRenkliYazdir(grdDetayliMailDurumlari, "Hatalı Mail Listesi")
+        ClsGridControlTools.GridRenkliYazdir(grdDetayliMailDurumlari, "Hatalı Mail Listesi")
     End Sub
 #End Region
 

@@ -34,7 +34,7 @@ Partial Public Class FrmMailGonder
         values.Add("username", GLCODE.GlApiKey)
         values.Add("api_key", GLCODE.GlApiKey)
  
-        url = "https://api.elasticemail.com/mailer/status/log?format=csv&compress=false&username=" & GLCODE.GlApiKey & "&api_key=" & GLCODE.GlApiKey & "&status=0&from=" & Me.KrBasTarih.EditValue & "&to=" & Me.KrBitTarih.EditValue
+        url = My.Settings.MailApiAdresi & "/mailer/status/log?format=csv&compress=false&username=" & GLCODE.GlApiKey & "&api_key=" & GLCODE.GlApiKey & "&status=0&from=" & Me.KrBasTarih.EditValue & "&to=" & Me.KrBitTarih.EditValue
         result = webClient.UploadValues(url, values)
         str = System.Text.Encoding.UTF8.GetString(result)
 

@@ -1,4 +1,3 @@
-Imports InitProject.Araclar.GenelSiniflar
 Imports DevExpress.XtraGrid.Views.Grid
 Imports UysFiltreLib.KriterIslemleri
 Imports UysFiltreLib

@@ -1256,7 +1256,7 @@ Partial Class FrmSMSGonder
         'DİGER
         '
         Me.DİGER.Caption = "DİĞER"
-        Me.DİGER.FieldName = "DİGER"
+        Me.DİGER.FieldName = "DIGER"
         Me.DİGER.Name = "DİGER"
         Me.DİGER.OptionsColumn.AllowEdit = False
         Me.DİGER.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum)})

@@ -294,7 +294,7 @@ L0:
         Dim responseInBytes As Byte()
 
         ''Karşılığı Olmayan Mailler
-        responseInBytes = wc.UploadValues("https://api.elasticemail.com/mailer/list/bounced?api_key=" & GLCODE.GlApiKey, values)
+        responseInBytes = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/bounced?api_key=" & GLCODE.GlApiKey, values)
 
         PbHataliListesi = Encoding.UTF8.GetString(responseInBytes)
 
@@ -340,7 +340,7 @@ L0:
 
 
         ''Spam Mailler
-        responseInBytes = wc.UploadValues("https://api.elasticemail.com/mailer/list/complaint?api_key=" & GLCODE.GlApiKey, values)
+        responseInBytes = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/complaint?api_key=" & GLCODE.GlApiKey, values)
 
         PbHataliListesi = Encoding.UTF8.GetString(responseInBytes)
 
@@ -385,7 +385,7 @@ L0:
         grdHataliMailList.DataSource = DtHatali
 
         ''Abonelik İptal Eden Mailler
-        responseInBytes = wc.UploadValues("https://api.elasticemail.com/mailer/list/unsubscribed?api_key=" & GLCODE.GlApiKey, values)
+        responseInBytes = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/unsubscribed?api_key=" & GLCODE.GlApiKey, values)
 
         PbHataliListesi = Encoding.UTF8.GetString(responseInBytes)
 

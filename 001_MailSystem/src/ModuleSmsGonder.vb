@@ -68,7 +68,7 @@ L0:
         LcXML = "<?xml version='1.0' encoding='UTF-8'?>" & _
                       "<smsorig ka='" & LcKullanicix & "' pwd='" & LcSifrex & "' />"
         Dim LcReturnData As String
-        LcReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtorgex", LcXML)
+        LcReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtorgex", LcXML)
         Return LcReturnData
     End Function
 
@@ -103,7 +103,7 @@ L0:
         End If
 
         Dim LcReturnData As String
-        LcReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcSendingXML)
+        LcReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/sndblkex", LcSendingXML)
         Return LcReturnData
     End Function
 
@@ -114,7 +114,7 @@ L0:
                  "<smskredi ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' />"
 
         Dim ReturnData As String
-        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtcrdtex", reqstr)
+        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtcrdtex", reqstr)
 
         Return ReturnData.Substring(1, ReturnData.Length - 3)
     End Function
@@ -127,7 +127,7 @@ L0:
 
         Dim ReturnData As String
 
-        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtorgex", reqstr)
+        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtorgex", reqstr)
 
         Return ReturnData
     End Function
@@ -141,7 +141,7 @@ L0:
 
         Dim ReturnData As String
 
-        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/cnclblkex", LcRequest)
+        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/cnclblkex", LcRequest)
 
         Return ReturnData
     End Function
@@ -156,7 +156,7 @@ L0:
 
         Dim ReturnData As String
 
-        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtincmngapi", LcRequest)
+        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtincmngapi", LcRequest)
 
         Return ReturnData
 
@@ -171,7 +171,7 @@ L0:
 
         Dim ReturnData As String
 
-        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtsummaryex", LcRequest)
+        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtsummaryex", LcRequest)
 
         Return ReturnData
 
@@ -187,7 +187,7 @@ L0:
 
         Dim ReturnData As String
 
-        ReturnData = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtblkrprtex", LcRequest)
+        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtblkrprtex", LcRequest)
 
         Return ReturnData
 

@@ -11,7 +11,6 @@ using DevExpress.XtraGrid.Views.Base;
 using System.Collections.Generic;
 using System.Drawing;
 using System.Windows.Forms;
-using UysOnBellek;
 
 namespace UysFiltreLib
 {

@@ -3,7 +3,6 @@ using System.Collections.Generic;
 using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
-using UysFiltreLib.Extensions;
 using DevExpress.XtraGrid.Views.Grid.ViewInfo;
 using DevExpress.XtraGrid;
 using System.Data.SqlClient;
@@ -11,8 +10,6 @@ using System.Data;
 using DevExpress.XtraGrid.Columns;
 using DevExpress.Xpo;
 using DevExpress.Data.Filtering;
-using Core.Common.Data;
-using Core.Common;
 using UysFiltreLib.Forms;
 using DevExpress.XtraEditors.Repository;
 using DevExpress.Utils;
@@ -257,7 +254,7 @@ namespace UysFiltreLib
         {
             // {0} becomes the editor's Name, so the editor must be named after an M_FirmaKart
             // column. The query returns that column's distinct non-null values in sorted order.
-            string sqlFirma = @"SELECT {0} AS Deger FROM M_FirmaKart WHERE KartTipi=1 And  IsDeleted=0 And   (DernekID IN (@DernekID)) GROUP BY {0} HAVING      (NOT ({0} IS NULL)) ORDER BY {0}";
+            string sqlFirma = @"SELECT {0} AS Deger FROM M_FirmaKart WHERE KartTipi=1 And  IsDeleted=0 And   (DernekID IN ({1})) GROUP BY {0} HAVING      (NOT ({0} IS NULL)) ORDER BY {0}";
             sqlFirma = string.Format(sqlFirma, AlanAd, 1);
             List<M_Secim> Liste = new List<M_Secim>();
             DataTable tbl = DBFunctions.GetDataTable(sqlFirma);
@@ -302,15 +299,6 @@ namespace UysFiltreLib
             oformKategori.IslemTip = "ARAMA";
             oformKategori.Location = PointToScreen(new Point(CmdKategoriSecim.Location.X + CmdKategoriSecim.Height + 5, CmdKategoriSecim.Location.Y + CmdKategoriSecim.Height));
             oformKategori.ShowDialog();
-        }
-
-        protected override void Dispose(bool disposing)
-        {
-            if (disposing && components != null)
-            {
-                components.Dispose();
-            }
-            base.Dispose(disposing);
         }
     }
 }

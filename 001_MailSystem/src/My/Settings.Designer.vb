@@ -38,6 +38,42 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.sunucu.example")> _
+        Public ReadOnly Property BaglantiAdresi() As String
+            Get
+                Return CType(Me("BaglantiAdresi"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.torrano.example")> _
+        Public ReadOnly Property GuncellemeAdresi() As String
+            Get
+                Return CType(Me("GuncellemeAdresi"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api.elasticemail.com")> _
+        Public ReadOnly Property MailApiAdresi() As String
+            Get
+                Return CType(Me("MailApiAdresi"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://smsgw.mutlucell.com")> _
+        Public ReadOnly Property SmsApiAdresi() As String
+            Get
+                Return CType(Me("SmsApiAdresi"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
