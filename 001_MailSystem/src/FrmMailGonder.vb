@@ -1,5 +1,4 @@
 Imports DevExpress.XtraGrid.Views.Grid
-Imports UysFiltreLib.KriterIslemleri
 Imports UysFiltreLib
 Imports DevExpress.XtraTab
 Imports DevExpress.XtraEditors

@@ -1,13 +1,11 @@
 Imports Araclar.DBHelper
 Imports Araclar
-Imports UysFiltreLib.LibUyeYonetimSistemiKart
 Imports System.Text
 Imports System.Text.RegularExpressions
 Imports System.IO
 Imports System.Xml
 Imports System.Net
 Imports System.Collections.Specialized
-Imports UysFiltreLib.Filtreleme
 Imports DevExpress.Utils
 Imports System.Net.Mail
 

@@ -211,7 +211,7 @@ class Session
         i++;
         int asAt = i, d = 0;
         for (; asAt < t.Count; asAt++) { if (t[asAt].Is("(")) d++; else if (t[asAt].Is(")")) d--; else if (d == 0 && t[asAt].Is("AS")) break; }
-        var defs = ParamDefs(string.Join(" ", t.Skip(i).Take(asAt - i).Select(x => x.Kind == K.Str ? x.Text : x.Text)));
+        var defs = ParamDefs(string.Join(" ", t.Skip(i).Take(asAt - i).Select(x => x.Text)));
         // defaults: "= value" after the type
         var dflt = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
         for (int j = i; j < asAt; j++)

@@ -1,0 +1,39 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class LicenceTests
+    Public Shared ReadOnly Ini As String = Path.Combine(Application.StartupPath, "TurboSMTP.ini")
+
+    <Fact>
+    Public Sub WithoutLicenceFileTheLoginShowsTheMessageAndCloses()
+        File.Delete(Ini)
+        Using d As New Dialogs()
+            Dim frm As New FrmGirisKart
+            Assert.Equal("Lisans Dosyanız Bulunmamaktadır.Lütfen...", d.Texts(0))
+            Assert.True(frm.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithLicenceFileTheKeyIsKept()
+        File.WriteAllText(Ini, "[LISANS]" & vbLf & "LisansKod=TESTKEY-1" & vbLf)
+        Try
+            Using d As New Dialogs()
+                Dim frm As New FrmGirisKart
+                Assert.Equal("TESTKEY-1", GlApiKey)
+                frm.Dispose()
+            End Using
+        Finally
+            File.Delete(Ini)
+        End Try
+    End Sub
+End Class
+
+Public Class PassXTests
+    <Fact>
+    Public Sub EncryptedTextComesBackOnlyWithTheSameKey()
+        Dim secret = PassX.XValvitorSifrele("Data Source=127.0.0.1;Initial Catalog=UyeKayitDB", "anahtar")
+        Assert.NotEqual("Data Source=127.0.0.1;Initial Catalog=UyeKayitDB", secret)
+        Assert.Equal("Data Source=127.0.0.1;Initial Catalog=UyeKayitDB", PassX.XValvitorCoz(secret, "anahtar"))
+        Assert.NotEqual("Data Source=127.0.0.1;Initial Catalog=UyeKayitDB", PassX.XValvitorCoz(secret, "baska"))
+    End Sub
+End Class

@@ -1,0 +1,67 @@
+using System;
+using System.Collections.Generic;
+using System.Data.SqlClient;
+using System.Linq;
+using System.Reflection;
+using System.Windows.Forms;
+using Xunit;
+
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
+namespace UysFiltreLib.Tests
+{
+    // The membership database of the SQL stand-in that test.sh starts, and a way to write rows.
+    static class Uys
+    {
+        public static readonly string Conn = "Data Source=127.0.0.1," +
+            (Environment.GetEnvironmentVariable("SQL_PORT") ?? "14330") + ";Initial Catalog=UyeKayitDB;User ID=sa;Password=sa";
+
+        static Uys() { Variables.ConnectionString = Conn; }
+
+        public static void Run(string sql, params object[] values)
+        {
+            using (var con = new SqlConnection(Conn))
+            using (var cmd = new SqlCommand(sql, con))
+            {
+                for (int i = 0; i < values.Length; i++) cmd.Parameters.AddWithValue("@p" + i, values[i] ?? DBNull.Value);
+                con.Open();
+                cmd.ExecuteNonQuery();
+            }
+        }
+
+        public static T Find<T>(Control parent, string name) where T : Control =>
+            (T)parent.Controls.Find(name, true).First();
+    }
+
+    // Acts on the forms that open modally while a test runs: each Step gets the newest open form
+    // of its type and does what a user would; message boxes' texts are recorded and answered OK.
+    sealed class Dialogs : IDisposable
+    {
+        public readonly List<string> Texts = new List<string>();
+        readonly Queue<Func<Form, bool>> steps = new Queue<Func<Form, bool>>();
+        readonly Timer timer = new Timer { Interval = 30 };
+
+        public Dialogs()
+        {
+            timer.Tick += (s, e) =>
+            {
+                foreach (Form f in Application.OpenForms.Cast<Form>().ToArray())
+                {
+                    var text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic | BindingFlags.Instance);
+                    if (text != null)
+                    {
+                        Texts.Add((string)text.GetValue(f));
+                        f.Controls.OfType<Button>().First().PerformClick();
+                    }
+                    else if (steps.Count > 0 && f.Modal && steps.Peek()(f)) steps.Dequeue();
+                }
+            };
+            timer.Start();
+        }
+
+        public void Step<T>(Action<T> act) where T : Form =>
+            steps.Enqueue(f => { if (!(f is T t)) return false; act(t); return true; });
+
+        public void Dispose() => timer.Dispose();
+    }
+}
