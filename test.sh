@@ -14,7 +14,12 @@ for t in "${tests[@]}"; do
   # The runner sits beside the tests, so the program's start folder is the tests' own folder.
   cp "$runner"/xunit.console.exe* "$runner"/xunit.runner.*.dll "$dir"/
   cp stubs/kernel32/libkernel32ini.so "$dir"/
-  mono "$dir/xunit.console.exe" "$t" -noshadow 2>&1 | tee "$DATA/xunit.log" || status=1
+  # Mono reads My.Settings from the running exe's config: the program's own, pointed at the stand-ins.
+  if [ -f "$dir/MailSystem.exe.config" ]; then
+    cp "$dir/MailSystem.exe.config" "$dir/xunit.console.exe.config"
+    point_settings "$dir/xunit.console.exe.config"
+  fi
+  mono "$dir/xunit.console.exe" "$t" -noshadow -noappdomain 2>&1 | tee "$DATA/xunit.log" || status=1
   sed -n 's/.*Total: \([0-9]*\), Errors: [0-9]*, Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3/p' "$DATA/xunit.log" |
     while read -r total failed skipped; do echo "$((total - failed - skipped)) passed, $failed failed, $skipped skipped"; done
 done

@@ -1,8 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class LicenceTests
-    Public Shared ReadOnly Ini As String = Path.Combine(Application.StartupPath, "TurboSMTP.ini")
-
     <Fact>
     Public Sub WithoutLicenceFileTheLoginShowsTheMessageAndCloses()
         File.Delete(Ini)
@@ -14,12 +12,13 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
-    Public Sub WithLicenceFileTheKeyIsKept()
+    Public Sub WithLicenceFileTheKeyIsKeptAndTheConnectionFetched()
         File.WriteAllText(Ini, "[LISANS]" & vbLf & "LisansKod=TESTKEY-1" & vbLf)
         Try
             Using d As New Dialogs()
                 Dim frm As New FrmGirisKart
                 Assert.Equal("TESTKEY-1", GlApiKey)
+                Assert.Equal(MainConn, Araclar.DBHelper.S_CONNECTION)
                 frm.Dispose()
             End Using
         Finally

@@ -87,7 +87,7 @@ namespace DevExpress.XtraEditors
             c.DoubleClick += (s, e) => OnDoubleClick(e);
             c.MouseDown += (s, e) => OnMouseDown(e);
             c.Enter += (s, e) => OnEnter(e);
-            c.Leave += (s, e) => OnLeave(e);
+            c.Leave += (s, e) => { OnLeave(e); foreach (Binding b in DataBindings) b.WriteValue(); };
             Controls.Add(c);
             c.BringToFront();
         }
@@ -211,15 +211,18 @@ namespace DevExpress.XtraEditors
             if (e.AcceptValue) Text = Convert.ToString(e.Value);
         }
 
-        // Shows content in a drop-down under the editor; CloseUp runs when it closes.
+        // Shows content in a borderless window under the editor; it closes when it loses focus, then CloseUp runs.
         protected void ShowDrop(Control content)
         {
             OnPopup();
-            var host = new ToolStripControlHost(content) { AutoSize = false, Size = content.Size, Margin = Padding.Empty, Padding = Padding.Empty };
-            var drop = new ToolStripDropDown { Padding = Padding.Empty };
-            drop.Items.Add(host);
-            drop.Closed += (s, e) => { drop.Items.Remove(host); OnCloseUp(); };
-            drop.Show(this, new Point(0, Height));
+            var drop = new Form { FormBorderStyle = FormBorderStyle.None, ShowInTaskbar = false, StartPosition = FormStartPosition.Manual, Font = Font };
+            drop.Location = PointToScreen(new Point(0, Height));
+            drop.ClientSize = content.Size;
+            content.Location = Point.Empty;
+            drop.Controls.Add(content);
+            drop.Deactivate += (s, e) => drop.Close();
+            drop.FormClosed += (s, e) => { drop.Controls.Remove(content); OnCloseUp(); };
+            drop.Show(FindForm());
         }
     }
 
@@ -422,9 +425,9 @@ namespace DevExpress.XtraEditors
         {
             base.OnButtonClick(b);
             if (b.Kind != ButtonPredefines.Combo && b.Kind != ButtonPredefines.DropDown) return;
-            var cal = new MonthCalendar { MaxSelectionCount = 1 };
+            var cal = new MonthCalendar { MaxSelectionCount = 1, Font = new Font(Font.FontFamily, 11) }; // Mono draws no days at small fonts
             if (editValue is DateTime d) cal.SetDate(d);
-            cal.DateSelected += (s, e) => { var t = editValue is DateTime old ? old.TimeOfDay : TimeSpan.Zero; silent = true; try { editValue = e.Start.Date + t; ShowValue(); } finally { silent = false; } IsModified = true; OnEditValueChanged(); (cal.Parent as ToolStripDropDown)?.Close(); };
+            cal.DateSelected += (s, e) => { var t = editValue is DateTime old ? old.TimeOfDay : TimeSpan.Zero; silent = true; try { editValue = e.Start.Date + t; ShowValue(); } finally { silent = false; } IsModified = true; OnEditValueChanged(); cal.FindForm()?.Close(); };
             ShowDrop(cal);
         }
     }

@@ -73,11 +73,13 @@ namespace DevExpress.XtraGrid
             MultiSelect = false, BackgroundColor = SystemColors.Window, AllowUserToOrderColumns = true, RowHeadersWidth = 24
         };
         internal readonly Label Footer = new Label { Dock = DockStyle.Bottom, Height = 20, Visible = false, TextAlign = ContentAlignment.MiddleLeft };
+        internal readonly Panel FilterBar = new Panel { Dock = DockStyle.Top, Height = 22, Visible = false };
 
         public GridControl()
         {
             Controls.Add(Grid);
             Controls.Add(Footer);
+            Controls.Add(FilterBar);
             Grid.BringToFront();
         }
 
@@ -225,7 +227,9 @@ namespace DevExpress.XtraGrid.Views.Grid
         public bool ShowGroupPanel { get; set; } = true;
         public bool ShowIndicator { get; set; } = true;
         public bool ShowFooter { get; set; }
-        public bool ShowAutoFilterRow { get; set; }
+        bool autoFilter;
+        internal Action Changed;
+        public bool ShowAutoFilterRow { get => autoFilter; set { autoFilter = value; Changed?.Invoke(); } }
         public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
         public bool ColumnAutoWidth { get; set; } = true;
         public bool EnableAppearanceEvenRow { get; set; }
@@ -249,7 +253,12 @@ namespace DevExpress.XtraGrid.Views.Grid
         public FilterEditorViewMode DefaultFilterEditorView { get; set; }
     }
 
-    public class GridOptionsFind { public bool AlwaysVisible { get; set; } }
+    public class GridOptionsFind
+    {
+        bool always;
+        internal Action Changed;
+        public bool AlwaysVisible { get => always; set { always = value; Changed?.Invoke(); } }
+    }
 
     public class GridOptionsPrint
     {
@@ -309,6 +318,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         public GridView()
         {
             Columns.Changed += () => { foreach (var c in Columns) c.View = this; ColumnsChanged(); };
+            OptionsView.Changed = OptionsFind.Changed = () => { if (!populating) Populate(); };
             SortInfo.Changed += () => RefreshData();
         }
 
@@ -389,12 +399,48 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             if (list is DataView dv)
             {
-                try { dv.RowFilter = filter; } catch (Exception) { dv.RowFilter = ""; }
+                var parts = new[] { filter }.Concat(typed.Where(x => x.Value.Length > 0).Select(x => x.Key == "" ? "(" + string.Join(" OR ", Shown.Where(c => dv.Table.Columns.Contains(c.FieldName)).Select(c => Like(c.FieldName, x.Value, true))) + ")" : Like(x.Key, x.Value)))
+                    .Where(x => x.Length > 0 && x != "()");
+                try { dv.RowFilter = string.Join(" AND ", parts.Select(x => "(" + x + ")")); } catch (Exception) { dv.RowFilter = ""; }
                 var sort = SortInfo.Where(s => s.Column != null && dv.Table.Columns.Contains(s.Column.FieldName) && s.SortOrder != ColumnSortOrder.None)
                     .Select(s => "[" + s.Column.FieldName + "]" + (s.SortOrder == ColumnSortOrder.Descending ? " DESC" : " ASC"));
                 dv.Sort = string.Join(", ", sort);
             }
             Populate();
+        }
+
+        // Typed filter texts: per field (filter row) and "" for the find box.
+        readonly Dictionary<string, string> typed = new Dictionary<string, string>();
+
+        static string Like(string field, string text, bool contains = false) =>
+            "CONVERT([" + field.Replace("]", "\\]") + "], 'System.String') LIKE '" + (contains ? "%" : "") + string.Concat(text.Select(ch => "*%[]".IndexOf(ch) >= 0 ? "[" + ch + "]" : ch == '\'' ? "''" : ch.ToString())) + "%'";
+
+        void Typed(string key, string text) { typed[key] = text; RefreshData(); }
+
+        // The find box and, for the filter row, one box over each shown column.
+        void ShowFilterBar(DataGridView g)
+        {
+            var bar = GridControl.FilterBar;
+            bar.Controls.Clear();
+            bool row = OptionsView.ShowAutoFilterRow, find = OptionsFind.AlwaysVisible;
+            bar.Visible = (row || find) && list is DataView;
+            if (!bar.Visible) return;
+            int x = g.RowHeadersVisible ? g.RowHeadersWidth : 0;
+            if (find && !row)
+            {
+                var box = new TextBox { Left = x, Width = 200, Text = typed.TryGetValue("", out var t) ? t : "" };
+                box.TextChanged += (s, e) => Typed("", box.Text);
+                bar.Controls.Add(new Label { Text = "Ara:", Left = 2, Width = x > 0 ? x - 2 : 30, TextAlign = ContentAlignment.MiddleRight });
+                bar.Controls.Add(box);
+                return;
+            }
+            foreach (DataGridViewColumn dc in g.Columns)
+            {
+                if (!(dc.Tag is GridColumn c) || !((DataView)list).Table.Columns.Contains(c.FieldName) || c.ColumnEdit is RepositoryItemButtonEdit) continue;
+                var box = new TextBox { Left = g.GetColumnDisplayRectangle(dc.Index, false).Left, Width = dc.Width, Text = typed.TryGetValue(c.FieldName, out var t) ? t : "" };
+                box.TextChanged += (s, e) => Typed(c.FieldName, box.Text);
+                bar.Controls.Add(box);
+            }
         }
 
         // ---- values ----
@@ -620,6 +666,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             }
             finally { populating = false; }
             ShowFooter();
+            if (!GridControl.FilterBar.ContainsFocus) ShowFilterBar(g);
         }
 
         void ShowFooter()
