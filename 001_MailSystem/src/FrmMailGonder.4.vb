@@ -353,7 +353,7 @@ Partial Public Class FrmMailGonder
             Exit Sub
         End If
 
-        Dim UysBaglanti As String = PassX.XValvitorCoz(dtKullanici.Rows(0)("UYSVeritabaniBaglanti"), "YOUR_ENCRYPTION_KEY")
+        Dim UysBaglanti As String = PassX.XValvitorCoz(dtKullanici.Rows(0)("UYSVeritabaniBaglanti"), "YOUR_DECRYPTION_KEY")
         Variables.ConnectionString = UysBaglanti
 
         If IsDBNull(dtKullanici.Rows(0)("SubeID")) Then

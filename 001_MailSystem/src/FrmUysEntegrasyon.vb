@@ -181,7 +181,7 @@ Public Class FrmUysEntegrasyon
 
         TabUYS.SelectedTabPageIndex = 0
 
-        strConnString = PassX.XValvitorCoz(Dt.Rows(0)("UYSVeritabaniBaglanti"), "PASSX_KEY_PLACEHOLDER")
+        strConnString = PassX.XValvitorCoz(Dt.Rows(0)("UYSVeritabaniBaglanti"), "YOUR_DECRYPTION_KEY")
 
         ' PbHataListesiGetir fills rows by these column names, so they must exist before the first
         ' fetch.
