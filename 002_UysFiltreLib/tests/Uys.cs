@@ -31,6 +31,16 @@ namespace UysFiltreLib.Tests
 
         public static T Find<T>(Control parent, string name) where T : Control =>
             (T)parent.Controls.Find(name, true).First();
+
+        public static IEnumerable<T> All<T>(Control parent) where T : Control =>
+            parent.Controls.Cast<Control>().SelectMany(c => (c is T t ? new[] { t } : new T[0]).Concat(All<T>(c)));
+
+        // Clicks the toolbar item with this caption, as a user does.
+        public static void Bar(Control form, string caption) =>
+            All<ToolStrip>(form).SelectMany(s => s.Items.Cast<ToolStripItem>()).First(i => i.Text == caption).PerformClick();
+
+        // A number of its own for each test, used as the members' association so tests see only their own rows.
+        public static int NewId() => new Random().Next(100000, 999999);
     }
 
     // Acts on the forms that open modally while a test runs: each Step gets the newest open form

@@ -1,0 +1,87 @@
+using System;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.XtraEditors;
+using DevExpress.XtraGrid;
+using DevExpress.XtraGrid.Views.Grid;
+using Xunit;
+
+namespace UysFiltreLib.Tests
+{
+    public class MemberFilterTests : IDisposable
+    {
+        readonly int d = Uys.NewId();
+        public MemberFilterTests() { Variables.DernekId = d; }
+        public void Dispose() { Variables.DernekId = -1; }
+
+        void Member(string ad, string soyad, int durum, int no, DateTime tarih, decimal bakiye, int sms, string firma, string mail = null) =>
+            Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, UyeDurumID, UyeNo, UyelikTarih, UBakiye, ChSms, EMailAdres, FirmaID) " +
+                "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, (SELECT FirmaID FROM M_FirmaKart WHERE DernekID = @p0 AND FirmaAd = @p9))",
+                d, ad, soyad, durum, no, tarih, bakiye, sms, mail, firma);
+
+        static string[] Names(GridView view) => Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Isim")).OrderBy(x => x).ToArray();
+
+        [Fact]
+        public void EachCriterionNarrowsTheMembers()
+        {
+            string tag = "Qz" + d;
+            Uys.Run("INSERT INTO P_UyeDurum (UyeDurumID, UyeDurumAd) VALUES (@p0, @p1)", d, "Aktif " + d);
+            foreach (var firma in new[] { "Acme", "Zeta" }) Uys.Run("INSERT INTO M_FirmaKart (DernekID, KartTipi, IsDeleted, FirmaAd) VALUES (@p0, 1, 0, @p1)", d, firma);
+            var day = new DateTime(2020, 6, 1);
+            Member("Ali", tag, d, 5, day, 50, 1, "Acme");
+            // Each of these fails one criterion only: name, status, number, date, debt, flag, quick search, firm.
+            Member("Veli", tag, d, 5, day, 50, 1, "Acme");
+            Member("Ali", tag + "b", d + 1, 5, day, 50, 1, "Acme");
+            Member("Ali", tag + "c", d, 9, day, 50, 1, "Acme");
+            Member("Ali", tag + "d", d, 5, day.AddYears(-1), 50, 1, "Acme");
+            Member("Ali", tag + "e", d, 5, day, 0, 1, "Acme");
+            Member("Ali", tag + "f", d, 5, day, 50, 0, "Acme");
+            Member("Ali", "Baska", d, 5, day, 50, 1, "Acme");
+            Member("Ali", tag + "g", d, 5, day, 50, 1, "Zeta");
+            using (new Dialogs())
+            using (var filter = new FrmFltUyeFiltre())
+            {
+                filter.Show();
+                var durum = Uys.Find<CheckedComboBoxEdit>(filter, "UyeDurumId");
+                durum.Properties.Items.First(i => i.Description == "Aktif " + d).CheckState = CheckState.Checked;
+                Uys.Find<ButtonEdit>(filter, "Ad").Text = "Ali";
+                Uys.Find<ButtonEdit>(filter, "UyeNo").Text = "3";
+                Uys.Find<TextEdit>(filter, "BitUyeNo").Text = "7";
+                Uys.Find<DateEdit>(filter, "BasUyeTarih").EditValue = new DateTime(2020, 1, 1);
+                Uys.Find<DateEdit>(filter, "BitUyeTarih").EditValue = new DateTime(2020, 12, 31);
+                Uys.Find<ImageComboBoxEdit>(filter, "cbBorcDurumu").EditValue = "BorcuOlan";
+                Uys.Find<ImageComboBoxEdit>(filter, "ChSms").EditValue = 1;
+                Uys.Find<PopupContainerEdit>(filter, "Firmalar").Text = "Ac";
+                Uys.All<ToolStrip>(filter).SelectMany(s => s.Items.OfType<ToolStripControlHost>()).First().Control.Text = tag;
+                Uys.Bar(filter, "Arabul");
+                var view = (GridView)Uys.Find<GridControl>(filter, "gridUyeListe").MainView;
+                Assert.Equal(new[] { "Ali " + tag }, Names(view));
+            }
+        }
+
+        [Fact]
+        public void MembersAreTickedOneByOneOrAllClearedAndCancelled()
+        {
+            Member("Ayse", "Kaya", 1, 1, DateTime.Today, 0, 1, null, "ayse@uye.com");
+            Member("Can", "Tan", 1, 2, DateTime.Today, 0, 1, null, "can@uye.com");
+            using (new Dialogs())
+            using (var filter = new FrmFltUyeFiltre())
+            {
+                filter.Show();
+                Uys.Bar(filter, "Arabul");
+                var grid = Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First();
+                var secim = grid.Columns.OfType<DataGridViewCheckBoxColumn>().First().Index;
+                grid.Rows.Cast<DataGridViewRow>().First(r => r.Cells.Cast<DataGridViewCell>().Any(c => "Tan".Equals(c.Value))).Cells[secim].Value = true;
+                Assert.Equal(new[] { "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres));
+                Uys.Find<SimpleButton>(filter, "CmdTumunuSec").PerformClick();
+                Assert.Equal(new[] { "ayse@uye.com", "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres).OrderBy(x => x));
+                Uys.Find<SimpleButton>(filter, "CmdSecimleriKaldir").PerformClick();
+                Assert.Empty(filter.ListSecimUyeler);
+                Uys.Find<SimpleButton>(filter, "CmdTumunuSec").PerformClick();
+                Uys.Find<SimpleButton>(filter, "CmdIptal").PerformClick();
+                Assert.Equal(DialogResult.Cancel, filter.Soru);
+                Assert.Empty(filter.ListSecimUyeler);
+            }
+        }
+    }
+}
