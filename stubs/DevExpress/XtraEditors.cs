@@ -92,7 +92,6 @@ namespace DevExpress.XtraEditors
             c.BringToFront();
         }
 
-        protected override void OnEnabledChanged(EventArgs e) { base.OnEnabledChanged(e); }
         protected override void OnGotFocus(EventArgs e) { base.OnGotFocus(e); Inner?.Focus(); }
     }
 
@@ -115,7 +114,14 @@ namespace DevExpress.XtraEditors
         public override string Text
         {
             get => Box == null ? base.Text : Box.Text;
-            set { if (Box == null) { base.Text = value; return; } editValue = value; silent = true; try { Box.Text = value; } finally { silent = false; } OnEditValueChanged(); }
+            set
+            {
+                if (Box == null) { base.Text = value; return; }
+                bool changed = !Equals(editValue, value);
+                editValue = value;
+                silent = true; try { Box.Text = value; } finally { silent = false; }
+                if (changed) OnEditValueChanged();
+            }
         }
 
         protected override void ShowValue() => Box.Text = props.DisplayFormat.Format(editValue);
@@ -279,8 +285,6 @@ namespace DevExpress.XtraEditors
             get => Combo.SelectedIndex;
             set { silent = true; try { Combo.SelectedIndex = value; } finally { silent = false; } var v = ItemValue(); if (!Equals(v, editValue)) { editValue = v; OnEditValueChanged(); } }
         }
-
-        public object SelectedItem { get => Combo.SelectedItem; set => SelectedIndex = Combo.Items.IndexOf(value); }
 
         public override string Text
         {
@@ -447,7 +451,6 @@ namespace DevExpress.XtraEditors
 
         protected override RepositoryItem CreateProperties() => new RepositoryItemSpinEdit();
         public new RepositoryItemSpinEdit Properties => (RepositoryItemSpinEdit)props;
-        public decimal Value { get => Convert.ToDecimal(editValue ?? 0m); set => EditValue = value; }
 
         public override object EditValue
         {
@@ -499,7 +502,7 @@ namespace DevExpress.XtraEditors
 
         public int SelectedIndex
         {
-            get { for (int i = 0; i < Properties.Items.Count; i++) if (Equals(Properties.Items[i].Value, editValue)) return i; return -1; }
+            get { for (int i = 0; i < Properties.Items.Count; i++) if (Equals(Properties.Items[i].Value, editValue) || editValue != null && Convert.ToString(Properties.Items[i].Value) == Convert.ToString(editValue)) return i; return -1; }
             set => EditValue = value >= 0 && value < Properties.Items.Count ? Properties.Items[value].Value : null;
         }
 
@@ -558,7 +561,6 @@ namespace DevExpress.XtraEditors
         protected override RepositoryItem CreateProperties() => new RepositoryItemProgressBar();
         public new RepositoryItemProgressBar Properties => (RepositoryItemProgressBar)props;
         public int Position { get => Convert.ToInt32(editValue ?? 0); set => EditValue = value; }
-        public void PerformStep() => Position = Position + 1;
 
         protected override void ShowValue()
         {
@@ -589,7 +591,6 @@ namespace DevExpress.XtraEditors
         public PictureEdit() { Host(pic); }
         protected override RepositoryItem CreateProperties() => new RepositoryItemPictureEdit();
         public new RepositoryItemPictureEdit Properties => (RepositoryItemPictureEdit)props;
-        public Image Image { get => pic.Image; set => EditValue = value; }
         protected override void ShowValue() => pic.Image = editValue as Image;
     }
 

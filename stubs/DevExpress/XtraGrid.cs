@@ -49,8 +49,7 @@ namespace DevExpress.XtraGrid
 
     public class GridGroupSummaryItem : GridSummaryItem
     {
-        public GridGroupSummaryItem(SummaryItemType type, string fieldName, GridColumn showInColumn, string displayFormat) : base(type, fieldName, displayFormat) { ShowInGroupColumnFooter = showInColumn; }
-        public GridColumn ShowInGroupColumnFooter { get; set; }
+        public GridGroupSummaryItem(SummaryItemType type, string fieldName, GridColumn showInColumn, string displayFormat) : base(type, fieldName, displayFormat) { }
     }
 
     public class GridSummaryItemCollection : NotifyCollection<GridSummaryItem> { }
@@ -176,7 +175,6 @@ namespace DevExpress.XtraGrid.Columns
     public class GridColumnCollection : NotifyCollection<GridColumn>
     {
         public GridColumn this[string fieldName] => this.FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)) ?? this.FirstOrDefault(c => c.Name == fieldName);
-        public GridColumn ColumnByFieldName(string fieldName) => this[fieldName];
     }
 
     public class GridColumnSortInfo
@@ -302,10 +300,10 @@ namespace DevExpress.XtraGrid.Views.Grid
     }
 
     // The rows of the bound list (after ActiveFilterString and SortInfo), addressed by row handle 0..RowCount-1.
-    // Columns whose field the list lacks (or that are unbound) keep their values here, per row.
+    // Columns whose field the list lacks keep their values here, per row (an unbound type gives the start value).
     public class GridView : BaseView
     {
-        public const int InvalidRowHandle = -2147483648;
+        const int InvalidRowHandle = -2147483648;
         IList list;
         PropertyDescriptorCollection fields;
         readonly Dictionary<object, Dictionary<string, object>> unbound = new Dictionary<object, Dictionary<string, object>>();
@@ -344,9 +342,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         public event CellValueChangedEventHandler CellValueChanging;
         public event CellValueChangedEventHandler CellValueChanged;
         public event EventHandler ColumnPositionChanged;
-        public event EventHandler FocusedRowChanged;
-        public event EventHandler Click;
-        public event EventHandler DoubleClick;
         public event MouseEventHandler MouseDown;
 
         public int RowCount => list?.Count ?? 0;
@@ -445,8 +440,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         // ---- values ----
 
-        public object GetRow(int rowHandle) => list != null && rowHandle >= 0 && rowHandle < list.Count ? list[rowHandle] : null;
-        public DataRow GetDataRow(int rowHandle) => (GetRow(rowHandle) as DataRowView)?.Row;
+        object GetRow(int rowHandle) => list != null && rowHandle >= 0 && rowHandle < list.Count ? list[rowHandle] : null;
 
         PropertyDescriptor Field(string name) => name == null || fields == null ? null : fields.Find(name, true);
         static object Key(object row) => row is DataRowView drv ? drv.Row : row;
@@ -457,14 +451,12 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (row == null) return null;
             var col = Columns[fieldName];
             var pd = Field(fieldName);
-            if (pd != null && (col == null || col.UnboundType == UnboundColumnType.Bound))
+            if (pd != null)
                 return row is DataRowView drv ? (drv.Row.RowState == DataRowState.Deleted ? null : drv.Row[pd.Name]) : pd.GetValue(row);
             return unbound.TryGetValue(Key(row), out var d) && d.TryGetValue(fieldName, out var v) ? v : col?.Unbound;
         }
 
-        public object GetRowCellValue(int rowHandle, GridColumn column) => GetRowCellValue(rowHandle, column?.FieldName);
         public object GetFocusedRowCellValue(string fieldName) => GetRowCellValue(FocusedRowHandle, fieldName);
-        public object GetFocusedRowCellValue(GridColumn column) => GetRowCellValue(FocusedRowHandle, column);
 
         public void SetRowCellValue(int rowHandle, string fieldName, object value)
         {
@@ -475,12 +467,12 @@ namespace DevExpress.XtraGrid.Views.Grid
             populating = true;
             try
             {
-                if (pd != null && (col == null || col.UnboundType == UnboundColumnType.Bound))
+                if (pd != null)
                 {
                     if (row is DataRowView drv)
                     {
                         var dc = drv.Row.Table.Columns[pd.Name];
-                        drv.Row[dc] = value == null || value == DBNull.Value ? DBNull.Value : dc.DataType.IsInstanceOfType(value) ? value : Convert.ChangeType(value, dc.DataType, CultureInfo.CurrentCulture);
+                        drv.Row[dc] = value == null || value == DBNull.Value || (value as string == "" && dc.DataType != typeof(string)) ? DBNull.Value : dc.DataType.IsInstanceOfType(value) ? value : Convert.ChangeType(value, dc.DataType, CultureInfo.CurrentCulture);
                     }
                     else pd.SetValue(row, value == null || pd.PropertyType.IsInstanceOfType(value) ? value : Convert.ChangeType(value, Nullable.GetUnderlyingType(pd.PropertyType) ?? pd.PropertyType));
                 }
@@ -495,31 +487,27 @@ namespace DevExpress.XtraGrid.Views.Grid
             CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(rowHandle, col, value));
         }
 
-        public void SetRowCellValue(int rowHandle, GridColumn column, object value) => SetRowCellValue(rowHandle, column.FieldName, value);
-
         public int FocusedRowHandle
         {
-            get => RowCount == 0 ? InvalidRowHandle : focused;
+            get => RowCount == 0 ? InvalidRowHandle : Math.Max(0, Math.Min(focused, RowCount - 1));
             set
             {
                 if (value < 0 || value >= RowCount) return;
-                bool changed = focused != value;
                 focused = value;
                 var g = GridControl?.Grid;
                 if (g != null && !populating)
                 {
-                    var r = g.Rows.Cast<DataGridViewRow>().FirstOrDefault(x => (int)x.Tag == value);
+                    var r = g.Rows.Cast<DataGridViewRow>().FirstOrDefault(x => Equals(x.Tag, value));
                     var c = r?.Cells.Cast<DataGridViewCell>().FirstOrDefault(x => x.Visible);
                     if (c != null && g.CurrentCell != c) { populating = true; try { g.CurrentCell = c; } finally { populating = false; } }
                 }
-                if (changed) FocusedRowChanged?.Invoke(this, EventArgs.Empty);
             }
         }
 
         public void DeleteSelectedRows()
         {
             var g = GridControl?.Grid;
-            var handles = g != null && OptionsSelection.MultiSelect && g.SelectedRows.Count > 0 ? g.SelectedRows.Cast<DataGridViewRow>().Select(r => (int)r.Tag).ToList() : new List<int> { FocusedRowHandle };
+            var handles = g != null && OptionsSelection.MultiSelect && g.SelectedRows.Count > 0 ? g.SelectedRows.Cast<DataGridViewRow>().Where(r => r.Tag is int).Select(r => (int)r.Tag).ToList() : new List<int> { FocusedRowHandle };
             foreach (int h in handles.Where(h => h >= 0 && h < RowCount).OrderByDescending(h => h))
             {
                 if (list[h] is DataRowView drv) drv.Row.Delete();
@@ -545,25 +533,25 @@ namespace DevExpress.XtraGrid.Views.Grid
             g.CellContentClick += (s, e) =>
             {
                 if (e.RowIndex < 0 || !(g.Columns[e.ColumnIndex] is DataGridViewButtonColumn) || !(g.Columns[e.ColumnIndex].Tag is GridColumn col)) return;
-                FocusedRowHandle = (int)g.Rows[e.RowIndex].Tag;
+                if (!(g.Rows[e.RowIndex].Tag is int h)) return;
+                FocusedRowHandle = h;
                 var item = col.ColumnEdit as RepositoryItemButtonEdit;
                 var b = item?.Buttons.FirstOrDefault(x => x.Visible);
                 if (b != null) item.RaiseButtonClick(this, b);
             };
             g.ColumnDisplayIndexChanged += (s, e) => { if (!populating) ColumnPositionChanged?.Invoke(this, EventArgs.Empty); };
-            g.Click += (s, e) => Click?.Invoke(this, e);
-            g.DoubleClick += (s, e) => DoubleClick?.Invoke(this, e);
             g.MouseDown += (s, e) => MouseDown?.Invoke(this, e);
         }
 
         void UserEdit(DataGridViewRow r, int columnIndex)
         {
-            if (!(r.Tag is int h) || !(wired.Columns[columnIndex].Tag is GridColumn col)) return;
+            if (!(wired.Columns[columnIndex].Tag is GridColumn col) || !(r.Tag is int h)) return;
             object v = r.Cells[columnIndex].Value;
             if (col.ColumnEdit is RepositoryItemCheckEdit ce) v = v is true ? ce.ValueChecked : ce.ValueUnchecked;
             focused = h;
             CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(h, col, v));
-            SetRowCellValue(h, col.FieldName, v);
+            try { SetRowCellValue(h, col.FieldName, v); }
+            catch (Exception e) when (e is FormatException || e is InvalidCastException || e is OverflowException) { ShowRow(h); }
         }
 
         bool Editable(GridColumn c) => OptionsBehavior.Editable && !OptionsBehavior.ReadOnly && c.OptionsColumn.AllowEdit && !c.OptionsColumn.ReadOnly;
@@ -589,7 +577,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             var g = GridControl?.Grid;
             if (g == null || g.Columns.Count == 0) return;
-            var r = h >= 0 && h < g.Rows.Count && (int)g.Rows[h].Tag == h ? g.Rows[h] : g.Rows.Cast<DataGridViewRow>().FirstOrDefault(x => (int)x.Tag == h);
+            var r = h >= 0 && h < g.Rows.Count && Equals(g.Rows[h].Tag, h) ? g.Rows[h] : g.Rows.Cast<DataGridViewRow>().FirstOrDefault(x => Equals(x.Tag, h));
             if (r == null) return;
             populating = true;
             try
@@ -603,10 +591,9 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         void Style(DataGridViewRow r, int h)
         {
-            foreach (var fc in FormatConditions.Where(f => f.Condition == FormatConditionEnum.Equal && f.Appearance.Options.UseBackColor))
+            foreach (var fc in FormatConditions.Where(f => f.Column != null && f.Condition == FormatConditionEnum.Equal && f.Appearance.Options.UseBackColor))
             {
-                var col = fc.Column ?? Columns["Secim"];
-                if (col == null) continue;
+                var col = fc.Column;
                 var v = GetRowCellValue(h, col.FieldName);
                 bool hit = v != null && (Equals(v, fc.Value1) || Convert.ToString(v) == Convert.ToString(fc.Value1) || (fc.Value1 is bool b && col.ColumnEdit is RepositoryItemCheckEdit ce && IsChecked(v, ce) == b));
                 r.DefaultCellStyle.BackColor = hit ? fc.Appearance.BackColor : Color.Empty;
@@ -692,7 +679,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             var box = new CheckedListBox { Dock = DockStyle.Fill, CheckOnClick = true };
             var cols = Columns.Where(c => c.OptionsColumn.ShowInCustomizationForm).ToList();
             foreach (var c in cols) box.Items.Add(c, c.Visible);
-            box.ItemCheck += (s, e) => cols[e.Index].Visible = e.NewValue == CheckState.Checked;
+            box.ItemCheck += (s, e) => { cols[e.Index].Visible = e.NewValue == CheckState.Checked; ColumnPositionChanged?.Invoke(this, EventArgs.Empty); };
             customization = new Form { FormBorderStyle = FormBorderStyle.SizableToolWindow, Size = new Size(220, 400), StartPosition = FormStartPosition.Manual, ShowInTaskbar = false };
             customization.Controls.Add(box);
             customization.Show(GridControl?.FindForm());
@@ -700,7 +687,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         internal IEnumerable<string[]> Table()
         {
-            var shown = Shown;
+            var shown = Shown.Where(c => !(c.ColumnEdit is RepositoryItemButtonEdit be) || be is RepositoryItemPopupBase).ToList();
             yield return shown.Select(c => c.Caption ?? c.FieldName).ToArray();
             for (int h = 0; h < RowCount; h++) yield return shown.Select(c => c.DisplayFormat.Format(GetRowCellValue(h, c.FieldName))).ToArray();
         }
