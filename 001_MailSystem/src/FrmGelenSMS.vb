@@ -22,9 +22,8 @@ Public Class FrmGelenSMS
         If SmsStr = "" Then
             Exit Sub
         End If
-        ' A reply starting with "$" is an error code for Fc_SmsHataMesaji, not message data. The
-        ' empty check above must stay first so Substring has a character to read.
-        If SmsStr.Substring(0, 1) = "$" Then
+        ' A two-character reply is an error code for Fc_SmsHataMesaji, not message data.
+        If SmsStr.Length = 2 Then
             MsgBox(Fc_SmsHataMesaji(SmsStr))
             Exit Sub
         End If
