@@ -39,6 +39,16 @@ namespace UysFiltreLib.Tests
         public static void Bar(Control form, string caption) =>
             All<ToolStrip>(form).SelectMany(s => s.Items.Cast<ToolStripItem>()).First(i => i.Text == caption).PerformClick();
 
+        // Selects the tree node with this text and presses Space on it, as a user ticks it.
+        public static void Tick(Control parent, string text)
+        {
+            var tree = All<TreeView>(parent).First();
+            tree.SelectedNode = Nodes(tree.Nodes).First(n => n.Text.Trim() == text);
+            typeof(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(tree, new object[] { new KeyEventArgs(Keys.Space) });
+        }
+
+        public static IEnumerable<TreeNode> Nodes(TreeNodeCollection level) => level.Cast<TreeNode>().SelectMany(n => new[] { n }.Concat(Nodes(n.Nodes)));
+
         // A number of its own for each test, used as the members' association so tests see only their own rows.
         public static int NewId() => new Random().Next(100000, 999999);
     }

@@ -247,7 +247,7 @@ namespace DevExpress.XtraEditors
         {
             base.OnButtonClick(b);
             var c = Properties.PopupControl;
-            if (c != null && (b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.DropDown)) { c.Parent?.Controls.Remove(c); c.Visible = true; ShowDrop(c); }
+            if (c != null && Properties.Buttons.IndexOf(b) == 0) { c.Parent?.Controls.Remove(c); c.Visible = true; ShowDrop(c); }  // the first button, whatever its kind, opens it
         }
     }
 

@@ -1,0 +1,123 @@
+using System;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.XtraEditors;
+using DevExpress.XtraGrid;
+using DevExpress.XtraGrid.Views.Grid;
+using DevExpress.XtraTreeList;
+using UysFiltreLib.Forms;
+using Xunit;
+
+namespace UysFiltreLib.Tests
+{
+    // The sector, category and firm pickers as the member filter opens them; each narrows the members.
+    public class PickerTests : IDisposable
+    {
+        readonly int d = Uys.NewId();
+        public PickerTests() { Variables.DernekId = d; }
+        public void Dispose() { Variables.DernekId = -1; }
+
+        void Member(string ad, string kategori = null, string firma = null) =>
+            Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, Kategori, FirmaID) VALUES (@p0, @p1, 'Uye', @p2, (SELECT FirmaID FROM M_FirmaKart WHERE DernekID = @p0 AND FirmaAd = @p3))", d, ad, kategori, firma);
+
+        void Firm(string ad, string sektorler = null) =>
+            Uys.Run("INSERT INTO M_FirmaKart (DernekID, KartTipi, IsDeleted, FirmaAd, SektorKodlar) VALUES (@p0, 1, 0, @p1, @p2)", d, ad, sektorler);
+
+        static string[] Members(FrmFltUyeFiltre filter)
+        {
+            Uys.Bar(filter, "Arabul");
+            var view = (GridView)Uys.Find<GridControl>(filter, "gridUyeListe").MainView;
+            return Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Ad")).OrderBy(x => x).ToArray();
+        }
+
+        [Fact]
+        public void SectorsFoundAndTickedComeBackAsCodesAndShowWithTheirParents()
+        {
+            foreach (var (id, ad, parent) in new[] { (d, "Gida " + d, 0), (d + 1, "Un " + d, d), (d + 2, "Seker " + d, d) })
+                Uys.Run("INSERT INTO P_FirmaSektorler (SektorId, SektorAd, ParentId) VALUES (@p0, @p1, @p2)", id, ad, parent);
+            Firm("Degirmen", (d + 1) + ";");
+            Firm("Fabrika", (d + 2) + ";");
+            Member("Unlu", firma: "Degirmen");
+            Member("Sekerli", firma: "Fabrika");
+            FrmSecim_FirmaSektorArama picked = null;
+            using (var dialogs = new Dialogs())
+            using (var filter = new FrmFltUyeFiltre())
+            {
+                filter.Show();
+                dialogs.Step<FrmSecim_FirmaSektorArama>(picker =>
+                {
+                    picked = picker;
+                    Uys.Find<ButtonEdit>(picker, "txtArama").Text = "un " + d;
+                    Uys.Tick(Uys.Find<TreeList>(picker, "TreeSektorler"), "Un " + d);
+                    Uys.Find<SimpleButton>(picker, "CmdTamam").PerformClick();
+                });
+                Uys.Find<DevExpress.XtraTab.XtraTabControl>(filter, "TabCtl").SelectedTab = Uys.Find<TabPage>(filter, "TabFirma");
+                Uys.Find<SimpleButton>(filter, "CmdSektorSec").PerformClick();
+                Assert.Equal((d + 1) + ";", picked.SektorKodlar);
+                var chosen = Uys.All<TreeView>(Uys.Find<TreeList>(filter, "TreeSecimler")).First().Nodes;
+                Assert.Equal("Gida " + d, chosen.Cast<TreeNode>().Single().Text.Trim());
+                Assert.Equal("Un " + d, chosen[0].Nodes.Cast<TreeNode>().Single().Text.Trim());
+                Assert.Equal(new[] { "Unlu" }, Members(filter));
+            }
+        }
+
+        [Fact]
+        public void ChosenCategoriesNarrowTheMembersByAnyOrAll()
+        {
+            string a = (d % 900 + 100).ToString(), b = a + "0001";
+            foreach (var (kod, ad) in new[] { (a, "Sanayi " + d), (b, "Maden " + d) })
+                Uys.Run("INSERT INTO P_TreeGrup (TabloAd, DernekID, GrupKod, GrupAd, SiraId) VALUES ('UYE_KART', 1, @p0, @p1, 1)", kod, ad);
+            Member("Bir", "A" + a + ";");
+            Member("Iki", "A" + a + ";A" + b + ";");
+            Member("Yok");
+            using (var dialogs = new Dialogs())
+            using (var filter = new FrmFltUyeFiltre())
+            {
+                filter.Show();
+                dialogs.Step<FrmSecim_Kategoriler>(picker =>
+                {
+                    Uys.Tick(picker, "Sanayi " + d);
+                    Uys.Tick(picker, "Maden " + d);
+                    picker.Close();
+                });
+                Uys.Find<DevExpress.XtraTab.XtraTabControl>(filter, "TabCtl").SelectedTab = Uys.Find<TabPage>(filter, "TabKategoriler");
+                Uys.Find<SimpleButton>(filter, "CmdKategoriSecim").PerformClick();
+                var list = Uys.Find<ImageListBoxControl>(filter, "listBoxGrupSecim");
+                Assert.Equal(new[] { "Sanayi " + d, "Maden " + d }, Enumerable.Range(0, list.ItemCount).Select(i => list.Items[i].ToString()));
+                Assert.Equal(new[] { "Bir", "Iki" }, Members(filter));
+                Uys.Find<RadioGroup>(filter, "KategoriKriterTip").SelectedIndex = 1;
+                Assert.Equal(new[] { "Iki" }, Members(filter));
+            }
+        }
+
+        [Fact]
+        public void FirmsSearchedAndPickedInThePopupBecomeTheFirmCriterion()
+        {
+            foreach (var firma in new[] { "Alfa", "Alfabe", "Beta" }) Firm(firma);
+            Member("Birinci", firma: "Alfa");
+            Member("Ikinci", firma: "Beta");
+            Member("Ucuncu", firma: "Alfabe");
+            using (new Dialogs())
+            using (var filter = new FrmFltUyeFiltre())
+            {
+                filter.Show();
+                var firmalar = Uys.Find<PopupContainerEdit>(filter, "Firmalar");
+                firmalar.PerformClick(firmalar.Properties.Buttons[0]);
+                var popup = filter.objUyeFiltreFirmalar;
+                var grid = Uys.All<DataGridView>(popup).First();
+                Assert.Equal(3, grid.Rows.Count);
+                var arama = (ButtonEdit)Uys.All<ToolStrip>(popup).SelectMany(s => s.Items.OfType<ToolStripControlHost>()).First().Control;
+                arama.Text = "Be";
+                arama.PerformClick(arama.Properties.Buttons[0]);
+                grid.Rows[0].Cells[grid.Columns.OfType<DataGridViewCheckBoxColumn>().First().Index].Value = true;
+                arama.Text = "Alfa";
+                arama.PerformClick(arama.Properties.Buttons[0]);
+                Assert.Equal(2, grid.Rows.Count);
+                grid.Rows[0].Cells[grid.Columns.OfType<DataGridViewCheckBoxColumn>().First().Index].Value = true;
+                popup.FindForm().Close();
+                Assert.Equal("Beta;Alfa;", firmalar.Text);
+                Assert.Equal(new[] { "Birinci", "Ikinci" }, Members(filter));
+            }
+        }
+    }
+}
