@@ -2,12 +2,14 @@ Imports System.Reflection
 
 ' Answers the message and input boxes the program opens while a test runs (under Mono each is a
 ' form in Application.OpenForms): records each text and presses the queued button (OK when none is
-' queued); for an InputBox a queued answer other than "Cancel" is typed in and OK pressed.
+' queued); for an InputBox a queued answer other than "Cancel" is typed in and OK pressed. Each
+' Step acts on the next modal form of its type as a user would.
 Public Class Dialogs
     Implements IDisposable
 
     Public ReadOnly Texts As New List(Of String)
     Private ReadOnly Answers As New Queue(Of String)
+    Private ReadOnly Steps As New Queue(Of Func(Of Form, Boolean))
     Private WithEvents Tmr As New Timer With {.Interval = 30}
 
     Public Sub New(ParamArray answers As String())
@@ -19,6 +21,7 @@ Public Class Dialogs
 
     Private Sub Tmr_Tick(sender As Object, e As EventArgs) Handles Tmr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If Steps.Count > 0 AndAlso f.Modal AndAlso Steps.Peek()(f) Then Steps.Dequeue() : Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim input = f.Controls.OfType(Of TextBox)().FirstOrDefault()
             If text Is Nothing AndAlso (f.GetType() IsNot GetType(Form) OrElse input Is Nothing) Then Continue For
@@ -31,6 +34,14 @@ Public Class Dialogs
             End If
             f.Controls.OfType(Of Button)().First(Function(b) b.Text = answer).PerformClick()
         Next
+    End Sub
+
+    Public Sub [Step](Of T As Form)(act As Action(Of T))
+        Steps.Enqueue(Function(f)
+                          If TypeOf f IsNot T Then Return False
+                          act(CType(f, T))
+                          Return True
+                      End Function)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -6,9 +6,20 @@ Public Module Program
     Public ReadOnly MainConn As String = "Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("SQL_PORT"), "14330") & ";Initial Catalog=MailSystem;User ID=sa;Password=sa"
     Public ReadOnly Ini As String = Path.Combine(Application.StartupPath, "TurboSMTP.ini")
 
+    Public ReadOnly UysConn As String = MainConn.Replace("MailSystem", "UyeKayitDB")
+
     ' Runs SQL on the program's database with @p0, @p1... bound to values; returns what it selects.
     Public Function Db(sql As String, ParamArray values() As Object) As DataTable
-        Using con As New SqlConnection(MainConn), cmd As New SqlCommand(sql, con)
+        Return Query(MainConn, sql, values)
+    End Function
+
+    ' The same on the membership database (UYS).
+    Public Function Uys(sql As String, ParamArray values() As Object) As DataTable
+        Return Query(UysConn, sql, values)
+    End Function
+
+    Private Function Query(conn As String, sql As String, values() As Object) As DataTable
+        Using con As New SqlConnection(conn), cmd As New SqlCommand(sql, con)
             For i = 0 To values.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
             Next
