@@ -3,6 +3,7 @@ using System.Linq;
 using System.Windows.Forms;
 using DevExpress.XtraEditors;
 using DevExpress.XtraGrid;
+using DevExpress.XtraGrid.Columns;
 using DevExpress.XtraGrid.Views.Grid;
 using Xunit;
 
@@ -81,6 +82,30 @@ namespace UysFiltreLib.Tests
                 Uys.Find<SimpleButton>(filter, "CmdIptal").PerformClick();
                 Assert.Equal(DialogResult.Cancel, filter.Soru);
                 Assert.Empty(filter.ListSecimUyeler);
+            }
+        }
+    
+        [Fact]
+        public void ColumnChooserAddsAFieldAndTheFilterRowNarrowsTheList()
+        {
+            foreach (var (ad, meslek) in new[] { ("Ayse", "Mimar"), ("Can", "Avukat") })
+                Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, Meslek) VALUES (@p0, @p1, 'Uye', @p2)", d, ad, meslek);
+            using (new Dialogs())
+            using (var filter = new FrmFltUyeFiltre())
+            {
+                filter.Show();
+                Uys.Bar(filter, "Arabul");
+                var view = (GridView)Uys.Find<GridControl>(filter, "gridUyeListe").MainView;
+                Uys.Find<SimpleButton>(filter, "CmdAlanEkleCikar").PerformClick();
+                var chooser = view.CustomizationForm.Controls.OfType<CheckedListBox>().First();
+                chooser.SetItemChecked(chooser.Items.Cast<GridColumn>().ToList().FindIndex(c => c.FieldName == "Meslek"), true);
+                Uys.Bar(filter, "Yinele");
+                Assert.Equal(new[] { "Avukat", "Mimar" }, Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Meslek")).OrderBy(x => x));
+                var grid = Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First();
+                grid.Rows.Cast<DataGridViewRow>().First(r => r.Cells.Cast<DataGridViewCell>().Any(c => "Ayse".Equals(c.Value))).Cells[0].Value = true;
+                Uys.Find<SimpleButton>(filter, "CmdGridFiltre").PerformClick();
+                Uys.All<TextBox>(Uys.Find<GridControl>(filter, "gridUyeListe")).First().Text = "1";
+                Assert.Equal(new[] { "Ayse" }, Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Ad")));
             }
         }
     }
