@@ -56,6 +56,7 @@ Public Class FrmMailList
         ' KeyMailID is 0 only until the first insert, so a later reload adds no blank row.
         If KeyMailID = 0 Then 'Yeni Kayıt Edilecekse
             BsMail.AddNew()
+            BsMail.MoveLast()
             BsMail.EndEdit()
         End If
     End Sub
@@ -63,6 +64,7 @@ Public Class FrmMailList
     Private Sub cmdKaydet_Click(sender As Object, e As EventArgs) Handles cmdKaydet.Click
         KartKaydet()
         BsMail.AddNew()
+        BsMail.MoveLast()
         BsMail.EndEdit()
         txtEmail.Focus()
     End Sub
@@ -115,15 +117,13 @@ Public Class FrmMailList
     End Function
 
     ''' <summary>
-    ''' New rows carry the ApiKey and group, and MoveLast points the text boxes at them.
+    ''' New rows carry the ApiKey and group as column defaults; the binding source adds the row itself and
+    ''' MoveLast after AddNew points the text boxes at it.
     ''' </summary>
     Private Sub BsMail_AddingNew(sender As Object, e As System.ComponentModel.AddingNewEventArgs) Handles BsMail.AddingNew
         Dim dv As DataView = TryCast(BsMail.List, DataView)
-        Dim drv As DataRowView = dv.AddNew()
-        drv("ApiKey") = GLCODE.GlApiKey
-        drv("GrupAd") = LcGrubu
-        e.NewObject = drv
-        BsMail.MoveLast()
+        dv.Table.Columns("ApiKey").DefaultValue = GLCODE.GlApiKey
+        dv.Table.Columns("GrupAd").DefaultValue = LcGrubu
     End Sub
 
     Private Sub cmdListKaydet_Click(sender As Object, e As EventArgs) Handles cmdListKaydet.Click

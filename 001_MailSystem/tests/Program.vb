@@ -1,4 +1,6 @@
 Imports System.Data.SqlClient
+Imports System.Reflection
+Imports DevExpress.XtraGrid.Columns
 
 ' The program as its user meets it, against the stand-ins test.sh starts: the database, an
 ' account of the test's own, the licence file and the login form.
@@ -22,6 +24,29 @@ Public Module Program
     Public Function Ctl(Of T As Control)(parent As Control, name As String) As T
         Return CType(parent.Controls.Find(name, True).First(), T)
     End Function
+
+    ' Clicks a main menu button (after Login); returns the newest open window of type T.
+    Public Function Menu(Of T As Form)(button As String) As T
+        Ctl(Of Button)(Application.OpenForms.OfType(Of FrmAnaMenu)().Last(), button).PerformClick()
+        Return Application.OpenForms.OfType(Of T)().LastOrDefault()
+    End Function
+
+    ' A cell of a grid as the grid stand-in shows it, the column named by field or by cell editor.
+    Public Function Cell(grid As Control, row As Integer, name As String) As DataGridViewCell
+        Dim g = grid.Controls.OfType(Of DataGridView)().First()
+        Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, GridColumn).FieldName = name OrElse CType(c.Tag, GridColumn).ColumnEdit?.Name = name)
+        Return g.Rows(row).Cells(col.Index)
+    End Function
+
+    ' Raises a control's event as the mouse does, through its protected On... method.
+    Public Sub Raise(target As Control, eventName As String, e As EventArgs)
+        target.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
+    ' A click on a cell: a button there raises its editor's ButtonClick for that row.
+    Public Sub Click(c As DataGridViewCell)
+        Raise(c.DataGridView, "CellContentClick", New DataGridViewCellEventArgs(c.ColumnIndex, c.RowIndex))
+    End Sub
 
     ' Writes an account with a key of its own (user "kullanici", password "sifre", SMS account
     ' "ka"/"pwd" with title "08501112233"), the licence file holding that key, and the version
