@@ -25,8 +25,8 @@ Public Module Program
 
     ' Writes an account with a key of its own (user "kullanici", password "sifre", SMS account
     ' "ka"/"pwd" with title "08501112233"), the licence file holding that key, and the version
-    ' row, then logs in through the login form as a user does. Returns the key.
-    Public Function Login() As String
+    ' row, then logs in through the login form as a user does, typing user/password. Returns the key.
+    Public Function Login(Optional user As String = "kullanici", Optional password As String = "sifre") As String
         Dim key = "T" & Guid.NewGuid().ToString("N").Substring(0, 15)
         Db("INSERT INTO TblMail_Kullanici (ApiKey, KullaniciAd, Sifre, SmsKullanici, SmsSifre, SmsDefaultBaslik, YetkiliKisi, YetkiliCep, YetkiliMail, FirmaAd, ApiGonderimAd, ApiMailAdres, AylikMailLimit, DosyaCalismaTip) VALUES (@p0, 'kullanici', 'sifre', 'ka', 'pwd', '08501112233', N'Ayşe Yılmaz', '905551112233', 'ayse@firma.com', N'Test Firma', N'Test Gönderen', 'bilgi@firma.com', 30000, 1)", key)
         If Db("SELECT * FROM VersiyonKontrol").Rows.Count = 0 Then Db("INSERT INTO VersiyonKontrol (Versiyon) VALUES ('1.0.0')")
@@ -34,8 +34,8 @@ Public Module Program
         Try
             Dim frm As New FrmGirisKart
             frm.Show()
-            Ctl(Of Control)(frm, "txtKullanici").Text = "kullanici"
-            Ctl(Of Control)(frm, "txtSifre").Text = "sifre"
+            Ctl(Of Control)(frm, "txtKullanici").Text = user
+            Ctl(Of Control)(frm, "txtSifre").Text = password
             Ctl(Of Button)(frm, "btnGiris").PerformClick()
         Finally
             File.Delete(Ini)
