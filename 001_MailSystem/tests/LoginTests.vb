@@ -27,8 +27,8 @@ Public Class LoginTests
             Assert.Equal({"Lütfen kullanıcı adınızı giriniz.", "Lütfen kullanıcı şifrenizi giriniz."}.Concat(Enumerable.Repeat("Kullanıcı adı veya şifreniz yanlış , lütfen tekrar deneyiniz", 3)), d.Texts)
             ' Application.Exit closed every window; the quit message it posts would end the next
             ' message box at once, so it is taken off the queue here.
-            Assert.Empty(Application.OpenForms)
             Application.DoEvents()
+            Assert.Empty(Application.OpenForms)
         End Using
     End Sub
 
