@@ -270,7 +270,6 @@ Partial Class FrmAyarlar
         Me.SimpleButton2.Size = New System.Drawing.Size(250, 32)
         Me.SimpleButton2.TabIndex = 0
         Me.SimpleButton2.Text = "ÜYE YÖNETİM SİSTEMİ ENTEGRASYONU"
-        Me.SimpleButton2.Visible = False
         '
         'GroupControl5
         '
