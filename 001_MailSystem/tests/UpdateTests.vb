@@ -8,7 +8,7 @@ Public Class UpdateTests
                            Application.DoEvents()
                        Loop
                    End Sub
-        Using frm As New FrmGuncelleme
+        Using d As New Dialogs(), frm As New FrmGuncelleme
             frm.Show()
             Dim bar = Ctl(Of ProgressBar)(frm, "progressBar"), label = Ctl(Of Label)(frm, "lbAciklama")
             Ctl(Of Button)(frm, "btnStartDownload").PerformClick()
