@@ -150,11 +150,11 @@ Partial Public Class FrmMailGonder
                 rw("Boyut") = Math.Round(byt, 0)
                 ' The substring keeps the backslash, and Mid from position 2 drops it and caps the
                 ' name at 100 characters. For example, "C:\docs\rapor.pdf" gives "rapor.pdf".
-                rw("DosyaAd") = Mid(resim.Substring(resim.LastIndexOf("\")), 2, 100)
+                rw("DosyaAd") = Mid(resim.Substring(resim.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100)
 
                 ' Only the listed Turkish letters are replaced in the FTP name; other uppercase
                 ' letters stay as they are.
-                sVal = FcMailDuzelt(Mid(resim.Substring(resim.LastIndexOf("\")), 2, 100))
+                sVal = FcMailDuzelt(Mid(resim.Substring(resim.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100))
 
                 dosyaYol = "ftp://" & dtKullanici.Rows(0).Item("FtpHost") & "/" & dtKullanici.Rows(0).Item("FtpFolder") & "/" & sVal
 

@@ -128,9 +128,9 @@ Partial Public Class FrmMailGonder
         End If
 
 
-        ' Deger3 supplies the address. Distinct makes an address that appears in several selected
+        ' EMailAdres supplies the address. Distinct makes an address that appears in several selected
         ' groups count and send once.
-        Dim query = (From row As DataRow In dtGonderiList.AsEnumerable Select row("Deger3")).Distinct
+        Dim query = (From row As DataRow In dtGonderiList.AsEnumerable Select row("EMailAdres")).Distinct
 
         Dim sStr As String
 

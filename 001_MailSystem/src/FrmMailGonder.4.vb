@@ -324,7 +324,7 @@ Partial Public Class FrmMailGonder
                 ' passed through FcMailDuzelt. For example, "C:\img\logo.png" gives "logo.png".
                 ' The same name is used for both the FTP path and the web URL, so they must stay
                 ' equal.
-                FTPFilename = FcMailDuzelt(Mid(strFileName.Substring(strFileName.LastIndexOf("\")), 2, 100))
+                FTPFilename = FcMailDuzelt(Mid(strFileName.Substring(strFileName.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100))
                 FTPAddress = "ftp://" & dtKullanici.Rows(0)("FtpHost") & "/" & dtKullanici.Rows(0)("FtpFolder") & "/" & FTPFilename
                 _Status = UploadFile(strFileName, FTPAddress, dtKullanici.Rows(0)("FtpKullaniciAd"), dtKullanici.Rows(0)("FtpSifre"))
                 img = "<td><img src=" & """" & dtKullanici.Rows(0)("FtpWebSayfasi") & "/" & FTPFilename & """" & "></td>"

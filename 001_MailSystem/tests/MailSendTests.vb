@@ -1,0 +1,205 @@
+Imports System.Reflection
+Imports System.Text
+Imports DevExpress.XtraCharts
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+
+' The bulk mail window's files, sending, sent list, bad addresses and chart, against the mail API
+' and FTP stand-ins (FTP files land in $DATA/ftp/<key>, the API's state is $DATA/web/mail.json).
+Public Class MailSendTests
+    Private Shared ReadOnly Data As String = Environment.GetEnvironmentVariable("DATA")
+    Private Shared ReadOnly Web As String = "http://127.0.0.1:" & Environment.GetEnvironmentVariable("WEB_PORT")
+    Private Key As String
+
+    ' Logs in, points the account's FTP settings at the stand-in (folder = key, web page
+    ' http://dosya.example/<key>), runs the setup SQL (@p0 = key) and opens the mail window from
+    ' the main menu.
+    Private Function Open(ParamArray setup() As String) As FrmMailGonder
+        Key = Login()
+        Directory.CreateDirectory(Path.Combine(Data, "ftp", Key))
+        Db("UPDATE TblMail_Kullanici SET FtpHost = @p1, FtpKullaniciAd = 'ftp', FtpSifre = 'ftp', FtpFolder = @p0, FtpWebSayfasi = 'http://dosya.example/' + @p0, SendFileBaslangic = '<table><tr>', SendFileBitis = '</tr></table>' WHERE ApiKey = @p0", Key, "127.0.0.1:" & Environment.GetEnvironmentVariable("FTP_PORT"))
+        For Each s In setup
+            Db(s, Key)
+        Next
+        DBConn.PbKullaniciYukle()
+        Ctl(Of Button)(Application.OpenForms.OfType(Of FrmAnaMenu)().Last(), "cmdTopluMail").PerformClick()
+        Return Application.OpenForms.OfType(Of FrmMailGonder)().Single()
+    End Function
+
+    ' Brings the control's tab pages to the front (a hidden button does not click) and clicks it.
+    Private Shared Sub Press(frm As Form, name As String)
+        Dim b = Ctl(Of Button)(frm, name)
+        Dim c As Control = b
+        Do While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = c
+            c = c.Parent
+        Loop
+        b.PerformClick()
+    End Sub
+
+    ' Clicks the button cell of a grid column in a row (the grid stand-in then raises ButtonClick).
+    Private Shared Sub ClickCell(frm As Form, grid As String, column As String, row As Integer)
+        Dim g = Ctl(Of GridControl)(frm, grid).Controls.OfType(Of DataGridView)().First()
+        g.GetType().GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(g.Columns(column).Index, row)})
+    End Sub
+
+    Private Shared Function Rows(frm As Form, grid As String) As DataTable
+        Return CType(Ctl(Of GridControl)(frm, grid).DataSource, DataTable)
+    End Function
+
+    Private Shared Function TempFile(name As String, size As Integer) As String
+        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), name)
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        IO.File.WriteAllBytes(file, Enumerable.Range(0, size).Select(Function(i) CByte(i Mod 251)).ToArray())
+        Return file
+    End Function
+
+    ' Calls the mail API stand-in as the account (form values in name/value pairs).
+    Private Function Api(path As String, ParamArray pairs() As String) As String
+        Dim v As New Specialized.NameValueCollection From {{"api_key", Key}}
+        For i = 0 To pairs.Length - 2 Step 2
+            v.Add(pairs(i), pairs(i + 1))
+        Next
+        Return Encoding.UTF8.GetString(New Net.WebClient().UploadValues(Web & path, v))
+    End Function
+
+    ' The account's mails as the API stand-in recorded them.
+    Private Function Mails() As Object
+        Dim json = New Web.Script.Serialization.JavaScriptSerializer().DeserializeObject(IO.File.ReadAllText(Path.Combine(Data, "web", "mail.json")))
+        Return json("accounts")(Key)
+    End Function
+
+    ' Answers the next file dialog: types the full paths into its file name box and presses Open.
+    Private Class FilePick
+        Implements IDisposable
+        Private ReadOnly Names As String
+        Private WithEvents Tmr As New Timer With {.Interval = 30}
+
+        Public Sub New(ParamArray files() As String)
+            Names = If(files.Length = 1, files(0), String.Join(" ", files.Select(Function(f) """" & f & """")))
+            Tmr.Start()
+        End Sub
+
+        Private Sub Tmr_Tick(sender As Object, e As EventArgs) Handles Tmr.Tick
+            Dim dlg = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm")
+            If dlg Is Nothing Then Return
+            Tmr.Stop()
+            Dim all = dlg.Controls.Cast(Of Control)()
+            all.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = Names
+            all.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Tmr.Dispose()
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub FileAttachedGoesUpByFtpAndIsRemovedImageGoesUpIntoTheBody()
+        Dim frm = Open()
+        Try
+            Using d As New Dialogs(), p As New FilePick(TempFile("rapor.pdf", 3000))
+                Press(frm, "cmdDosyaEkle")
+            End Using
+            Assert.Equal(3000, New FileInfo(Path.Combine(Data, "ftp", Key, "rapor.pdf")).Length)
+            Dim files = Rows(frm, "grdDosyalar")
+            Assert.Equal("3", files.Rows(0)("Boyut"))
+            Assert.Equal("<td><a href=""http://dosya.example/" & Key & "/rapor.pdf"">rapor.pdf</a></td>", files.Rows(0)("LinkYolu"))
+            ClickCell(frm, "grdDosyalar", "GridColumn4", 0)
+            Assert.Equal(0, files.Rows.Count)
+
+            Using p As New FilePick(TempFile("logo.png", 500))
+                frm.txtMailHTML.Toolbar2.Items("cmdmailResimekle").PerformClick()
+            End Using
+            Assert.True(IO.File.Exists(Path.Combine(Data, "ftp", Key, "logo.png")))
+            Assert.Contains("<img src=""http://dosya.example/" & Key & "/logo.png"">", frm.txtMailHTML.BodyHtml)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FailedUploadLeavesTheFileOut()
+        Dim frm = Open("UPDATE TblMail_Kullanici SET FtpFolder = 'yok' WHERE ApiKey = @p0")
+        Try
+            Using d As New Dialogs(), p As New FilePick(TempFile("rapor.pdf", 100))
+                Press(frm, "cmdDosyaEkle")
+                Assert.Single(d.Texts)
+            End Using
+            Assert.Equal(0, Rows(frm, "grdDosyalar").Rows.Count)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+    ' Groups G1 and G2 (ali@x.com in both, a bounced gone@y.invalid and a red-lined kara@x.com in
+    ' G1) ticked into the pool; gone@y.invalid bounced in an earlier mail.
+    Private Function OpenWithPool(ParamArray setup() As String) As FrmMailGonder
+        Dim frm = Open(setup.Concat({"INSERT INTO TblMail_RedLine (ApiKey, BouncedMail, BouncedDurum) VALUES (@p0, 'kara@x.com', 'KaraListe')",
+            "INSERT INTO TblMail_MailList (ApiKey, GrupAd, EMailAdres, AdSoyad) VALUES (@p0, 'G1', 'ali@x.com', 'Ali'), (@p0, 'G1', 'gone@y.invalid', 'Eski'), (@p0, 'G1', 'kara@x.com', 'Kara'), (@p0, 'G2', 'ali@x.com', 'Ali'), (@p0, 'G2', 'veli@x.com', 'Veli')"}).ToArray())
+        Api("/mailer/send", "to", "gone@y.invalid", "subject", "Eski")
+        Dim groups = CType(Ctl(Of GridControl)(frm, "grdMailGrup").MainView, GridView)
+        For h = 0 To groups.RowCount - 1
+            groups.SetRowCellValue(h, "Secim", 1)
+        Next
+        Press(frm, "cmdSeciliGruplarEkle")
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub MailGoesOnceToEachUnsuppressedAddressFilledAndWithFilesAndIsLogged()
+        Dim frm = OpenWithPool()
+        Try
+            Using p As New FilePick(TempFile("rapor.pdf", 2000))
+                Press(frm, "cmdDosyaEkle")
+            End Using
+            Ctl(Of Control)(frm, "txtMailKonu").Text = "Duyuru"
+            frm.txtMailHTML.BodyHtml = "<p>Merhaba {AdSoyad}</p>"
+            Using d As New Dialogs("Yes")
+                Press(frm, "cmdSendMail")
+                Assert.Equal({"2. Adet Mail Göndermek İstediğinize Emin misiniz?", "Mail Başarı İle Gönderilmiştir. Durum Raporundan Kontrol Edebilirsiniz."}, d.Texts)
+            End Using
+            Dim acc = Mails()
+            Dim mail = acc("mails")(1)
+            Assert.Equal({"ali@x.com", "veli@x.com"}, CType(mail("recipients"), Object()).Select(Function(r) r("to")))
+            Assert.Equal({"<p>Merhaba Ali</p>", "<p>Merhaba Veli</p>"}, CType(mail("recipients"), Object()).Select(Function(r) r("bodyHtml")))
+            Assert.Equal("rapor.pdf", acc("uploads")(mail("attachments")(0)))
+            Dim sent = Db("SELECT * FROM TblMail_Gonderiler WHERE ApiKey = @p0", Key)
+            Assert.Equal({"Duyuru", "<p>Merhaba {AdSoyad}</p>", mail("attachments")(0) & ";", mail("id")}, {sent.Rows(0)("Konu"), sent.Rows(0)("BodyText"), sent.Rows(0)("Dosyalar"), sent.Rows(0)("DurumKod")})
+            Assert.Equal("rapor.pdf", Db("SELECT DosyaAd FROM TblMail_GonderilenDosya WHERE MailKayitID = @p0", sent.Rows(0)("KayitID")).Rows(0)(0))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ShortSubjectAndEmptyPoolAreRefusedLinksGoInTheBodyWhenFilesAreNotAttached()
+        Dim frm = Open("UPDATE TblMail_Kullanici SET DosyaCalismaTip = 0 WHERE ApiKey = @p0")
+        Try
+            Using d As New Dialogs()
+                Ctl(Of Control)(frm, "txtMailKonu").Text = "Kisa"
+                Press(frm, "cmdSendMail")
+                Ctl(Of Control)(frm, "txtMailKonu").Text = "Duyuru"
+                Press(frm, "cmdSendMail")
+                Assert.Equal({"Lütfen mail konusunu giriniz.", "Lütfen mail seçimi yapınız."}, d.Texts)
+            End Using
+        Finally
+            frm.Close()
+        End Try
+        frm = OpenWithPool("UPDATE TblMail_Kullanici SET DosyaCalismaTip = 0 WHERE ApiKey = @p0")
+        Try
+            Using p As New FilePick(TempFile("rapor.pdf", 2000))
+                Press(frm, "cmdDosyaEkle")
+            End Using
+            Ctl(Of Control)(frm, "txtMailKonu").Text = "Duyuru"
+            frm.txtMailHTML.BodyHtml = "<p>Merhaba</p>"
+            Using d As New Dialogs("Yes")
+                Press(frm, "cmdSendMail")
+            End Using
+            Dim mail = Mails()("mails")(1)
+            Assert.Equal("<table><tr> <td><a href=""http://dosya.example/" & Key & "/rapor.pdf"">rapor.pdf</a></td> </tr></table><br><p>Merhaba</p>", mail("bodyHtml"))
+            Assert.Empty(mail("attachments"))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+End Class
