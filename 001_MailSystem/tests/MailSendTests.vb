@@ -202,4 +202,68 @@ Public Class MailSendTests
             frm.Close()
         End Try
     End Sub
+    <Fact>
+    Public Sub SentMailGetsItsStatusSavedAndLoadsBackWithItsFiles()
+        Dim frm = Open()
+        Try
+            Dim id = Api("/mailer/send", "to", "ali@x.com;veli@x.com;yok@y.invalid", "subject", "Duyuru")
+            For Each hit In {"open?to=ali@x.com", "open?to=veli@x.com", "click?to=ali@x.com"}
+                Call New Net.WebClient().DownloadString(Web & "/stand-in/" & hit)
+            Next
+            Dim kayit = Db("INSERT INTO TblMail_Gonderiler (ApiKey, Konu, Tarih, BodyText, Dosyalar, DurumKod) VALUES (@p0, 'Duyuru', @p1, '<p>Merhaba</p>', '', @p2); SELECT SCOPE_IDENTITY()", Key, Now, id).Rows(0)(0)
+            Db("INSERT INTO TblMail_GonderilenDosya (ApiKey, MailKayitID, Dosyalar, DosyaAd, Boyut) VALUES (@p0, @p1, '/tmp/rapor.pdf', 'rapor.pdf', '2')", Key, kayit)
+            Press(frm, "cmdGonderimListesi")
+            Assert.Equal("Duyuru", Rows(frm, "grdGonderilmisListe").Rows.Cast(Of DataRow)().Single()("Konu"))
+            Using d As New Dialogs()
+                ClickCell(frm, "grdGonderilmisListe", "GridColumn22", 0)
+                Assert.Empty(d.Texts)
+            End Using
+            Dim r = Db("SELECT Durum, Gonderilen, Teslim, Hatali, Acilan, LinkTiklanan, Beklemede FROM TblMail_Gonderiler WHERE KayitID = @p0", kayit).Rows(0)
+            Assert.Equal({"complete", 3, 2, 1, 3, 1, 0}, r.ItemArray)
+            ClickCell(frm, "grdGonderilmisListe", "GridColumn11", 0)
+            Assert.Equal("Duyuru", Ctl(Of Control)(frm, "txtMailKonu").Text)
+            Assert.Equal("<p>Merhaba</p>", frm.txtMailHTML.BodyHtml)
+            Assert.Equal("rapor.pdf", Rows(frm, "grdDosyalar").Rows.Cast(Of DataRow)().Single()("DosyaAd"))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BadAddressListsDeliveryLogRedLineRefreshAndTakeBack()
+        Dim frm = Open("INSERT INTO TblMail_RedLine (ApiKey, BouncedMail, BouncedDurum) VALUES (@p0, 'eski@z.com', 'KaraListe'), (@p0, 'eski2@z.com', 'NoMailbox')")
+        Try
+            Api("/mailer/send", "to", "dnsproblem@y.invalid;timeout@y.invalid;spam@y.invalid;sikayet@x.com;iptal@x.com", "subject", "Duyuru")
+            Call New Net.WebClient().DownloadString(Web & "/stand-in/complain?to=sikayet@x.com")
+            Call New Net.WebClient().DownloadString(Web & "/stand-in/unsubscribe?to=iptal@x.com")
+            Press(frm, "cmdHataliMailList")
+            Assert.Equal({"dnsproblem@y.invalid Karşılığı olmayan mail", "timeout@y.invalid Karşılığı olmayan mail", "spam@y.invalid Karşılığı olmayan mail", "sikayet@x.com Spam İşaretli Mail", "iptal@x.com Abonelik İptal"},
+                         Rows(frm, "grdHataliMailList").Rows.Cast(Of DataRow)().Select(Function(x) x(0) & " " & x(1)))
+            Press(frm, "cmdGonderimDurum")
+            Assert.Equal(5, Rows(frm, "grdDetayliMailDurumlari").Rows.Count)
+            Press(frm, "cmdRedLine")
+            Dim red = Function() Db("SELECT BouncedMail, BouncedDurum FROM TblMail_RedLine WHERE ApiKey = @p0 ORDER BY MailDurumID", Key).Rows.Cast(Of DataRow)().Select(Function(x) x(0) & " " & x(1)).ToArray()
+            Assert.Equal({"eski@z.com KaraListe", "dnsproblem@y.invalid DNSProblem", "spam@y.invalid Spam"}, red())
+            Using d As New Dialogs("Yes")
+                ClickCell(frm, "grdDetayliHataliMailList", "GridColumn51", 0)
+            End Using
+            Assert.Equal({"dnsproblem@y.invalid DNSProblem", "spam@y.invalid Spam"}, red())
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ChartHasOneSeriesPerStatusOfTheSentMails()
+        Dim frm = Open()
+        Try
+            Db("INSERT INTO TblMail_Gonderiler (ApiKey, Konu, Tarih, Durum, Gonderilen) VALUES (@p0, 'A', @p1, 'complete', 5), (@p0, 'B', @p1, 'complete', 3), (@p0, 'C', @p2, 'in progress', 4)", Key, #12/1/2026 10:00#, #12/2/2026 9:00#)
+            Press(frm, "SimpleButton1")
+            Dim chart = Ctl(Of ChartControl)(frm, "chartDurum").Controls.OfType(Of ChartControl)().Single()
+            Dim series = CType(GetType(ChartControl).GetMethod("Data", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(chart, Nothing), IEnumerable).Cast(Of Object)()
+            Assert.Equal({"Durum: complete 2026-12-01=8", "Durum: in progress 2026-12-02=4"}, series.Select(Function(x) x.Item1 & " " & String.Join(",", CType(x.Item2, IEnumerable).Cast(Of Object)().Select(Function(pt) pt.Item1 & "=" & pt.Item2))))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
