@@ -148,7 +148,7 @@ Partial Public Class FrmMailGonder
                 ' (1.5 KB) shows as 2 and 2560 bytes (2.5 KB) also shows as 2.
                 byt = (New IO.FileInfo(resim).Length / 1024)
                 rw("Boyut") = Math.Round(byt, 0)
-                ' The substring keeps the backslash, and Mid from position 2 drops it and caps the
+                ' The substring keeps the path separator, and Mid from position 2 drops it and caps the
                 ' name at 100 characters. For example, "C:\docs\rapor.pdf" gives "rapor.pdf".
                 rw("DosyaAd") = Mid(resim.Substring(resim.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100)
 

@@ -320,7 +320,7 @@ Partial Public Class FrmMailGonder
                 Dim _Status As Boolean
                 Dim img As String
                 dFileSize = _FileInfo.Length / 1024
-                ' The file name is the text after the last backslash, cut to 100 characters and
+                ' The file name is the text after the last path separator, cut to 100 characters and
                 ' passed through FcMailDuzelt. For example, "C:\img\logo.png" gives "logo.png".
                 ' The same name is used for both the FTP path and the web URL, so they must stay
                 ' equal.

@@ -22,6 +22,9 @@ Public Class MailSendTests
             Db(s, Key)
         Next
         DBConn.PbKullaniciYukle()
+        For Each f In Application.OpenForms.OfType(Of FrmMailGonder)().ToArray()
+            f.Close() ' a window left open by another test would show that test's account
+        Next
         Ctl(Of Button)(Application.OpenForms.OfType(Of FrmAnaMenu)().Last(), "cmdTopluMail").PerformClick()
         Return Application.OpenForms.OfType(Of FrmMailGonder)().Single()
     End Function
