@@ -320,11 +320,11 @@ Partial Public Class FrmMailGonder
                 Dim _Status As Boolean
                 Dim img As String
                 dFileSize = _FileInfo.Length / 1024
-                ' The file name is the text after the last backslash, cut to 100 characters and
+                ' The file name is the text after the last path separator, cut to 100 characters and
                 ' passed through FcMailDuzelt. For example, "C:\img\logo.png" gives "logo.png".
                 ' The same name is used for both the FTP path and the web URL, so they must stay
                 ' equal.
-                FTPFilename = FcMailDuzelt(Mid(strFileName.Substring(strFileName.LastIndexOf("\")), 2, 100))
+                FTPFilename = FcMailDuzelt(Mid(strFileName.Substring(strFileName.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100))
                 FTPAddress = "ftp://" & dtKullanici.Rows(0)("FtpHost") & "/" & dtKullanici.Rows(0)("FtpFolder") & "/" & FTPFilename
                 _Status = UploadFile(strFileName, FTPAddress, dtKullanici.Rows(0)("FtpKullaniciAd"), dtKullanici.Rows(0)("FtpSifre"))
                 img = "<td><img src=" & """" & dtKullanici.Rows(0)("FtpWebSayfasi") & "/" & FTPFilename & """" & "></td>"
