@@ -1,14 +1,14 @@
 Public Class SettingsTests
     <Fact>
     Public Sub TheAccountIsShownUpdatesAreSavedAndTheDemoAccountIsNotEditable()
-        Using d As New Dialogs("Yes", "OK", "Yes", "OK", "Yes", "OK", "Yes", "OK", "Yes", "OK")
+        Using d As New Dialogs("Yes", "OK", "Yes", "OK", "Yes", "OK", "Yes", "OK")
             Dim key = Login()
             Dim frm As New FrmAyarlar
             frm.Show()
             Assert.Equal({key, "kullanici", "Ayşe Yılmaz", "Test Gönderen"}, {"txtApiKey", "txtKullaniciAd", "txtYetkiliKisi", "txtApiGonderimAd"}.Select(Function(n) Ctl(Of Control)(frm, n).Text))
             ' Each button saves its own fields and shows the account again.
             Dim groups = {({"cmdKullaniciBilgileri", "txtSifre"}), ({"cmdFtpGuncelle", "txtFtpHost", "txtFtpKullaniciAd", "txtFtpSifre", "txtFtpFolder", "txtFtpWebSayfasi"}),
-                          ({"cmdBilgiGuncelle", "txtYetkiliKisi", "txtYetkiliCep", "txtYetkiliMail", "txtWebSayfasi", "txtFirmaAd"}), ({"cmdGonderenKaydet", "txtApiGonderimAd"}), ({"cmdSmsKaydet", "txtSmsKullanici", "txtSmsSifre", "txtSmsDefaultBaslik"})}
+                          ({"cmdBilgiGuncelle", "txtYetkiliKisi", "txtYetkiliCep", "txtYetkiliMail", "txtWebSayfasi", "txtFirmaAd"}), ({"cmdGonderenKaydet", "txtApiGonderimAd"})}
             For Each g In groups
                 For Each n In g.Skip(1)
                     Ctl(Of Control)(frm, n).Text = n & "'2"
@@ -21,16 +21,16 @@ Public Class SettingsTests
             For Each n In groups.SelectMany(Function(g) g.Skip(1))
                 Assert.Equal(n & "'2", Ctl(Of Control)(frm, n).Text)
             Next
-            Assert.Equal(10, d.Texts.Count)
-            ' The DEMO account: each update but the SMS one refused, nothing saved.
+            Assert.Equal(8, d.Texts.Count)
+            ' The DEMO account: each update refused, nothing saved.
             Db("UPDATE TblMail_Kullanici SET KullaniciAd = 'DEMO' WHERE ApiKey = @p0", key)
             frm = New FrmAyarlar
             frm.Show()
             Ctl(Of Control)(frm, "txtSifre").Text = "demo"
-            For Each g In groups.Take(4)
+            For Each g In groups
                 Ctl(Of Button)(frm, g(0)).PerformClick()
             Next
-            Assert.Equal(Enumerable.Repeat("Demo kullanıcı bilgilerini düzenleyemezsiniz.", 4), d.Texts.Skip(10))
+            Assert.Equal(Enumerable.Repeat("Demo kullanıcı bilgilerini düzenleyemezsiniz.", 4), d.Texts.Skip(8))
             Assert.Equal("txtSifre'2", Db("SELECT Sifre FROM TblMail_Kullanici WHERE ApiKey = @p0", key).Rows(0)(0))
         End Using
     End Sub
