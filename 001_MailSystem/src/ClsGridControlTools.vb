@@ -87,6 +87,7 @@ Public Class ClsGridControlTools
         Dim link1 = New DevExpress.XtraPrinting.PrintableComponentLink()
         Try
             link1.Component = GelenGrid
+            AddHandler link1.CreateMarginalHeaderArea, AddressOf RaporBasligiEkle
             Dim vw As GridView = TryCast(GelenGrid.ViewCollection(0), GridView)
             vw.OptionsPrint.UsePrintStyles = False
             link1.CreateDocument(printingSystem1)

@@ -2,10 +2,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 
 ' J7 and J8: mail groups (FrmMailGonder, FormMailEkle, FrmMailList) and the send pool.
 Public Class MailGroupTests
-    Private Shared Function Rows(sql As String) As String()
-        Return Db(sql, GlApiKey).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
-    End Function
-
     <Fact>
     Public Sub PastedAddressesFillNewAndExistingGroupsListedWithCountsAndOneDeleted()
         Using d As New Dialogs("Yes")
@@ -24,12 +20,12 @@ Public Class MailGroupTests
                                         f.Close()
                                     End Sub)
             frm.cmdMailGrubuEkle.PerformClick()
-            Assert.Equal({"Eski|can@firma.com", "Eski|eski@firma.com", "Yeni|ali@firma.com", "Yeni|veli@firma.com"}, Rows("SELECT GrupAd, EMailAdres FROM TblMail_MailList WHERE ApiKey = @p0 ORDER BY 1, 2"))
+            Assert.Equal({"Eski|can@firma.com", "Eski|eski@firma.com", "Yeni|ali@firma.com", "Yeni|veli@firma.com"}, Rows("SELECT GrupAd, EMailAdres FROM TblMail_MailList WHERE ApiKey = @p0 ORDER BY 1, 2", GlApiKey))
             Dim v = frm.grdMailGrupList
             Assert.Equal({"Eski 2", "Yeni 2"}, {v.GetRowCellValue(0, "GrupAd") & " " & v.GetRowCellValue(0, "Sayisi"), v.GetRowCellValue(1, "GrupAd") & " " & v.GetRowCellValue(1, "Sayisi")})
             Click(Cell(frm.grdMailGrup, 1, "cmdGrupSil"))
             Assert.StartsWith("Yeni Grup kaydını", d.Texts.Single())
-            Assert.Equal({"Eski|2"}, Rows("SELECT GrupAd, COUNT(*) FROM TblMail_MailList WHERE ApiKey = @p0 GROUP BY GrupAd"))
+            Assert.Equal({"Eski|2"}, Rows("SELECT GrupAd, COUNT(*) FROM TblMail_MailList WHERE ApiKey = @p0 GROUP BY GrupAd", GlApiKey))
             Assert.Equal(1, v.RowCount)
             frm.Close()
         End Using
@@ -55,7 +51,7 @@ Public Class MailGroupTests
                                         f.Close()
                                     End Sub)
             frm.cmdMailGrubuEkle.PerformClick()
-            Assert.Equal({"Ithal|a@firma.com|Ali Can|Firma A", "Ithal|b@firma.com|Beyza|Firma B"}, Rows("SELECT GrupAd, EMailAdres, AdSoyad, FirmaAd FROM TblMail_MailList WHERE ApiKey = @p0 ORDER BY 2"))
+            Assert.Equal({"Ithal|a@firma.com|Ali Can|Firma A", "Ithal|b@firma.com|Beyza|Firma B"}, Rows("SELECT GrupAd, EMailAdres, AdSoyad, FirmaAd FROM TblMail_MailList WHERE ApiKey = @p0 ORDER BY 2", GlApiKey))
             Assert.StartsWith("Aktarılacak veri alan sütun adeti", d.Texts.Single())
             frm.Close()
         End Using
@@ -80,7 +76,7 @@ Public Class MailGroupTests
                                    End Sub)
             Click(Cell(frm.grdMailGrup, 0, "cmdMailList"))
             Assert.Equal("Lütfen Email adresini Giriniz.", d.Texts.Last())
-            Assert.Equal({"x1@firma.com|Bir", "x3@firma.com|Üç"}, Rows("SELECT EMailAdres, AdSoyad FROM TblMail_MailList WHERE ApiKey = @p0 AND GrupAd = 'Liste' ORDER BY 1"))
+            Assert.Equal({"x1@firma.com|Bir", "x3@firma.com|Üç"}, Rows("SELECT EMailAdres, AdSoyad FROM TblMail_MailList WHERE ApiKey = @p0 AND GrupAd = 'Liste' ORDER BY 1", GlApiKey))
             Assert.Equal("2", frm.grdMailGrupList.GetRowCellValue(0, "Sayisi").ToString())
             frm.Close()
         End Using

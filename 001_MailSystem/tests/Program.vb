@@ -21,6 +21,11 @@ Public Module Program
         End Using
     End Function
 
+    ' The rows Db selects, each as its values joined with "|".
+    Public Function Rows(sql As String, ParamArray values() As Object) As String()
+        Return Db(sql, values).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+    End Function
+
     Public Function Ctl(Of T As Control)(parent As Control, name As String) As T
         Return CType(parent.Controls.Find(name, True).First(), T)
     End Function
