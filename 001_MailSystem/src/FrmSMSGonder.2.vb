@@ -47,6 +47,7 @@ Partial Public Class FrmSMSGonder
         LcMailler = Replace(LcMailler, " ", "")
         LcMailler = Replace(LcMailler, ",", "")
         LcMailler = Replace(LcMailler, vbCr, ";")
+        LcMailler = Replace(LcMailler, vbLf, "")
         Dim AlMailler As ArrayList
         AlMailler = New ArrayList(Split(LcMailler, ";"))
         Dim LcOncekiMail As String = ""
@@ -166,6 +167,7 @@ L0:
         LcMailler = Replace(LcMailler, " ", "")
         LcMailler = Replace(LcMailler, ",", "")
         LcMailler = Replace(LcMailler, vbCr, ";")
+        LcMailler = Replace(LcMailler, vbLf, "")
         Return LcMailler
     End Function
 
