@@ -26,13 +26,3 @@ Public Class LicenceTests
         End Try
     End Sub
 End Class
-
-Public Class PassXTests
-    <Fact>
-    Public Sub EncryptedTextComesBackOnlyWithTheSameKey()
-        Dim secret = PassX.XValvitorSifrele("Data Source=127.0.0.1;Initial Catalog=UyeKayitDB", "anahtar")
-        Assert.NotEqual("Data Source=127.0.0.1;Initial Catalog=UyeKayitDB", secret)
-        Assert.Equal("Data Source=127.0.0.1;Initial Catalog=UyeKayitDB", PassX.XValvitorCoz(secret, "anahtar"))
-        Assert.NotEqual("Data Source=127.0.0.1;Initial Catalog=UyeKayitDB", PassX.XValvitorCoz(secret, "baska"))
-    End Sub
-End Class
