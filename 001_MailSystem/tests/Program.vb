@@ -1,4 +1,6 @@
 Imports System.Data.SqlClient
+Imports System.Reflection
+Imports DevExpress.XtraGrid.Columns
 
 ' The program as its user meets it, against the stand-ins test.sh starts: the database, an
 ' account of the test's own, the licence file and the login form.
@@ -30,14 +32,42 @@ Public Module Program
         End Using
     End Function
 
+    ' The rows Db selects, each as its values joined with "|".
+    Public Function Rows(sql As String, ParamArray values() As Object) As String()
+        Return Db(sql, values).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+    End Function
+
     Public Function Ctl(Of T As Control)(parent As Control, name As String) As T
         Return CType(parent.Controls.Find(name, True).First(), T)
     End Function
 
+    ' Clicks a main menu button (after Login); returns the newest open window of type T.
+    Public Function Menu(Of T As Form)(button As String) As T
+        Ctl(Of Button)(Application.OpenForms.OfType(Of FrmAnaMenu)().Last(), button).PerformClick()
+        Return Application.OpenForms.OfType(Of T)().LastOrDefault()
+    End Function
+
+    ' A cell of a grid as the grid stand-in shows it, the column named by field or by cell editor.
+    Public Function Cell(grid As Control, row As Integer, name As String) As DataGridViewCell
+        Dim g = grid.Controls.OfType(Of DataGridView)().First()
+        Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, GridColumn).FieldName = name OrElse CType(c.Tag, GridColumn).ColumnEdit?.Name = name)
+        Return g.Rows(row).Cells(col.Index)
+    End Function
+
+    ' Raises a control's event as the mouse does, through its protected On... method.
+    Public Sub Raise(target As Control, eventName As String, e As EventArgs)
+        target.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
+    ' A click on a cell: a button there raises its editor's ButtonClick for that row.
+    Public Sub Click(c As DataGridViewCell)
+        Raise(c.DataGridView, "CellContentClick", New DataGridViewCellEventArgs(c.ColumnIndex, c.RowIndex))
+    End Sub
+
     ' Writes an account with a key of its own (user "kullanici", password "sifre", SMS account
     ' "ka"/"pwd" with title "08501112233"), the licence file holding that key, and the version
-    ' row, then logs in through the login form as a user does. Returns the key.
-    Public Function Login() As String
+    ' row, then logs in through the login form as a user does, typing user/password. Returns the key.
+    Public Function Login(Optional user As String = "kullanici", Optional password As String = "sifre") As String
         Dim key = "T" & Guid.NewGuid().ToString("N").Substring(0, 15)
         Db("INSERT INTO TblMail_Kullanici (ApiKey, KullaniciAd, Sifre, SmsKullanici, SmsSifre, SmsDefaultBaslik, YetkiliKisi, YetkiliCep, YetkiliMail, FirmaAd, ApiGonderimAd, ApiMailAdres, AylikMailLimit, DosyaCalismaTip) VALUES (@p0, 'kullanici', 'sifre', 'ka', 'pwd', '08501112233', N'Ayşe Yılmaz', '905551112233', 'ayse@firma.com', N'Test Firma', N'Test Gönderen', 'bilgi@firma.com', 30000, 1)", key)
         If Db("SELECT * FROM VersiyonKontrol").Rows.Count = 0 Then Db("INSERT INTO VersiyonKontrol (Versiyon) VALUES ('1.0.0')")
@@ -45,8 +75,8 @@ Public Module Program
         Try
             Dim frm As New FrmGirisKart
             frm.Show()
-            Ctl(Of Control)(frm, "txtKullanici").Text = "kullanici"
-            Ctl(Of Control)(frm, "txtSifre").Text = "sifre"
+            Ctl(Of Control)(frm, "txtKullanici").Text = user
+            Ctl(Of Control)(frm, "txtSifre").Text = password
             Ctl(Of Button)(frm, "btnGiris").PerformClick()
         Finally
             File.Delete(Ini)
