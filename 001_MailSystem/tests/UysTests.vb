@@ -24,10 +24,15 @@ Public Class UysTests
         Return Uys("SELECT EMailAdres, OzelAlan15 FROM M_UyeKart WHERE DernekID = @p0 ORDER BY UyeID", Sube).Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "|" & r(1).ToString()).ToArray()
     End Function
 
-    ' A mail sent through the mail API bounces from an address ending in .invalid.
-    Sub Bounce(key As String, address As String)
+    ' A mail sent through the mail API (it bounces from an address ending in .invalid); the
+    ' recipients given as unsubscribe then unsubscribe from it.
+    Sub Send(key As String, address As String, ParamArray unsubscribe As String())
+        Dim api = "http://127.0.0.1:" & Environment.GetEnvironmentVariable("WEB_PORT")
         Using wc As New WebClient()
-            wc.UploadValues("http://127.0.0.1:" & Environment.GetEnvironmentVariable("WEB_PORT") & "/mailer/send", New Specialized.NameValueCollection From {{"api_key", key}, {"to", address}, {"subject", "s"}})
+            wc.UploadValues(api & "/mailer/send", New Specialized.NameValueCollection From {{"api_key", key}, {"to", address}, {"subject", "s"}})
+            For Each a In unsubscribe
+                wc.DownloadString(api & "/stand-in/unsubscribe?to=" & a)
+            Next
         End Using
     End Sub
 
@@ -74,7 +79,7 @@ Public Class UysTests
         Member("Pasif", "pasif@uye.com", 2, "A" & kod & ";")
         Member("Adressiz", Nothing, 1, "A" & kod & ";")
         Db("INSERT INTO TblMail_MailList (ApiKey, GrupAd, EMailAdres) VALUES (@p0, @p1, 'eski@uye.com')", key, grup)
-        Bounce(key, "nomailbox." & Sube & "@uye.invalid")
+        Send(key, "nomailbox." & Sube & "@uye.invalid")
         Dim frm As New FrmUysEntegrasyon
         Using d As New Dialogs("Yes")
             frm.Show()
@@ -94,16 +99,16 @@ Public Class UysTests
     Public Sub BadAddressesAreSavedToTheMembersOnlyAfterConfirmation()
         Dim key = UysLogin()
         Member("Bir", "bir@uye.com;nomailbox." & Sube & "@uye.invalid")
-        Member("Iki", "iki@uye.com")
-        Bounce(key, "nomailbox." & Sube & "@uye.invalid")
+        Member("Iki", "iki@uye.com;iptal" & Sube & "@uye.com")
+        Send(key, "nomailbox." & Sube & "@uye.invalid;iptal" & Sube & "@uye.com", "iptal" & Sube & "@uye.com")
         Dim frm As New FormUYSHataliMailKontrol
         Using d As New Dialogs("Yes", "No", "Yes")
             frm.Show()
             Ctl(Of Button)(frm, "cmdHataliMailList").PerformClick()
             Ctl(Of Button)(frm, "cmdDuzeltmeIslemi").PerformClick()
-            Assert.Equal({"bir@uye.com;nomailbox." & Sube & "@uye.invalid|", "iki@uye.com|"}, Mails())
+            Assert.Equal({"bir@uye.com;nomailbox." & Sube & "@uye.invalid|", "iki@uye.com;iptal" & Sube & "@uye.com|"}, Mails())
             Ctl(Of Button)(frm, "cmdDuzeltmeIslemi").PerformClick()
         End Using
-        Assert.Equal({"bir@uye.com;|nomailbox." & Sube & "@uye.invalid", "iki@uye.com|"}, Mails())
+        Assert.Equal({"bir@uye.com;|nomailbox." & Sube & "@uye.invalid", "iki@uye.com;|iptal" & Sube & "@uye.com"}, Mails())
     End Sub
 End Class
