@@ -24,10 +24,7 @@ for port in "$SQL_PORT" "$WEB_PORT" "$FTP_PORT"; do
   for _ in $(seq 100); do (echo > "/dev/tcp/127.0.0.1/$port") 2>/dev/null && break; sleep 0.2; done
 done
 
-# Points the program's settings (outside addresses) at the stand-ins in a config file.
+# Points the program's settings (each outside address) at the stand-ins in a config file.
 point_settings() {
-  sed -i -e "s#http://www.sunucu.example#http://127.0.0.1:$WEB_PORT#" \
-         -e "s#http://www.torrano.example#http://127.0.0.1:$WEB_PORT#" \
-         -e "s#https://api.elasticemail.com#http://127.0.0.1:$WEB_PORT#" \
-         -e "s#https://smsgw.mutlucell.com#http://127.0.0.1:$WEB_PORT#" "$1"
+  sed -i -E "s#<value>https?://[^<]*</value>#<value>http://127.0.0.1:$WEB_PORT</value>#" "$1"
 }

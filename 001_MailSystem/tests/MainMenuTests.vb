@@ -2,13 +2,12 @@ Public Class MainMenuTests
     <Fact>
     Public Sub EachButtonOpensItsWindowMinimizesAndExits()
         Dim dogrulama As FrmMailDogrulama = Nothing
-        Using d As New Dialogs(), t As New Timer With {.Interval = 50}
-            ' The verification window is modal: a timer notes it and closes it as a user would.
-            AddHandler t.Tick, Sub()
-                                   dogrulama = Application.OpenForms.OfType(Of FrmMailDogrulama)().FirstOrDefault()
-                                   dogrulama?.Close()
-                               End Sub
-            t.Start()
+        Using d As New Dialogs()
+            ' The verification window is modal: noted and closed as a user would.
+            d.Step(Of FrmMailDogrulama)(Sub(f)
+                                            dogrulama = f
+                                            f.Close()
+                                        End Sub)
             ' Windows other tests left open are closed first: each one counted below is this test's.
             For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
                 f.Close()

@@ -38,13 +38,12 @@ Public Class SettingsTests
     <Fact>
     Public Sub OnlyAKnownLicenceCodeIsApprovedAndUysOpensOnlyWithAConnection()
         Dim uys As FrmUysEntegrasyon = Nothing
-        Using d As New Dialogs(), t As New Timer With {.Interval = 50}
-            ' The integration window is modal: a timer notes it and closes it as a user would.
-            AddHandler t.Tick, Sub()
-                                   uys = If(Application.OpenForms.OfType(Of FrmUysEntegrasyon)().FirstOrDefault(), uys)
-                                   uys?.Close()
-                               End Sub
-            t.Start()
+        Using d As New Dialogs()
+            ' The integration window is modal: noted and closed as a user would.
+            d.Step(Of FrmUysEntegrasyon)(Sub(f)
+                                             uys = f
+                                             f.Close()
+                                         End Sub)
             Login()
             Dim frm As New FrmAyarlar
             frm.Show()
