@@ -77,9 +77,8 @@ class Var { public string Type; public object Val; }
 class Scope
 {
     public Dictionary<string, Var> Vars = new(StringComparer.OrdinalIgnoreCase);
-    public int? Ret;
     public bool InProc;
-    public bool IsString(string name) => Vars.TryGetValue(name, out var v) && TSql.IsCharType(v.Type ?? "");
+    public bool IsString(string name) => Vars.TryGetValue(name, out var v) && TSql.CharType(v.Type ?? "");
 }
 
 class Session
@@ -90,7 +89,7 @@ class Session
 
     public SqliteConnection Db;
     public string Name;
-    public bool FmtOnly, Browse, NoCount;
+    public bool FmtOnly, Browse;
     public Tds O;
 
     public void Open(string name)
@@ -113,55 +112,43 @@ class Session
                     try { Run(TSql.Parse(TSql.Lex(batch)), new Scope()); }
                     catch (Exception e) { Console.Error.WriteLine($"schema {Name}: {e.Message}\n{batch.Trim()}"); }
                 }
-                O = prev; FmtOnly = Browse = NoCount = false;
+                O = prev; FmtOnly = Browse = false;
             }
         }
     }
 
     void Exec(string sql) { using var c = Db.CreateCommand(); c.CommandText = sql; c.ExecuteNonQuery(); }
 
-    public void Reset() { FmtOnly = Browse = NoCount = false; }
+    public void Reset() { FmtOnly = Browse = false; }
 
     // ---- requests ----
 
-    static readonly bool Trace = Environment.GetEnvironmentVariable("SQLSERVER_TRACE") == "1";
-
     public void Batch(string sql)
     {
-        if (Trace) Console.Error.WriteLine($"[{Name}] batch: {sql}");
         try { Run(TSql.Parse(TSql.Lex(sql)), new Scope()); O.Done(Tds.DONE, 0, 0, 0); }
         catch (Exception e) { Fail(e); O.Done(Tds.DONE, 2, 0, 0); }
     }
 
     public void Rpc(string name, List<Param> ps)
     {
-        if (Trace) Console.Error.WriteLine($"[{Name}] rpc {name}: " + string.Join(", ", ps.Select(p => $"{p.Name} {p.Type}={p.Value}")));
         var sc = new Scope { InProc = true };
-        List<(Param p, string var)> outs = new();
         try
         {
             string n = name.Split('.').Last().Trim('[', ']');
             if (n.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase))
             {
                 var defs = ParamDefs(ps.Count > 1 ? ps[1].Value as string : null);
-                foreach (var (pn, ty, _) in defs) sc.Vars[pn] = new Var { Type = ty };
+                foreach (var (pn, ty) in defs) sc.Vars[pn] = new Var { Type = ty };
                 for (int i = 2; i < ps.Count; i++)
                 {
                     string pn = string.IsNullOrEmpty(ps[i].Name) && i - 2 < defs.Count ? defs[i - 2].name : ps[i].Name;
                     if (!sc.Vars.TryGetValue(pn, out var v)) sc.Vars[pn] = v = new Var { Type = ps[i].Type };
                     v.Val = ps[i].Value;
-                    if (ps[i].Output) outs.Add((ps[i], pn));
                 }
                 Run(TSql.Parse(TSql.Lex(ps[0].Value as string ?? "")), sc);
             }
-            else if (!n.Equals("sp_reset_connection", StringComparison.OrdinalIgnoreCase)) Call(n, ps, sc, outs);
-            O.ReturnStatus(sc.Ret ?? 0);
-            for (int i = 0; i < outs.Count; i++)
-            {
-                var v = sc.Vars[outs[i].var];
-                var c = Col.FromDecl(v.Type) ?? Col.FromValues(new[] { v.Val });
-                O.ReturnValue(i, outs[i].p.Name, c, v.Val);
-            }
+            else if (!n.Equals("sp_reset_connection", StringComparison.OrdinalIgnoreCase)) Call(n, ps, sc);
+            O.ReturnStatus(0);
             O.Done(Tds.DONEPROC, 0, 0, 0);
         }
         catch (Exception e) { Fail(e); O.Done(Tds.DONEPROC, 2, 0, 0); }
@@ -173,30 +160,28 @@ class Session
         O.Error(num, e.Message, 16);
     }
 
-    static List<(string name, string type, bool output)> ParamDefs(string defs)
+    static List<(string name, string type)> ParamDefs(string defs)
     {
-        var r = new List<(string, string, bool)>();
+        var r = new List<(string, string)>();
         if (string.IsNullOrWhiteSpace(defs)) return r;
         var t = TSql.Lex(defs);
         int i = 0;
         while (i < t.Count)
         {
             if (t[i].Kind != K.Var) { i++; continue; }
-            string name = t[i++].Text, ty = ""; bool output = false; int d = 0;
+            string name = t[i++].Text, ty = ""; int d = 0;
             while (i < t.Count && !(d == 0 && t[i].Is(",")))
             {
                 if (t[i].Is("(")) d++; else if (t[i].Is(")")) d--;
-                if (t[i].Is("OUTPUT") || t[i].Is("OUT")) output = true;
-                else if (t[i].Is("=")) { while (i + 1 < t.Count && !t[i + 1].Is(",")) i++; }
-                else if (!t[i].Is("READONLY")) ty += t[i].Name;
+                ty += t[i].Name;
                 i++;
             }
-            r.Add((name, ty, output));
+            r.Add((name, ty));
         }
         return r;
     }
 
-    void Call(string name, List<Param> ps, Scope sc, List<(Param, string)> outs)
+    void Call(string name, List<Param> ps, Scope sc)
     {
         string src;
         using (var c = Db.CreateCommand())
@@ -212,186 +197,46 @@ class Session
         int asAt = i, d = 0;
         for (; asAt < t.Count; asAt++) { if (t[asAt].Is("(")) d++; else if (t[asAt].Is(")")) d--; else if (d == 0 && t[asAt].Is("AS")) break; }
         var defs = ParamDefs(string.Join(" ", t.Skip(i).Take(asAt - i).Select(x => x.Text)));
-        // defaults: "= value" after the type
-        var dflt = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
-        for (int j = i; j < asAt; j++)
-            if (t[j].Kind == K.Var)
-                for (int k = j + 1; k < asAt && !t[k].Is(","); k++)
-                    if (t[k].Is("=") && k + 1 < asAt) { dflt[t[j].Text] = Literal(t[k + 1]); break; }
         for (int j = 0; j < defs.Count; j++)
         {
-            var (pn, ty, output) = defs[j];
-            var p = ps.FirstOrDefault(x => string.Equals(x.Name, pn, StringComparison.OrdinalIgnoreCase)) ?? (j < ps.Count && string.IsNullOrEmpty(ps[j].Name) ? ps[j] : null);
-            if (p == null && !dflt.ContainsKey(pn)) throw new SqlError($"Procedure or function '{name}' expects parameter '{pn}', which was not supplied.", 201);
-            sc.Vars[pn] = new Var { Type = ty, Val = p != null ? p.Value : dflt[pn] };
-            if (p != null && p.Output) outs.Add((p, pn));
+            var (pn, ty) = defs[j];
+            var p = ps.FirstOrDefault(x => string.Equals(x.Name, pn, StringComparison.OrdinalIgnoreCase)) ?? (j < ps.Count && string.IsNullOrEmpty(ps[j].Name) ? ps[j] : null)
+                ?? throw new SqlError($"Procedure or function '{name}' expects parameter '{pn}', which was not supplied.", 201);
+            sc.Vars[pn] = new Var { Type = ty, Val = p.Value };
         }
-        var body = TSql.Parse(t.Skip(asAt + 1).ToList());
-        sc.InProc = true;
-        bool noCount = NoCount; // SET options made in a procedure end with it
-        try { Run(body, sc); } finally { NoCount = noCount; }
+        Run(TSql.Parse(t.Skip(asAt + 1).ToList()), sc);
     }
-
-    static object Literal(Tok t) => t.Kind switch
-    {
-        K.Str => t.Text.Substring(1, t.Text.Length - 2).Replace("''", "'"),
-        K.Num => t.Text.Contains('.') ? double.Parse(t.Text, CultureInfo.InvariantCulture) : long.Parse(t.Text),
-        _ => null
-    };
 
     // ---- statements ----
 
-    bool Run(List<Stmt> list, Scope sc)
+    void Run(List<Stmt> list, Scope sc)
     {
-        foreach (var s in list) if (!Exec(s, sc)) return false;
-        return true;
+        foreach (var s in list) Exec(s.Toks, sc);
     }
 
-    bool Exec(Stmt s, Scope sc)
+    void Exec(List<Tok> t, Scope sc)
     {
-        switch (s.Kind)
-        {
-            case "BLOCK": return Run(s.Body, sc);
-            case "IF":
-                if (Truth(s.Cond, sc)) return s.Then == null || Exec(s.Then, sc);
-                return s.Else == null || Exec(s.Else, sc);
-            case "WHILE":
-                while (Truth(s.Cond, sc)) if (s.Then != null && !Exec(s.Then, sc)) return false;
-                return true;
-        }
-        var t = s.Toks;
         string u0 = t[0].Up, u1 = t.Count > 1 ? t[1].Up : "";
-        switch (u0)
+        if (u0 == "SET")
         {
-            case "SET" when t.Count > 2 && t[1].Kind == K.Var:
-                {
-                    var v = Scalar(t.Skip(3).ToList(), sc);
-                    if (t[2].Is("+=")) v = Get(sc, t[1].Text) is string a ? a + v : Convert.ToDouble(Get(sc, t[1].Text)) + Convert.ToDouble(v);
-                    Set(sc, t[1].Text, v);
-                    return true;
-                }
-            case "SET":
-                {
-                    bool on = !t[^1].Is("OFF");
-                    if (u1 == "FMTONLY") FmtOnly = on; else if (u1 == "NO_BROWSETABLE") Browse = on; else if (u1 == "NOCOUNT") NoCount = on;
-                    return true;
-                }
-            case "DECLARE":
-                {
-                    int i = 1;
-                    while (i < t.Count)
-                    {
-                        string name = t[i++].Text, ty = ""; int d = 0; object val = null;
-                        while (i < t.Count && !(d == 0 && (t[i].Is(",") || t[i].Is("="))))
-                        { if (t[i].Is("(")) d++; else if (t[i].Is(")")) d--; ty += t[i++].Name; }
-                        if (i < t.Count && t[i].Is("="))
-                        {
-                            int j = ++i; d = 0;
-                            while (i < t.Count && !(d == 0 && t[i].Is(","))) { if (t[i].Is("(")) d++; else if (t[i].Is(")")) d--; i++; }
-                            val = Scalar(t.Skip(j).Take(i - j).ToList(), sc);
-                        }
-                        sc.Vars[name] = new Var { Type = ty.StartsWith("as", StringComparison.OrdinalIgnoreCase) ? ty.Substring(2) : ty, Val = val };
-                        i++;
-                    }
-                    return true;
-                }
-            case "RETURN":
-                sc.Ret = t.Count > 1 ? Convert.ToInt32(Scalar(t.Skip(1).ToList(), sc)) : 0;
-                return false;
-            case "PRINT" or "USE" or "GRANT" or "COMMIT" or "ROLLBACK" or "BEGIN" or "CHECKPOINT" or "DBCC":
-                return true;
-            case "CREATE" when u1 == "DATABASE":
-                return true;
-            case "ALTER" when u1 == "TABLE" && t.Any(x => x.Is("CONSTRAINT") || x.Is("NOCHECK")):
-                return true; // defaults and keys added afterwards are left to the table definition
-            case "RAISERROR":
-                {
-                    int e = t.FindIndex(x => x.Is(","));
-                    throw new SqlError(Convert.ToString(Scalar(t.Skip(2).Take((e < 0 ? t.Count - 1 : e) - 2).ToList(), sc)));
-                }
-            case "EXEC" or "EXECUTE":
-                {
-                    int i = 1; string ret = null;
-                    if (t.Count > 3 && t[1].Kind == K.Var && t[2].Is("=")) { ret = t[1].Text; i = 3; }
-                    string name = t[i++].Name;
-                    while (i + 1 < t.Count && t[i].Is(".")) name = t[++i].Name;
-                    var ps = new List<Param>();
-                    while (i < t.Count)
-                    {
-                        var p = new Param();
-                        if (i + 1 < t.Count && t[i].Kind == K.Var && t[i + 1].Is("=")) { p.Name = t[i].Text; i += 2; }
-                        int j = i, d = 0;
-                        while (i < t.Count && !(d == 0 && t[i].Is(","))) { if (t[i].Is("(")) d++; else if (t[i].Is(")")) d--; i++; }
-                        var arg = t.Skip(j).Take(i - j).Where(x => !x.Is("OUTPUT") && !x.Is("OUT")).ToList();
-                        p.Value = Scalar(arg, sc);
-                        ps.Add(p); i++;
-                    }
-                    var inner = new Scope();
-                    var outs = new List<(Param, string)>();
-                    Call(name, ps, inner, outs);
-                    if (ret != null) Set(sc, ret, (long)(inner.Ret ?? 0));
-                    return true;
-                }
+            bool on = !t[^1].Is("OFF");
+            if (u1 == "FMTONLY") FmtOnly = on; else if (u1 == "NO_BROWSETABLE") Browse = on;
+            return;
         }
-        if (u0 is "CREATE" or "ALTER" && u1 is "PROC" or "PROCEDURE")
+        if (u0 == "CREATE" && u1 is "PROC" or "PROCEDURE")
         {
-            int i = 2;
-            while (i + 1 < t.Count && t[i + 1].Is(".")) i += 2;
             using var c = Db.CreateCommand();
             c.CommandText = "INSERT OR REPLACE INTO sqlserver_procs(name, src) VALUES ($n, $s)";
-            c.Parameters.AddWithValue("$n", t[i].Name);
+            c.Parameters.AddWithValue("$n", t[2].Name);
             c.Parameters.AddWithValue("$s", string.Join(" ", t.Select(x => x.Text)));
             c.ExecuteNonQuery();
-            return true;
+            return;
         }
-        if (u0 == "DROP" && u1 is "PROC" or "PROCEDURE")
-        {
-            using var c = Db.CreateCommand();
-            c.CommandText = "DELETE FROM sqlserver_procs WHERE name = $n";
-            c.Parameters.AddWithValue("$n", t[^1].Name);
-            c.ExecuteNonQuery();
-            return true;
-        }
-        if (u0 == "SELECT" && t.Count > 2 && t[1].Kind == K.Var && !t[1].Text.StartsWith("@@") && t[2].Is("="))
-        {
-            // SELECT @a = x, @b = y FROM ...: the last row's values are assigned
-            var names = new List<string>(); var q = new List<Tok> { t[0] }; int d = 0;
-            for (int i = 1; i < t.Count; i++)
-            {
-                bool itemStart = d == 0 && (i == 1 || t[i - 1].Is(","));
-                if (itemStart && t[i].Kind == K.Var && i + 1 < t.Count && t[i + 1].Is("=")) { names.Add(t[i].Text); i++; continue; }
-                if (t[i].Is("(")) d++; else if (t[i].Is(")")) d--;
-                q.Add(t[i]);
-            }
-            var rows = Query(q, sc, out _);
-            if (rows.Count > 0) for (int i = 0; i < names.Count; i++) Set(sc, names[i], rows[^1][i]);
-            return true;
-        }
-        if (u0 is "CREATE" or "ALTER" or "DROP") { decls.Clear(); viewItems.Clear(); }
+        if (u0 == "CREATE") { decls.Clear(); viewItems.Clear(); }
         Statement(t, sc);
-        return true;
     }
 
     static object Get(Scope sc, string name) => sc.Vars.TryGetValue(name, out var v) ? v.Val : throw new SqlError($"Must declare the scalar variable \"{name}\".", 137);
-    static void Set(Scope sc, string name, object val)
-    {
-        if (!sc.Vars.TryGetValue(name, out var v)) throw new SqlError($"Must declare the scalar variable \"{name}\".", 137);
-        v.Val = val is DBNull ? null : val;
-    }
-
-    bool Truth(List<Tok> cond, Scope sc)
-    {
-        var q = new List<Tok> { new(K.Word, "CASE"), new(K.Word, "WHEN") };
-        q.AddRange(cond); q.AddRange(new Tok[] { new(K.Word, "THEN"), new(K.Num, "1"), new(K.Word, "ELSE"), new(K.Num, "0"), new(K.Word, "END") });
-        return Convert.ToInt64(Scalar(q, sc)) == 1;
-    }
-
-    object Scalar(List<Tok> expr, Scope sc)
-    {
-        if (expr.Count == 0) return null;
-        var rows = Query(new List<Tok> { new(K.Word, "SELECT") }.Concat(expr).ToList(), sc, out _);
-        return rows.Count > 0 && rows[0][0] is not DBNull ? rows[0][0] : null;
-    }
 
     SqliteCommand Command(List<Tok> t, Scope sc)
     {
@@ -418,22 +263,9 @@ class Session
         return new SqlError(Regex.Replace(e.Message, @"^SQLite Error \d+: '(.*)'\.$", "$1"), 102);
     }
 
-    List<object[]> Query(List<Tok> t, Scope sc, out List<Col> cols)
-    {
-        using var cmd = Command(t, sc);
-        try
-        {
-            using var r = cmd.ExecuteReader();
-            var rows = new List<object[]>();
-            cols = r.FieldCount > 0 ? Meta(r, rows, !FmtOnly, cmd.CommandText) : null;
-            return rows;
-        }
-        catch (SqliteException e) { throw Error(e, cmd); }
-    }
-
     void Statement(List<Tok> t, Scope sc)
     {
-        if (FmtOnly && !t[0].Is("SELECT") && !t[0].Is("WITH")) return;
+        if (FmtOnly && !t[0].Is("SELECT")) return;
         using var cmd = Command(t, sc);
         try
         {
@@ -442,14 +274,13 @@ class Session
             if (r.FieldCount == 0)
             {
                 ushort cur = t[0].Up switch { "INSERT" => 0xC3, "DELETE" => 0xC4, "UPDATE" => 0xC5, _ => 0 };
-                bool counted = cur != 0 && !NoCount;
-                O.Done(tok, (ushort)(1 | (counted ? 0x10 : 0)), cur, counted ? r.RecordsAffected : 0);
+                O.Done(tok, (ushort)(1 | (cur != 0 ? 0x10 : 0)), cur, cur != 0 ? r.RecordsAffected : 0);
                 return;
             }
             var rows = new List<object[]>();
             var cols = Meta(r, rows, !FmtOnly, cmd.CommandText);
             O.Result(cols, rows, Browse);
-            O.Done(tok, (ushort)(NoCount ? 1 : 0x11), 0xC1, rows.Count);
+            O.Done(tok, 0x11, 0xC1, rows.Count);
         }
         catch (SqliteException e) { throw Error(e, cmd); }
     }
@@ -562,8 +393,7 @@ class Session
         if (e.Count == 0) return null;
         string f = e[0].Text.ToLowerInvariant();
         if (f == "tsql_convert" && e.Count > 2 && e[2].Kind == K.Str) return Col.FromDecl(e[2].Text.Trim('\''));
-        if (e.Count > 1 && e[1].Is("(") && f is "count" or "len" or "length" or "charindex" or "datediff" or "datepart" or "year" or "month" or "day" or "instr") return new Col { Ty = "int" };
-        if (e.Count > 1 && e[1].Is("(") && f is "getdate" or "getutcdate" or "dateadd") return new Col { Ty = "datetime" };
+        if (e.Count > 1 && e[1].Is("(") && f is "count" or "len") return new Col { Ty = "int" };
         if (f == "last_insert_rowid") return new Col { Ty = "decimal", Prec = 38, Scale = 0 };
         if (e.Count == 1 && e[0].Kind == K.Num) return new Col { Ty = e[0].Text.Contains('.') ? "float" : "int" };
         if (e[0].Is("CASE"))
@@ -582,55 +412,21 @@ class Session
     static void Functions(SqliteConnection db)
     {
         db.CreateFunction("len", (string s) => s == null ? (long?)null : s.TrimEnd(' ').Length);
-        db.CreateFunction("datalength", (object s) => s is string x ? x.Length * 2 : s is byte[] b ? b.Length : (long?)null);
-        db.CreateFunction("charindex", (string a, string b) => a == null || b == null ? 0 : b.IndexOf(a, StringComparison.OrdinalIgnoreCase) + 1);
-        db.CreateFunction("charindex", (string a, string b, long st) => a == null || b == null ? 0 : b.IndexOf(a, (int)Math.Clamp(st - 1, 0, b.Length), StringComparison.OrdinalIgnoreCase) + 1);
-        db.CreateFunction("tsql_left", (string s, long n) => s?.Substring(0, (int)Math.Min(n, s.Length)));
-        db.CreateFunction("tsql_right", (string s, long n) => s?.Substring(s.Length - (int)Math.Min(n, s.Length)));
-        db.CreateFunction("replicate", (string s, long n) => s == null ? null : string.Concat(Enumerable.Repeat(s, (int)n)));
-        db.CreateFunction("space", (long n) => new string(' ', (int)n));
         // Case-insensitive text, Turkish letters included (SQLite's own NOCASE and LIKE fold ASCII only)
         db.CreateCollation("NOCASE", (a, b) => string.CompareOrdinal(Fold(a), Fold(b)));
-        db.CreateFunction("like", (string pat, string v) => v == null || pat == null ? (bool?)null : Like(pat, null).IsMatch(Fold(v)), true);
-        db.CreateFunction("like", (string pat, string v, string esc) => v == null || pat == null ? (bool?)null : Like(pat, esc).IsMatch(Fold(v)), true);
-        db.CreateFunction("getdate", () => Col.Iso(DateTime.Now), false);
-        db.CreateFunction("getutcdate", () => Col.Iso(DateTime.UtcNow), false);
-        db.CreateFunction("newid", () => Guid.NewGuid().ToString().ToUpperInvariant(), false);
-        db.CreateFunction("year", (object d) => Col.Date(d)?.Year);
-        db.CreateFunction("month", (object d) => Col.Date(d)?.Month);
-        db.CreateFunction("day", (object d) => Col.Date(d)?.Day);
-        db.CreateFunction("dateadd", (string p, long n, object d) => Col.Date(d) is DateTime x ? Col.Iso(Part(p) switch
-        {
-            "year" => x.AddYears((int)n), "month" => x.AddMonths((int)n), "week" => x.AddDays(7 * n), "hour" => x.AddHours(n),
-            "minute" => x.AddMinutes(n), "second" => x.AddSeconds(n), "millisecond" => x.AddMilliseconds(n), _ => x.AddDays(n)
-        }) : null);
-        db.CreateFunction("datediff", (string p, object a, object b) => Col.Date(a) is DateTime x && Col.Date(b) is DateTime y ? Part(p) switch
-        {
-            "year" => y.Year - x.Year, "month" => (y.Year - x.Year) * 12 + y.Month - x.Month, "week" => (long)((y.Date - x.Date).TotalDays / 7),
-            "hour" => (long)(Trunc(y, TimeSpan.TicksPerHour) - Trunc(x, TimeSpan.TicksPerHour)).TotalHours,
-            "minute" => (long)(Trunc(y, TimeSpan.TicksPerMinute) - Trunc(x, TimeSpan.TicksPerMinute)).TotalMinutes,
-            "second" => (long)(Trunc(y, TimeSpan.TicksPerSecond) - Trunc(x, TimeSpan.TicksPerSecond)).TotalSeconds,
-            _ => (long)(y.Date - x.Date).TotalDays
-        } : (long?)null);
-        db.CreateFunction("datepart", (string p, object d) => Col.Date(d) is DateTime x ? Part(p) switch
-        {
-            "year" => x.Year, "month" => x.Month, "week" => CultureInfo.InvariantCulture.Calendar.GetWeekOfYear(x, CalendarWeekRule.FirstDay, DayOfWeek.Sunday),
-            "weekday" => (int)x.DayOfWeek + 1, "hour" => x.Hour, "minute" => x.Minute, "second" => x.Second, "dayofyear" => x.DayOfYear, _ => x.Day
-        } : (long?)null);
-        db.CreateFunction("tsql_convert", (string ty, object v) => Convert2(ty, v, 0));
+        db.CreateFunction("like", (string pat, string v) => v == null || pat == null ? (bool?)null : Like(pat).IsMatch(Fold(v)), true);
         db.CreateFunction("tsql_convert", (string ty, object v, long style) => Convert2(ty, v, style));
     }
 
     static string Fold(string s) => s.ToLowerInvariant().Replace('ı', 'i').Replace('İ', 'i');
 
-    static readonly System.Collections.Concurrent.ConcurrentDictionary<(string, string), Regex> likes = new();
-    static Regex Like(string pat, string esc) => likes.GetOrAdd((pat, esc), k =>
+    static readonly System.Collections.Concurrent.ConcurrentDictionary<string, Regex> likes = new();
+    static Regex Like(string pat) => likes.GetOrAdd(pat, k =>
     {
         var sb = new System.Text.StringBuilder("^");
-        var p = Fold(k.Item1);
+        var p = Fold(k);
         for (int i = 0; i < p.Length; i++)
         {
-            if (esc != null && p[i] == esc[0] && i + 1 < p.Length) { sb.Append(Regex.Escape(p[++i].ToString())); continue; }
             int close = p[i] == '[' && i + 2 < p.Length ? p.IndexOf(']', i + 2) : -1; // [abc], [a-z], [^a]
             if (close > 0) { sb.Append('[').Append(p[i + 1] == '^' ? "^" : "").Append(Regex.Replace(p.Substring(i + 1, close - i - 1).TrimStart('^'), @"[\\\]\[]", @"\$0")).Append(']'); i = close; continue; }
             sb.Append(p[i] switch { '%' => ".*", '_' => ".", _ => Regex.Escape(p[i].ToString()) });
@@ -638,62 +434,13 @@ class Session
         return new Regex(sb.Append('$').ToString(), RegexOptions.Singleline | RegexOptions.CultureInvariant);
     });
 
-    static DateTime Trunc(DateTime d, long unit) => new(d.Ticks - d.Ticks % unit);
-
-    static string Part(string p) => p.ToLowerInvariant() switch
-    {
-        "yy" or "yyyy" or "year" => "year", "mm" or "m" or "month" => "month", "wk" or "ww" or "week" => "week", "hh" or "hour" => "hour",
-        "mi" or "n" or "minute" => "minute", "ss" or "s" or "second" => "second", "ms" or "millisecond" => "millisecond",
-        "dw" or "weekday" => "weekday", "dy" or "y" or "dayofyear" => "dayofyear", _ => "day"
-    };
-
+    /// <summary>CONVERT(type, value, 120): a date as yyyy-MM-dd HH:mm:ss, cut to the type's size.</summary>
     static object Convert2(string ty, object v, long style)
     {
         if (v == null || v is DBNull) return null;
         var c = Col.FromDecl(ty) ?? new Col();
         var inv = CultureInfo.InvariantCulture;
-        try
-        {
-            switch (c.Ty)
-            {
-                case "int" or "bigint": return v is double d ? (long)Math.Truncate(d) : v is string s ? (long)decimal.Parse(s.Trim(), inv) : Convert.ToInt64(v);
-                case "bit": return v is string b ? (b.Trim() is "1" or "true" or "True" ? 1L : 0L) : Convert.ToDouble(v) != 0 ? 1L : 0L;
-                case "decimal": return Math.Round(Convert.ToDouble(v, inv), c.Scale);
-                case "float": return Convert.ToDouble(v, inv);
-                case "datetime":
-                    {
-                        var dt = v is string s2 ? ParseStyled(s2, style) : Col.Date(v);
-                        if (dt == null) throw new FormatException();
-                        return ty.ToLowerInvariant().Trim() == "date" ? dt.Value.ToString("yyyy-MM-dd") : Col.Iso(dt.Value);
-                    }
-                case "varbinary": return v is string s3 ? System.Text.Encoding.Unicode.GetBytes(s3) : v;
-            }
-            string r = v switch
-            {
-                double d => d.ToString("0.################", inv),
-                string s when style != 0 && Col.Date(s) is DateTime x => x.ToString(style switch
-                {
-                    101 => "MM/dd/yyyy", 103 => "dd/MM/yyyy", 104 => "dd.MM.yyyy", 105 => "dd-MM-yyyy", 108 => "HH:mm:ss", 112 => "yyyyMMdd",
-                    120 => "yyyy-MM-dd HH:mm:ss", 23 => "yyyy-MM-dd", _ => "yyyy-MM-dd HH:mm:ss.fff"
-                }, inv),
-                byte[] b => System.Text.Encoding.Unicode.GetString(b),
-                _ => Convert.ToString(v, inv)
-            };
-            return c.Len > 0 && Regex.IsMatch(ty, @"\(\d+\)") && r.Length > c.Len ? r.Substring(0, c.Len) : r;
-        }
-        catch (Exception e) when (e is FormatException or InvalidCastException or OverflowException)
-        {
-            throw new SqliteException($"Conversion failed when converting the value '{v}' to data type {ty}.", 1);
-        }
+        string r = style == 120 && v is string s && Col.Date(s) is DateTime x ? x.ToString("yyyy-MM-dd HH:mm:ss", inv) : Convert.ToString(v, inv);
+        return c.Len > 0 && Regex.IsMatch(ty, @"\(\d+\)") && r.Length > c.Len ? r.Substring(0, c.Len) : r;
     }
-
-    static DateTime? ParseStyled(string s, long style)
-    {
-        string f = style switch { 101 => "MM/dd/yyyy", 103 => "dd/MM/yyyy", 104 => "dd.MM.yyyy", 105 => "dd-MM-yyyy", 112 => "yyyyMMdd", _ => null };
-        if (f != null && DateTime.TryParseExact(s.Trim().Split(' ')[0], f, CultureInfo.InvariantCulture, DateTimeStyles.None, out var d)) return d;
-        return Col.Date(s.Trim());
-    }
-
-    // ---- transactions (TM requests) ----
-    public void Tran(string sql) { using var c = Db.CreateCommand(); c.CommandText = sql; c.ExecuteNonQuery(); }
 }

@@ -13,13 +13,10 @@ record Tok(K Kind, string Text)
     public override string ToString() => Text;
 }
 
-/// <summary>A parsed statement: plain tokens, a BEGIN..END block, IF or WHILE.</summary>
+/// <summary>A parsed statement: its tokens.</summary>
 class Stmt
 {
-    public string Kind = "SQL"; // SQL, BLOCK, IF, WHILE
-    public List<Tok> Toks = new(), Cond;
-    public List<Stmt> Body;
-    public Stmt Then, Else;
+    public List<Tok> Toks = new();
 }
 
 static class TSql
@@ -76,9 +73,7 @@ static class TSql
         return r;
     }
 
-    static readonly HashSet<string> Starts = new(StringComparer.OrdinalIgnoreCase) {
-        "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "DECLARE", "IF", "ELSE", "BEGIN", "END", "RETURN", "EXEC", "EXECUTE",
-        "CREATE", "DROP", "ALTER", "PRINT", "WHILE", "TRUNCATE", "USE", "WITH", "GRANT", "COMMIT", "ROLLBACK", "RAISERROR" };
+    static readonly HashSet<string> Starts = new(StringComparer.OrdinalIgnoreCase) { "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "CREATE" };
 
     /// <summary>Splits tokens into statements; T-SQL needs no semicolons between them.</summary>
     public static List<Stmt> Parse(List<Tok> t)
@@ -92,37 +87,10 @@ static class TSql
     static Stmt ParseOne(List<Tok> t, ref int i)
     {
         if (t[i].Is(";")) { i++; return null; }
-        if (t[i].Is("BEGIN") && !(i + 1 < t.Count && (t[i + 1].Is("TRAN") || t[i + 1].Is("TRANSACTION"))))
-        {
-            bool tc = i + 1 < t.Count && (t[i + 1].Is("TRY") || t[i + 1].Is("CATCH"));
-            i += tc ? 2 : 1;
-            var b = new Stmt { Kind = "BLOCK", Body = new() };
-            while (i < t.Count && !t[i].Is("END")) { var s = ParseOne(t, ref i); if (s != null) b.Body.Add(s); }
-            i++;
-            if (tc && i < t.Count && (t[i].Is("TRY") || t[i].Is("CATCH"))) i++;
-            return b;
-        }
-        if (t[i].Is("END")) { i++; return null; } // a stray END
-        if (t[i].Is("IF") || t[i].Is("WHILE"))
-        {
-            var s = new Stmt { Kind = t[i].Up, Cond = new() };
-            i++;
-            int depth = 0;
-            while (i < t.Count && !(depth == 0 && s.Cond.Count > 0 && Starts.Contains(t[i].Text) && t[i].Kind == K.Word))
-            {
-                if (t[i].Is("(")) depth++; else if (t[i].Is(")")) depth--;
-                s.Cond.Add(t[i++]);
-            }
-            while (i < t.Count && t[i].Is(";")) i++;
-            s.Then = i < t.Count ? ParseOne(t, ref i) : null;
-            while (i < t.Count && t[i].Is(";")) i++;
-            if (s.Kind == "IF" && i < t.Count && t[i].Is("ELSE")) { i++; s.Else = ParseOne(t, ref i); }
-            return s;
-        }
         var st = new Stmt();
         string first = t[i].Up;
-        bool whole = first is "CREATE" or "ALTER" && i + 1 < t.Count && t[i + 1].Up is "PROC" or "PROCEDURE" or "VIEW" or "FUNCTION" or "TRIGGER";
-        int d = 0, cases = 0; bool sawValues = false, sawSelect = false, sawSet = false, sawMain = false;
+        bool whole = first == "CREATE" && i + 1 < t.Count && t[i + 1].Up is "PROC" or "PROCEDURE" or "VIEW";
+        int d = 0, cases = 0; bool sawValues = false, sawSelect = false, sawSet = false;
         while (i < t.Count)
         {
             var k = t[i];
@@ -133,14 +101,11 @@ static class TSql
                 {
                     string prev = st.Toks[^1].Up, u = k.Up;
                     bool cont = false;
-                    if (u == "SELECT") cont = prev is "UNION" or "ALL" or "EXCEPT" or "INTERSECT" || (first == "INSERT" && !sawValues && !sawSelect) || (first == "WITH" && !sawMain);
+                    if (u == "SELECT") cont = prev is "UNION" or "ALL" or "EXCEPT" or "INTERSECT" || (first == "INSERT" && !sawValues && !sawSelect);
                     else if (u == "SET") cont = first == "UPDATE" && !sawSet;
-                    else if (u is "INSERT" or "UPDATE" or "DELETE") cont = first == "WITH" && !sawMain;
-                    else if (u == "WITH") cont = i + 1 < t.Count && t[i + 1].Is("(");
                     if (!cont) break;
                     if (u == "SELECT") sawSelect = true;
                     if (u == "SET") sawSet = true;
-                    if (first == "WITH") sawMain = true;
                 }
             }
             if (k.Is("(")) d++; else if (k.Is(")")) d--;
@@ -154,15 +119,12 @@ static class TSql
 
     // ---- translation of one statement's tokens into SQLite text ----
 
-    static bool CharType(string ty) { ty = ty.ToLowerInvariant(); return ty.Contains("char") || ty.Contains("text") || ty == "sysname" || ty.Contains("xml"); }
+    public static bool CharType(string ty) { ty = ty.ToLowerInvariant(); return ty.Contains("char") || ty.Contains("text") || ty == "sysname" || ty.Contains("xml"); }
 
     public static string Translate(List<Tok> src, Func<string, bool> stringVar)
     {
         var t = src;
         if (t.Count > 1 && t[0].Is("CREATE") && t[1].Is("TABLE")) t = CreateTable(t);
-        else if (t.Count > 2 && t[0].Is("TRUNCATE") && t[1].Is("TABLE")) t = new List<Tok> { new(K.Word, "DELETE"), new(K.Word, "FROM") }.Concat(t.Skip(2)).ToList();
-        else if (t.Count > 1 && t[0].Is("DELETE") && !t[1].Is("FROM")) t = t.Take(1).Append(new Tok(K.Word, "FROM")).Concat(t.Skip(1)).ToList();
-        else if (t.Count > 1 && t[0].Is("INSERT") && !t[1].Is("INTO")) t = t.Take(1).Append(new Tok(K.Word, "INTO")).Concat(t.Skip(1)).ToList();
         var tr = new Tr { T = t, StringVar = stringVar };
         return tr.Run(0, t.Count) + tr.After(t.Count);
     }
@@ -176,27 +138,13 @@ static class TSql
 
         int Match(int open) { int d = 0; for (int j = open; j < T.Count; j++) { if (T[j].Is("(")) d++; else if (T[j].Is(")") && --d == 0) return j; } return T.Count - 1; }
         bool At(int k, string w) => k >= 0 && k < T.Count && T[k].Is(w);
-        /// <summary>Whether the operand ending (before) or starting at k is text: a literal, a text variable or a text function.</summary>
-        bool Stringy(int k, bool before)
+        /// <summary>Whether the operand at k is text: a literal or a text variable.</summary>
+        bool Stringy(int k)
         {
             if (k < 0 || k >= T.Count) return false;
             if (T[k].Kind == K.Str) return true;
-            if (T[k].Kind == K.Var && !T[k].Text.StartsWith("@@")) return StringVar(T[k].Text);
-            if (before && T[k].Is(")"))
-            {
-                int d = 0, j = k;
-                for (; j >= 0; j--) { if (T[j].Is(")")) d++; else if (T[j].Is("(") && --d == 0) break; }
-                return j > 0 && TextCall(j - 1);
-            }
-            return !before && At(k + 1, "(") && TextCall(k);
+            return T[k].Kind == K.Var && !T[k].Text.StartsWith("@@") && StringVar(T[k].Text);
         }
-
-        bool TextCall(int f) => T[f].Up switch
-        {
-            "LEFT" or "RIGHT" or "LTRIM" or "RTRIM" or "TRIM" or "UPPER" or "LOWER" or "SUBSTRING" or "REPLACE" or "REPLICATE" or "SPACE" or "STUFF" or "CHAR" or "NCHAR" or "CONCAT" => true,
-            "CONVERT" or "CAST" => T.Skip(f + 2).TakeWhile(x => !x.Is(")")).Any(x => x.Kind == K.Word && CharType(x.Text)),
-            _ => false
-        };
 
         public string Run(int from, int to)
         {
@@ -215,68 +163,28 @@ static class TSql
                 }
                 if (k.Kind == K.Var)
                 {
-                    Emit(u switch
-                    {
-                        "@@IDENTITY" => "last_insert_rowid()",
-                        "@@ROWCOUNT" => "changes()",
-                        "@@ERROR" or "@@TRANCOUNT" => "0",
-                        "@@SPID" => "51",
-                        "@@VERSION" => "'SQL Server stand-in on SQLite'",
-                        _ => k.Text.ToLowerInvariant()
-                    });
+                    Emit(u == "@@IDENTITY" ? "last_insert_rowid()" : k.Text.ToLowerInvariant());
                     continue;
                 }
-                if (k.Kind == K.Op && k.Text == "+" && (Stringy(i - 1, true) || Stringy(i + 1, false))) { Emit("||"); continue; }
+                if (k.Kind == K.Op && k.Text == "+" && (Stringy(i - 1) || Stringy(i + 1))) { Emit("||"); continue; }
                 if (k.Kind != K.Word) { Emit(k.Text); continue; }
-                if (u == "TOP" && i > 0 && (T[i - 1].Is("SELECT") || T[i - 1].Is("DISTINCT") || T[i - 1].Is("ALL")))
+                if (u == "TOP" && i > 0 && T[i - 1].Is("SELECT"))
                 {
-                    string n; int j = i + 1;
-                    if (At(j, "(")) { int m = Match(j); n = "(" + Run(j + 1, m) + ")"; j = m + 1; } else { n = T[j].Text; j++; }
-                    bool pct = At(j, "PERCENT"); if (pct) j++;
-                    if (At(j, "WITH") && At(j + 1, "TIES")) j += 2;
-                    if (!pct)
-                    {
-                        int d = 0, e = j;
-                        for (; e < T.Count; e++) { if (T[e].Is("(")) d++; else if (T[e].Is(")") && --d < 0) break; else if (d == 0 && T[e].Is(";")) break; }
-                        before[e] = (before.TryGetValue(e, out var b) ? b : "") + " LIMIT " + n;
-                    }
-                    i = j - 1; continue;
-                }
-                if (u == "OFFSET" && (At(i + 2, "ROWS") || At(i + 2, "ROW")))
-                {
-                    string n = Run(i + 1, i + 2);
-                    if (At(i + 3, "FETCH") && i + 5 < to) { Emit("LIMIT " + Run(i + 5, i + 6) + " OFFSET " + n); i += 7; }
-                    else { Emit("LIMIT -1 OFFSET " + n); i += 2; }
-                    continue;
+                    int d = 0, e = i + 2;
+                    for (; e < T.Count; e++) { if (T[e].Is("(")) d++; else if (T[e].Is(")") && --d < 0) break; else if (d == 0 && T[e].Is(";")) break; }
+                    before[e] = (before.TryGetValue(e, out var b) ? b : "") + " LIMIT " + T[i + 1].Text;
+                    i++; continue;
                 }
                 if (u is "ISNULL" && call) { Emit("ifnull"); continue; }
-                if (u is "SCOPE_IDENTITY" or "IDENT_CURRENT" && call) { Emit("last_insert_rowid()"); i = Match(i + 1); continue; }
-                if (u is "GETDATE" or "SYSDATETIME" or "GETUTCDATE" && call) { Emit(u == "GETUTCDATE" ? "getutcdate()" : "getdate()"); i = Match(i + 1); continue; }
-                if (u is "LEFT" or "RIGHT" && call) { Emit("tsql_" + u.ToLowerInvariant()); continue; }
-                if (u is "DATEADD" or "DATEDIFF" or "DATEPART" or "DATENAME" && call && i + 3 < to)
-                {
-                    Emit(u.ToLowerInvariant() + "('" + T[i + 2].Name + "'"); i += 2; continue;
-                }
-                if (u is "CONVERT" or "TRY_CONVERT" && call)
+                if (u == "SCOPE_IDENTITY" && call) { Emit("last_insert_rowid()"); i = Match(i + 1); continue; }
+                if (u == "CONVERT" && call)
                 {
                     int m = Match(i + 1), c1 = Comma(i + 2, m);
                     string ty = string.Join("", T.Skip(i + 2).Take(c1 - i - 2).Select(x => x.Name));
                     int c2 = Comma(c1 + 1, m);
-                    Emit("tsql_convert('" + ty + "', " + Run(c1 + 1, c2) + (c2 < m ? ", " + Run(c2 + 1, m) : "") + ")");
+                    Emit("tsql_convert('" + ty + "', " + Run(c1 + 1, c2) + ", " + Run(c2 + 1, m) + ")");
                     i = m; continue;
                 }
-                if (u is "CAST" or "TRY_CAST" && call)
-                {
-                    int m = Match(i + 1), a = m, d = 0;
-                    for (int j = i + 2; j < m; j++) { if (T[j].Is("(")) d++; else if (T[j].Is(")")) d--; else if (d == 0 && T[j].Is("AS")) a = j; }
-                    string ty = string.Join("", T.Skip(a + 1).Take(m - a - 1).Select(x => x.Name));
-                    Emit("tsql_convert('" + ty + "', " + Run(i + 2, a) + ")");
-                    i = m; continue;
-                }
-                if (u == "WITH" && call) { i = Match(i + 1); continue; }              // table hints and index options
-                if (u is "CLUSTERED" or "NONCLUSTERED") continue;
-                if (u is "ON" or "TEXTIMAGE_ON" && i + 1 < to && T[i + 1].Name.Equals("PRIMARY", StringComparison.OrdinalIgnoreCase)) { i++; continue; }
-                if (u == "COLLATE" && i + 1 < to) { Emit("COLLATE NOCASE"); i++; continue; }
                 Emit(k.Text);
             }
             return o.ToString();
@@ -290,7 +198,7 @@ static class TSql
         }
     }
 
-    /// <summary>CREATE TABLE: IDENTITY becomes INTEGER PRIMARY KEY AUTOINCREMENT, text columns compare NOCASE.</summary>
+    /// <summary>CREATE TABLE: an IDENTITY column becomes INTEGER PRIMARY KEY AUTOINCREMENT, text columns compare NOCASE.</summary>
     static List<Tok> CreateTable(List<Tok> t)
     {
         int open = t.FindIndex(x => x.Is("("));
@@ -304,37 +212,21 @@ static class TSql
             cur.Add(t[j]);
         }
         parts.Add(cur);
-        string ident = null;
-        foreach (var p in parts)
-            if (p.Count > 0 && !IsConstraint(p) && p.Any(x => x.Is("IDENTITY"))) ident = p[0].Name;
         var outp = new List<List<Tok>>();
         foreach (var p in parts)
         {
             if (p.Count == 0) continue;
-            if (IsConstraint(p))
-            {
-                int pk = p.FindIndex(x => x.Is("PRIMARY"));
-                if (pk >= 0 && ident != null)
-                {
-                    var cols = p.Skip(pk).SkipWhile(x => !x.Is("(")).TakeWhile(x => !x.Is(")")).Where(x => x.Kind is K.Word or K.Quoted && !x.Is("ASC") && !x.Is("DESC")).ToList();
-                    if (cols.Count == 1 && cols[0].Name.Equals(ident, StringComparison.OrdinalIgnoreCase)) continue;
-                    var q = p.ToList(); q[pk] = new Tok(K.Word, "UNIQUE"); q.RemoveAt(pk + 1); outp.Add(q); continue;
-                }
-                outp.Add(p); continue;
-            }
-            if (p[0].Name == ident)
+            if (p.Any(x => x.Is("IDENTITY")))
             {
                 var q = new List<Tok> { p[0], new(K.Word, "INTEGER"), new(K.Word, "PRIMARY"), new(K.Word, "KEY"), new(K.Word, "AUTOINCREMENT") };
                 outp.Add(q); continue;
             }
             var col = p.ToList();
-            if (col.Count < 2 || col[1].Is("AS")) { outp.Add(col); continue; }
             int ti = 1, te = 2;
             if (col.Count > 2 && col[2].Is("(")) { te = col.FindIndex(2, x => x.Is(")")) + 1; }
             string ty = string.Join("", col.Skip(ti).Take(te - ti).Select(x => x.Name)).ToLowerInvariant().Replace("(max)", "_max");
             col.RemoveRange(ti, te - ti); col.Insert(ti, new Tok(K.Word, ty));
-            col.RemoveAll(x => x.Is("ROWGUIDCOL"));
-            if (CharType(ty) && !col.Any(x => x.Is("COLLATE"))) col.AddRange(new[] { new Tok(K.Word, "COLLATE"), new Tok(K.Word, "NOCASE") });
+            if (CharType(ty)) col.AddRange(new[] { new Tok(K.Word, "COLLATE"), new Tok(K.Word, "NOCASE") });
             outp.Add(col);
         }
         var r = t.Take(open + 1).ToList();
@@ -342,8 +234,4 @@ static class TSql
         r.Add(new Tok(K.Op, ")"));
         return r;
     }
-
-    static bool IsConstraint(List<Tok> p) => p.Count > 0 && p[0].Kind == K.Word && p[0].Up is "CONSTRAINT" or "PRIMARY" or "UNIQUE" or "FOREIGN" or "CHECK" or "INDEX";
-
-    public static bool IsCharType(string ty) => CharType(ty);
 }

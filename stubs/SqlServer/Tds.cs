@@ -5,7 +5,7 @@ using System.Text;
 
 namespace SqlServer;
 
-class Param { public string Name, Type; public object Value; public bool Output; }
+class Param { public string Name, Type; public object Value; }
 
 /// <summary>Builds one response as TDS tokens and sends it in packets.</summary>
 class Tds
@@ -70,12 +70,6 @@ class Tds
 
     void EnvChange(int type, string nv, string ov) => Sized(0xE3, () => { B(type); BStr(nv); BStr(ov); });
 
-    public void TranEnv(int type, long id) => Sized(0xE3, () =>
-    {
-        B(type);
-        if (type == 8) { B(8); U64(id); B(0); } else { B(0); B(8); U64(id); }
-    });
-
     public void Done(byte token, ushort status, ushort curCmd, long count) { B(token); U16(status); U16(curCmd); U64(count); }
 
     public void Error(int number, string msg, int cls)
@@ -84,11 +78,6 @@ class Tds
     }
 
     public void ReturnStatus(int v) { B(0x79); U32(v); }
-
-    public void ReturnValue(int ordinal, string name, Col c, object v)
-    {
-        B(0xAC); U16(ordinal); BStr(name); B(1); U32(0); U16(1); TypeInfo(c); Value(c, v);
-    }
 
     public void Result(List<Col> cols, List<object[]> rows, bool browse)
     {
@@ -194,7 +183,6 @@ class Conn
     readonly NetworkStream net;
     readonly Session s = new();
     Tds o;
-    long tranId;
 
     public Conn(TcpClient c) { net = c.GetStream(); o = new Tds(net); s.O = o; }
 
@@ -241,7 +229,7 @@ class Conn
 
     void Handle(byte type, byte[] d)
     {
-        int p = type is 0x01 or 0x03 or 0x0E ? BitConverter.ToInt32(d, 0) : 0; // skip ALL_HEADERS
+        int p = type is 0x01 or 0x03 ? BitConverter.ToInt32(d, 0) : 0; // skip ALL_HEADERS
         switch (type)
         {
             case 0x12: o.PreLoginReply(); break;
@@ -257,17 +245,6 @@ class Conn
                     s.Rpc(name, ps);
                     while (p < d.Length && (d[p] == 0x80 || d[p] == 0xFF)) p++;
                 }
-                break;
-            case 0x0E:
-                int req = BitConverter.ToUInt16(d, p);
-                try
-                {
-                    if (req == 5) { s.Tran("BEGIN IMMEDIATE"); o.TranEnv(8, ++tranId); }
-                    else if (req == 7) { s.Tran("COMMIT"); o.TranEnv(9, tranId); }
-                    else if (req == 8) { s.Tran("ROLLBACK"); o.TranEnv(10, tranId); }
-                    o.Done(Tds.DONE, 0, 0, 0);
-                }
-                catch (Exception e) { o.Error(3902, e.Message, 16); o.Done(Tds.DONE, 2, 0, 0); }
                 break;
             case 0x06: o.Done(Tds.DONE, 0x20, 0, 0); break;
             default: o.Error(4002, $"Unsupported TDS packet type {type}.", 16); o.Done(Tds.DONE, 2, 0, 0); break;
@@ -286,7 +263,7 @@ class Conn
         {
             var x = new Param();
             int l = d[p++]; x.Name = Encoding.Unicode.GetString(d, p, l * 2); p += l * 2;
-            x.Output = (d[p++] & 1) != 0;
+            p++; // status flags
             x.Value = ReadValue(d, ref p, out x.Type);
             ps.Add(x);
         }
