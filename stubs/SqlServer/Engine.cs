@@ -147,8 +147,7 @@ class Session
                 }
                 Run(TSql.Parse(TSql.Lex(ps[0].Value as string ?? "")), sc);
             }
-            else if (!n.Equals("sp_reset_connection", StringComparison.OrdinalIgnoreCase)) Call(n, ps, sc);
-            O.ReturnStatus(0);
+            else Call(n, ps, sc);
             O.Done(Tds.DONEPROC, 0, 0, 0);
         }
         catch (Exception e) { Fail(e); O.Done(Tds.DONEPROC, 2, 0, 0); }

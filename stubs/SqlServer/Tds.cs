@@ -77,8 +77,6 @@ class Tds
         Sized(0xAA, () => { U32(number); B(1); B(cls); UsStr(msg); BStr("SqlServer"); BStr(""); U32(1); });
     }
 
-    public void ReturnStatus(int v) { B(0x79); U32(v); }
-
     public void Result(List<Col> cols, List<object[]> rows, bool browse)
     {
         B(0x81); U16(cols.Count);
