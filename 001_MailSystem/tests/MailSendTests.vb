@@ -236,7 +236,7 @@ Public Class MailSendTests
     Public Sub BadAddressListsDeliveryLogRedLineRefreshAndTakeBack()
         Dim frm = Open("INSERT INTO TblMail_RedLine (ApiKey, BouncedMail, BouncedDurum) VALUES (@p0, 'eski@z.com', 'KaraListe'), (@p0, 'eski2@z.com', 'NoMailbox')")
         Try
-            Api("/mailer/send", "to", "dnsproblem@y.invalid;timeout@y.invalid;spam@y.invalid;sikayet@x.com;iptal@x.com", "subject", "Duyuru")
+            Api("/mailer/send", "to", "DNSProblem@y.invalid;Timeout@y.invalid;Spam@y.invalid;sikayet@x.com;iptal@x.com", "subject", "Duyuru")
             Call New Net.WebClient().DownloadString(Web & "/stand-in/complain?to=sikayet@x.com")
             Call New Net.WebClient().DownloadString(Web & "/stand-in/unsubscribe?to=iptal@x.com")
             Press(frm, "cmdHataliMailList")
@@ -246,11 +246,11 @@ Public Class MailSendTests
             Assert.Equal(5, Rows(frm, "grdDetayliMailDurumlari").Rows.Count)
             Press(frm, "cmdRedLine")
             Dim red = Function() Db("SELECT BouncedMail, BouncedDurum FROM TblMail_RedLine WHERE ApiKey = @p0 ORDER BY MailDurumID", Key).Rows.Cast(Of DataRow)().Select(Function(x) x(0) & " " & x(1)).ToArray()
-            Assert.Equal({"eski@z.com KaraListe", "dnsproblem@y.invalid DNSProblem", "spam@y.invalid Spam"}, red())
+            Assert.Equal({"eski@z.com KaraListe", "DNSProblem@y.invalid DNSProblem", "Spam@y.invalid Spam"}, red())
             Using d As New Dialogs("Yes")
                 ClickCell(frm, "grdDetayliHataliMailList", "GridColumn51", 0)
             End Using
-            Assert.Equal({"dnsproblem@y.invalid DNSProblem", "spam@y.invalid Spam"}, red())
+            Assert.Equal({"DNSProblem@y.invalid DNSProblem", "Spam@y.invalid Spam"}, red())
         Finally
             frm.Close()
         End Try

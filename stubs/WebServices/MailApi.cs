@@ -4,10 +4,10 @@
 //   "subject":"..","bodyHtml":"..","bodyText":null,"dataSource":null,"attachments":["<ref>"],
 //   "recipients":[{"to":"a@b.c","status":"Delivered","category":"","opened":false,"clicked":false,"complained":false,
 //   "unsubscribed":false,"subject":null,"bodyHtml":null,"bodyText":null}]}]}}}   (recipient texts only when merged)
-// Delivery: an address whose domain ends in ".invalid" fails (status Error) with the category its local part names up to
-// the first '.', '+' or '-' (matched in any case against Categories, e.g. dnsproblem.x@y.invalid -> DNSProblem), else
-// NoMailbox; any other address is delivered. With data_source (an uploaded CSV whose header names the columns, ToEmail
-// the address) each {Column} in subject and bodies is filled from the recipient's row.
+// Delivery: an address whose domain ends in ".invalid" fails (status Error); its category is its local part up to the
+// first '.', '+' or '-', verbatim (DNSProblem.x@y.invalid -> DNSProblem); any other address is delivered.
+// With data_source (an uploaded CSV whose header names the columns, ToEmail the address) each {Column} in subject and
+// bodies is filled from the recipient's row.
 // Recipient-side calls: GET /stand-in/{open|click|complain|unsubscribe}?to=ADDR[&id=MAILID] mark that address in that
 // mail (without id: in every mail sent to it, any account). Lists: bounced = failed addresses, complaint / unsubscribed
 // = marked addresses. The log's from/to are dates (yyyy-MM-dd, or as the program's culture writes them), whole days.
@@ -28,8 +28,6 @@ class MailRecipient { public string To, Status, Category, Subject, BodyHtml, Bod
 static class MailApi
 {
     static readonly object Gate = new();
-    static readonly string[] Categories = { "NoMailbox", "DNSProblem", "AccountProblem", "KaraListe", "Spam", "BlackListed", "Timeout",
-        "GreyListed", "Unknown", "Ignore", "ConnectionTerminated", "NotDelivered", "ConnectionProblem", "Throttled" };
 
     public static (int, string) Handle(string dir, string path, NameValueCollection q, NameValueCollection f, byte[] body)
     {
@@ -89,9 +87,8 @@ static class MailApi
                 var r = new MailRecipient { To = to, Status = "Delivered", Category = "" };
                 if (Regex.IsMatch(to, @"@[^@]*\.invalid$", RegexOptions.IgnoreCase))
                 {
-                    string local = Regex.Match(to, @"^[^.+\-@]*").Value;
                     r.Status = "Error";
-                    r.Category = Categories.FirstOrDefault(c => c.Equals(local, StringComparison.OrdinalIgnoreCase)) ?? "NoMailbox";
+                    r.Category = Regex.Match(to, @"^[^.+\-@]*").Value;
                 }
                 var row = rows?.FirstOrDefault(x => string.Equals(x.GetValueOrDefault("ToEmail"), to, StringComparison.OrdinalIgnoreCase));
                 if (row != null) (r.Subject, r.BodyHtml, r.BodyText) = (Fill(m.Subject, row), Fill(m.BodyHtml, row), Fill(m.BodyText, row));

@@ -1,7 +1,7 @@
 // Stand-in for the outside web services (vendor page, update file, SMS gateway, mail API), all on one loopback listener.
-// Usage: WebServices --port N --data DIR --conn "<main connection string>" [--key K]
+// Usage: WebServices --port N --data DIR --conn "<main connection string>"
 // Any path under /sunu/ (the vendor page, fetched by FrmGirisKart with a plain GET) answers --conn encrypted as
-// PassX's encrypt function does, with --key; without --key, with the key literal FrmGirisKart decrypts with.
+// PassX's encrypt function does, with the key literal FrmGirisKart decrypts with.
 // Any path under /dosyalar/ (the update file) answers the file of that name in DIR, with Content-Length, sent in
 // 64 KiB pieces 20 ms apart (about 3 MB/s) so the download's progress and cancel can be seen; no such file: 404.
 // /smsgw-ws/<op>: SmsGateway.cs; /mailer/..., /attachments/upload, /stand-in/...: MailApi.cs.
@@ -14,7 +14,6 @@ using System.Web;
 var opt = new Dictionary<string, string>();
 for (int i = 0; i + 1 < args.Length; i += 2) opt[args[i].TrimStart('-')] = args[i + 1];
 string dir = Path.GetFullPath(opt.GetValueOrDefault("data", ".")), conn = opt.GetValueOrDefault("conn", "");
-string key = opt.GetValueOrDefault("key", "YOUR_DECRYPTION_KEY");
 Directory.CreateDirectory(dir);
 var listener = new HttpListener();
 listener.Prefixes.Add($"http://127.0.0.1:{opt.GetValueOrDefault("port", "18080")}/");
@@ -37,7 +36,7 @@ void Serve(HttpListenerContext c)
         var form = (c.Request.ContentType ?? "").StartsWith("application/x-www-form-urlencoded")
             ? HttpUtility.ParseQueryString(Encoding.UTF8.GetString(body.ToArray())) : new NameValueCollection();
         Console.WriteLine($"{c.Request.HttpMethod} {c.Request.Url.PathAndQuery}");
-        if (path.StartsWith("/sunu/")) Reply(c, 200, Encrypt(conn, key));
+        if (path.StartsWith("/sunu/")) Reply(c, 200, Encrypt(conn, "YOUR_DECRYPTION_KEY"));
         else if (path.StartsWith("/dosyalar/")) SendFile(c, Path.Combine(dir, Path.GetFileName(path)));
         else if (path.StartsWith("/smsgw-ws/")) Reply(c, 200, SmsGateway.Handle(dir, path[10..], Encoding.UTF8.GetString(body.ToArray())));
         else { var (code, text) = MailApi.Handle(dir, path, q, form, body.ToArray()); Reply(c, code, text); }
