@@ -29,7 +29,7 @@ namespace SpiceLogic.WinHTMLEditor.WinForm
         public ToolStrip Toolbar2 { get; } = new ToolStrip { Dock = DockStyle.Top };
         public ToolStrip ToolbarFooter { get; } = new ToolStrip { Dock = DockStyle.Bottom };
         public EditorContent Content { get; }
-        public ToolbarItemOverrider ToolbarItemOverrider { get; }
+        public ToolbarItemOverrider ToolbarItemOverrider { get; } = new ToolbarItemOverrider();
         public EditorOptions Options { get; } = new EditorOptions();
         public SpellCheckOptions SpellCheckOptions { get; } = new SpellCheckOptions();
 
@@ -45,7 +45,6 @@ namespace SpiceLogic.WinHTMLEditor.WinForm
         public WinFormHtmlEditor()
         {
             Content = new EditorContent(editor);
-            ToolbarItemOverrider = new ToolbarItemOverrider(Content);
             Toolbar1.Items.Add(ToolbarItemOverrider.ToolbarItems.Image);
             Controls.Add(editor);
             Controls.Add(Toolbar2);
@@ -61,11 +60,9 @@ namespace SpiceLogic.WinHTMLEditor.WinForm
             set => editor.Text = value ?? "";
         }
 
-        /// <summary>The whole document; setting it keeps what stands inside its body tag.</summary>
+        /// <summary>The whole document (the designer sets it); keeps what stands inside its body tag.</summary>
         public string DocumentHtml
         {
-            get => "<html><head><title>" + WebUtility.HtmlEncode(DocumentTitle) + "</title></head><body"
-                + (string.IsNullOrEmpty(BodyStyle) ? "" : " style=\"" + BodyStyle + "\"") + ">" + BodyHtml + "</body></html>";
             set
             {
                 Match m = Regex.Match(value ?? "", @"<body[^>]*>(.*)</body>", RegexOptions.IgnoreCase | RegexOptions.Singleline);
@@ -108,24 +105,13 @@ namespace SpiceLogic.WinHTMLEditor.WinForm
 
     public class ToolbarItemOverrider
     {
-        public ToolbarItems ToolbarItems { get; }
-        internal ToolbarItemOverrider(EditorContent content) { ToolbarItems = new ToolbarItems(content); }
+        public ToolbarItems ToolbarItems { get; } = new ToolbarItems();
     }
 
     public class ToolbarItems
     {
-        /// <summary>The tool bar's image button: puts an img tag for a picked file at the caret.</summary>
+        /// <summary>The tool bar's image button (the program hides it and adds images itself).</summary>
         public ToolStripButton Image { get; } = new ToolStripButton("Resim");
-
-        internal ToolbarItems(EditorContent content)
-        {
-            Image.Click += (s, e) =>
-            {
-                using (var fd = new OpenFileDialog { Filter = "Image Files|*.jpg;*.jpeg;*.png;*.gif" })
-                    if (fd.ShowDialog() == DialogResult.OK)
-                        content.InsertHtml("<img src=\"" + new Uri(fd.FileName).AbsoluteUri + "\">", false);
-            };
-        }
     }
 
     public class EditorOptions
