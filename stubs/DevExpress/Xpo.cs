@@ -19,10 +19,8 @@ namespace DevExpress.Xpo.Metadata
 {
     public class XPMemberInfo
     {
-        internal XPMemberInfo(string name, Type type, bool key) { Name = name; MemberType = type; IsKey = key; }
+        internal XPMemberInfo(string name) { Name = name; }
         public string Name { get; }
-        public Type MemberType { get; }
-        public bool IsKey { get; }
     }
 
     public class XPClassInfo
@@ -32,7 +30,7 @@ namespace DevExpress.Xpo.Metadata
         public string TableName { get; }
         public XPMemberInfo CreateMember(string name, Type type, params Attribute[] attributes)
         {
-            var m = new XPMemberInfo(name, type, attributes.Any(a => a is KeyAttribute));
+            var m = new XPMemberInfo(name);
             Members.Add(m);
             return m;
         }
@@ -55,7 +53,7 @@ namespace DevExpress.Xpo
     public class NonPersistentAttribute : Attribute { }
 
     [AttributeUsage(AttributeTargets.Class)]
-    public class OptimisticLockingAttribute : Attribute { public OptimisticLockingAttribute(bool enabled) { Enabled = enabled; } public bool Enabled { get; } }
+    public class OptimisticLockingAttribute : Attribute { public OptimisticLockingAttribute(bool enabled) { } }
 
     [AttributeUsage(AttributeTargets.Property | AttributeTargets.Field)]
     public class KeyAttribute : Attribute { }
@@ -80,9 +78,7 @@ namespace DevExpress.Xpo
 
     public class XPBaseObject
     {
-        public XPBaseObject(UnitOfWork session, XPClassInfo classInfo) { Session = session; ClassInfo = classInfo; }
-        public UnitOfWork Session { get; }
-        public XPClassInfo ClassInfo { get; }
+        public XPBaseObject(UnitOfWork session, XPClassInfo classInfo) { }
     }
 
     // Reads the class's columns from its table, narrowed by FixedFilterCriteria, when a grid asks for the list.

@@ -214,7 +214,7 @@ namespace DevExpress.XtraEditors
         {
             var e = new CloseUpEventArgs(Text);
             CloseUp?.Invoke(this, e);
-            if (e.AcceptValue) Text = Convert.ToString(e.Value);
+            Text = Convert.ToString(e.Value);
         }
 
         // Shows content in a borderless window under the editor; it closes when it loses focus, then CloseUp runs.

@@ -194,9 +194,7 @@ namespace DevExpress.XtraGrid.Views.Base
 
     public class CellValueChangedEventArgs : EventArgs
     {
-        public CellValueChangedEventArgs(int rowHandle, GridColumn column, object value) { RowHandle = rowHandle; Column = column; Value = value; }
-        public int RowHandle { get; }
-        public GridColumn Column { get; }
+        public CellValueChangedEventArgs(object value) { Value = value; }
         public object Value { get; }
     }
     public delegate void CellValueChangedEventHandler(object sender, CellValueChangedEventArgs e);
@@ -340,7 +338,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         public Form CustomizationForm => customization;
 
         public event CellValueChangedEventHandler CellValueChanging;
-        public event CellValueChangedEventHandler CellValueChanged;
         public event EventHandler ColumnPositionChanged;
         public event MouseEventHandler MouseDown;
 
@@ -462,7 +459,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             var row = GetRow(rowHandle);
             if (row == null) return;
-            var col = Columns[fieldName];
             var pd = Field(fieldName);
             populating = true;
             try
@@ -484,7 +480,6 @@ namespace DevExpress.XtraGrid.Views.Grid
             }
             finally { populating = false; }
             ShowRow(rowHandle);
-            CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(rowHandle, col, value));
         }
 
         public int FocusedRowHandle
@@ -549,7 +544,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             object v = r.Cells[columnIndex].Value;
             if (col.ColumnEdit is RepositoryItemCheckEdit ce) v = v is true ? ce.ValueChecked : ce.ValueUnchecked;
             focused = h;
-            CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(h, col, v));
+            CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(v));
             try { SetRowCellValue(h, col.FieldName, v); }
             catch (Exception e) when (e is FormatException || e is InvalidCastException || e is OverflowException) { ShowRow(h); }
         }
