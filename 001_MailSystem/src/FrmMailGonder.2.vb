@@ -149,7 +149,8 @@ Partial Public Class FrmMailGonder
                 byt = (New IO.FileInfo(resim).Length / 1024)
                 rw("Boyut") = Math.Round(byt, 0)
                 ' The substring keeps the path separator, and Mid from position 2 drops it and caps the
-                ' name at 100 characters. For example, "C:\docs\rapor.pdf" gives "rapor.pdf".
+                ' name at 100 characters. For example, "docs" + the platform's path separator + "rapor.pdf"
+                ' gives "rapor.pdf".
                 rw("DosyaAd") = Mid(resim.Substring(resim.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100)
 
                 ' Only the listed Turkish letters are replaced in the FTP name; other uppercase

@@ -321,7 +321,8 @@ Partial Public Class FrmMailGonder
                 Dim img As String
                 dFileSize = _FileInfo.Length / 1024
                 ' The file name is the text after the last path separator, cut to 100 characters and
-                ' passed through FcMailDuzelt. For example, "C:\img\logo.png" gives "logo.png".
+                ' passed through FcMailDuzelt. For example, "img" + the platform's path separator + "logo.png"
+                ' gives "logo.png".
                 ' The same name is used for both the FTP path and the web URL, so they must stay
                 ' equal.
                 FTPFilename = FcMailDuzelt(Mid(strFileName.Substring(strFileName.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100))

@@ -82,9 +82,9 @@ Namespace Global.Araclar
             Return ds
         End Function
 
-        Public Function ExecuteNonQuery(tip As CommandType, sql As String, Optional prm() As Parameters = Nothing) As Integer
+        Public Function ExecuteNonQuery(tip As CommandType, sql As String) As Integer
             Using cn As DbConnection = BaglantiAc()
-                Return Komut(cn, tip, sql, prm).ExecuteNonQuery()
+                Return Komut(cn, tip, sql, Nothing).ExecuteNonQuery()
             End Using
         End Function
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' DBHelper's calls on the UYS database: S_CONNECTIONEXC and S_PROVIDEREXC, set before New.
+''' DBHelper's calls on the UYS database: S_CONNECTIONEXC and S_PROVIDEREXC, set before the first call.
 ''' </summary>
 Public Class DbHelperExt
     Inherits Araclar.DBHelper
