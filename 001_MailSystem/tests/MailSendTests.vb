@@ -8,7 +8,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 ' and FTP stand-ins (FTP files land in $DATA/ftp/<key>, the API's state is $DATA/web/mail.json).
 Public Class MailSendTests
     Private Shared ReadOnly Data As String = Environment.GetEnvironmentVariable("DATA")
-    Private Shared ReadOnly Web As String = "http://127.0.0.1:" & Environment.GetEnvironmentVariable("WEB_PORT")
     Private Key As String
 
     ' Logs in, points the account's FTP settings at the stand-in (folder = key, web page

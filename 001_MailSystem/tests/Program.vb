@@ -5,10 +5,12 @@ Imports DevExpress.XtraGrid.Columns
 ' The program as its user meets it, against the stand-ins test.sh starts: the database, an
 ' account of the test's own, the licence file and the login form.
 Public Module Program
-    Public ReadOnly MainConn As String = "Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("SQL_PORT"), "14330") & ";Initial Catalog=MailSystem;User ID=sa;Password=sa"
+    Public ReadOnly MainConn As String = Environment.GetEnvironmentVariable("MAIN_CONN")
     Public ReadOnly Ini As String = Path.Combine(Application.StartupPath, "TurboSMTP.ini")
 
     Public ReadOnly UysConn As String = MainConn.Replace("MailSystem", "UyeKayitDB")
+    ' The web services stand-in.
+    Public ReadOnly Web As String = "http://127.0.0.1:" & Environment.GetEnvironmentVariable("WEB_PORT")
 
     ' Runs SQL on the program's database with @p0, @p1... bound to values; returns what it selects.
     Public Function Db(sql As String, ParamArray values() As Object) As DataTable

@@ -27,11 +27,10 @@ Public Class UysTests
     ' A mail sent through the mail API (it bounces from an address ending in .invalid); the
     ' recipients given as unsubscribe then unsubscribe from it.
     Sub Send(key As String, address As String, ParamArray unsubscribe As String())
-        Dim api = "http://127.0.0.1:" & Environment.GetEnvironmentVariable("WEB_PORT")
         Using wc As New WebClient()
-            wc.UploadValues(api & "/mailer/send", New Specialized.NameValueCollection From {{"api_key", key}, {"to", address}, {"subject", "s"}})
+            wc.UploadValues(Web & "/mailer/send", New Specialized.NameValueCollection From {{"api_key", key}, {"to", address}, {"subject", "s"}})
             For Each a In unsubscribe
-                wc.DownloadString(api & "/stand-in/unsubscribe?to=" & a)
+                wc.DownloadString(Web & "/stand-in/unsubscribe?to=" & a)
             Next
         End Using
     End Sub

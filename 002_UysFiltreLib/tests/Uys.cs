@@ -13,8 +13,7 @@ namespace UysFiltreLib.Tests
     // The membership database of the SQL stand-in that test.sh starts, and a way to write rows.
     static class Uys
     {
-        public static readonly string Conn = "Data Source=127.0.0.1," +
-            (Environment.GetEnvironmentVariable("SQL_PORT") ?? "14330") + ";Initial Catalog=UyeKayitDB;User ID=sa;Password=sa";
+        public static readonly string Conn = Environment.GetEnvironmentVariable("MAIN_CONN").Replace("Initial Catalog=MailSystem", "Initial Catalog=UyeKayitDB");
 
         static Uys() { Variables.ConnectionString = Conn; }
 
