@@ -39,12 +39,6 @@ Public Class MailSendTests
         b.PerformClick()
     End Sub
 
-    ' Clicks the button cell of a grid column in a row (the grid stand-in then raises ButtonClick).
-    Private Shared Sub ClickCell(frm As Form, grid As String, column As String, row As Integer)
-        Dim g = Ctl(Of GridControl)(frm, grid).Controls.OfType(Of DataGridView)().First()
-        g.GetType().GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(g.Columns(column).Index, row)})
-    End Sub
-
     Private Shared Function Rows(frm As Form, grid As String) As DataTable
         Return CType(Ctl(Of GridControl)(frm, grid).DataSource, DataTable)
     End Function
@@ -107,7 +101,7 @@ Public Class MailSendTests
             Dim files = Rows(frm, "grdDosyalar")
             Assert.Equal("3", files.Rows(0)("Boyut"))
             Assert.Equal("<td><a href=""http://dosya.example/" & Key & "/rapor.pdf"">rapor.pdf</a></td>", files.Rows(0)("LinkYolu"))
-            ClickCell(frm, "grdDosyalar", "GridColumn4", 0)
+            Click(Cell(frm.grdDosyalar, 0, "cmdIptal"))
             Assert.Equal(0, files.Rows.Count)
 
             Using p As New FilePick(TempFile("logo.png", 500))
@@ -217,12 +211,12 @@ Public Class MailSendTests
             Press(frm, "cmdGonderimListesi")
             Assert.Equal("Duyuru", Rows(frm, "grdGonderilmisListe").Rows.Cast(Of DataRow)().Single()("Konu"))
             Using d As New Dialogs()
-                ClickCell(frm, "grdGonderilmisListe", "GridColumn22", 0)
+                Click(Cell(frm.grdGonderilmisListe, 0, "cmdGonderiKontrol"))
                 Assert.Empty(d.Texts)
             End Using
             Dim r = Db("SELECT Durum, Gonderilen, Teslim, Hatali, Acilan, LinkTiklanan, Beklemede FROM TblMail_Gonderiler WHERE KayitID = @p0", kayit).Rows(0)
             Assert.Equal({"complete", 3, 2, 1, 3, 1, 0}, r.ItemArray)
-            ClickCell(frm, "grdGonderilmisListe", "GridColumn11", 0)
+            Click(Cell(frm.grdGonderilmisListe, 0, "cmdMailGetir"))
             Assert.Equal("Duyuru", Ctl(Of Control)(frm, "txtMailKonu").Text)
             Assert.Equal("<p>Merhaba</p>", frm.txtMailHTML.BodyHtml)
             Assert.Equal("rapor.pdf", Rows(frm, "grdDosyalar").Rows.Cast(Of DataRow)().Single()("DosyaAd"))
@@ -247,7 +241,7 @@ Public Class MailSendTests
             Dim red = Function() Db("SELECT BouncedMail, BouncedDurum FROM TblMail_RedLine WHERE ApiKey = @p0 ORDER BY MailDurumID", Key).Rows.Cast(Of DataRow)().Select(Function(x) x(0) & " " & x(1)).ToArray()
             Assert.Equal({"eski@z.com KaraListe", "dnsproblem@y.invalid DNSProblem", "spam@y.invalid Spam"}, red())
             Using d As New Dialogs("Yes")
-                ClickCell(frm, "grdDetayliHataliMailList", "GridColumn51", 0)
+                Click(Cell(frm.grdDetayliHataliMailList, 0, "cmd2SeviyeSil"))
             End Using
             Assert.Equal({"dnsproblem@y.invalid DNSProblem", "spam@y.invalid Spam"}, red())
         Finally

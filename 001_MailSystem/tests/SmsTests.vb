@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 
@@ -38,13 +37,6 @@ Public Class SmsTests
             View(frm, "grdSmsGrup").SetRowCellValue(g, "Secim", 1)
         Next
         Ctl(Of Button)(frm, "cmdSMSGonder").PerformClick()
-    End Sub
-
-    ' Presses a grid row's button cell as a click on it does.
-    Shared Sub ClickCell(frm As Form, grid As String, row As Integer, column As String)
-        Dim g = Ctl(Of GridControl)(frm, grid).Controls.OfType(Of DataGridView)().First()
-        Dim m = GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        m.Invoke(g, {New DataGridViewCellEventArgs(g.Columns(column).Index, row)})
     End Sub
 
     <Fact>
@@ -163,9 +155,9 @@ Public Class SmsTests
             Dim v = View(frm, "grdList")
             Assert.Equal(2, v.RowCount)
             Assert.Equal({"GÖNDERİLDİ", "BEKLEMEDE"}, {v.GetRowCellValue(0, "SMSDURUM"), v.GetRowCellValue(1, "SMSDURUM")})
-            ClickCell(frm, "grdList", 1, "GridColumn1")
+            Click(Cell(frm.grdList, 1, "cmdIleriTarihMesajIptal"))
             Assert.Equal("İptal işlemi başarı ile gerçekleştirilmiştir.2 Adet Kontürünüz geri yüklenmiştir.", d.Texts(5))
-            ClickCell(frm, "grdList", 0, "GridColumn4")
+            Click(Cell(frm.grdList, 0, "cmdSmsDetayDurum"))
             Dim detay = CType(Ctl(Of GridControl)(frm, "grdMesajDetay").DataSource, DataTable)
             Assert.Equal({"5551110001 BASARILI", "5551110002 BASARILI"}, detay.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)))
             frm.Close()
