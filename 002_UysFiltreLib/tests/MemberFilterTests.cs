@@ -9,17 +9,8 @@ using Xunit;
 
 namespace UysFiltreLib.Tests
 {
-    public class MemberFilterTests : IDisposable
+    public class MemberFilterTests : UysTest
     {
-        readonly int d = Uys.NewId();
-        public MemberFilterTests() { Variables.DernekId = d; }
-        public void Dispose() { Variables.DernekId = -1; }
-
-        void Member(string ad, string soyad, int durum, int no, DateTime tarih, decimal bakiye, int sms, string firma, string mail = null) =>
-            Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, UyeDurumID, UyeNo, UyelikTarih, UBakiye, ChSms, EMailAdres, FirmaID) " +
-                "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, (SELECT FirmaID FROM M_FirmaKart WHERE DernekID = @p0 AND FirmaAd = @p9))",
-                d, ad, soyad, durum, no, tarih, bakiye, sms, mail, firma);
-
         static string[] Names(GridView view) => Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Isim")).OrderBy(x => x).ToArray();
 
         [Fact]
@@ -27,7 +18,7 @@ namespace UysFiltreLib.Tests
         {
             string tag = "Qz" + d;
             Uys.Run("INSERT INTO P_UyeDurum (UyeDurumID, UyeDurumAd) VALUES (@p0, @p1)", d, "Aktif " + d);
-            foreach (var firma in new[] { "Acme", "Zeta" }) Uys.Run("INSERT INTO M_FirmaKart (DernekID, KartTipi, IsDeleted, FirmaAd) VALUES (@p0, 1, 0, @p1)", d, firma);
+            foreach (var firma in new[] { "Acme", "Zeta" }) Firm(firma);
             var day = new DateTime(2020, 6, 1);
             Member("Ali", tag, d, 5, day, 50, 1, "Acme");
             // Each of these fails one criterion only: name, status, number, date, debt, flag, quick search, firm.
@@ -89,7 +80,7 @@ namespace UysFiltreLib.Tests
         public void ColumnChooserAddsAFieldAndTheFilterRowNarrowsTheList()
         {
             foreach (var (ad, meslek) in new[] { ("Ayse", "Mimar"), ("Can", "Avukat") })
-                Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, Meslek) VALUES (@p0, @p1, 'Uye', @p2)", d, ad, meslek);
+                Member(ad, meslek: meslek);
             using (new Dialogs())
             using (var filter = new FrmFltUyeFiltre())
             {

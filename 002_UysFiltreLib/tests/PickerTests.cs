@@ -11,18 +11,8 @@ using Xunit;
 namespace UysFiltreLib.Tests
 {
     // The sector, category and firm pickers as the member filter opens them; each narrows the members.
-    public class PickerTests : IDisposable
+    public class PickerTests : UysTest
     {
-        readonly int d = Uys.NewId();
-        public PickerTests() { Variables.DernekId = d; }
-        public void Dispose() { Variables.DernekId = -1; }
-
-        void Member(string ad, string kategori = null, string firma = null) =>
-            Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, Kategori, FirmaID) VALUES (@p0, @p1, 'Uye', @p2, (SELECT FirmaID FROM M_FirmaKart WHERE DernekID = @p0 AND FirmaAd = @p3))", d, ad, kategori, firma);
-
-        void Firm(string ad, string sektorler = null) =>
-            Uys.Run("INSERT INTO M_FirmaKart (DernekID, KartTipi, IsDeleted, FirmaAd, SektorKodlar) VALUES (@p0, 1, 0, @p1, @p2)", d, ad, sektorler);
-
         static string[] Members(FrmFltUyeFiltre filter)
         {
             Uys.Bar(filter, "Arabul");
@@ -67,8 +57,8 @@ namespace UysFiltreLib.Tests
             string a = (d % 900 + 100).ToString(), b = a + "0001";
             foreach (var (kod, ad) in new[] { (a, "Sanayi " + d), (b, "Maden " + d) })
                 Uys.Run("INSERT INTO P_TreeGrup (TabloAd, DernekID, GrupKod, GrupAd, SiraId) VALUES ('UYE_KART', 1, @p0, @p1, 1)", kod, ad);
-            Member("Bir", "A" + a + ";");
-            Member("Iki", "A" + a + ";A" + b + ";");
+            Member("Bir", kategori: "A" + a + ";");
+            Member("Iki", kategori: "A" + a + ";A" + b + ";");
             Member("Yok");
             using (var dialogs = new Dialogs())
             using (var filter = new FrmFltUyeFiltre())

@@ -52,6 +52,24 @@ namespace UysFiltreLib.Tests
         public static int NewId() => new Random().Next(100000, 999999);
     }
 
+    // A test with an association of its own (Variables.DernekId while it runs) and its firms and members.
+    public abstract class UysTest : IDisposable
+    {
+        protected readonly int d = Uys.NewId();
+        protected UysTest() { Variables.DernekId = d; }
+        public void Dispose() { Variables.DernekId = -1; }
+
+        protected void Firm(string ad, string sektorler = null) =>
+            Uys.Run("INSERT INTO M_FirmaKart (DernekID, KartTipi, IsDeleted, FirmaAd, SektorKodlar) VALUES (@p0, 1, 0, @p1, @p2)", d, ad, sektorler);
+
+        // firma names a firm of the association.
+        protected void Member(string ad, string soyad = "Uye", int? durum = null, int? no = null, DateTime? tarih = null, decimal? bakiye = null,
+            int? sms = null, string firma = null, string mail = null, string kategori = null, string meslek = null) =>
+            Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, UyeDurumID, UyeNo, UyelikTarih, UBakiye, ChSms, EMailAdres, Kategori, Meslek, FirmaID) " +
+                "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, (SELECT FirmaID FROM M_FirmaKart WHERE DernekID = @p0 AND FirmaAd = @p11))",
+                d, ad, soyad, durum, no, tarih, bakiye, sms, mail, kategori, meslek, firma);
+    }
+
     // Acts on the forms that open modally while a test runs: each Step gets the newest open form
     // of its type and does what a user would; message boxes' texts are recorded and answered OK.
     sealed class Dialogs : IDisposable
