@@ -11,8 +11,6 @@ namespace UysFiltreLib.Tests
 {
     public class MemberFilterTests : UysTest
     {
-        static string[] Names(GridView view) => Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Isim")).OrderBy(x => x).ToArray();
-
         [Fact]
         public void EachCriterionNarrowsTheMembers()
         {
@@ -47,7 +45,7 @@ namespace UysFiltreLib.Tests
                 Uys.All<ToolStrip>(filter).SelectMany(s => s.Items.OfType<ToolStripControlHost>()).First().Control.Text = tag;
                 Uys.Bar(filter, "Arabul");
                 var view = (GridView)Uys.Find<GridControl>(filter, "gridUyeListe").MainView;
-                Assert.Equal(new[] { "Ali " + tag }, Names(view));
+                Assert.Equal(new[] { "Ali " + tag }, Uys.Column(view, "Isim").OrderBy(x => x));
             }
         }
 
@@ -61,9 +59,7 @@ namespace UysFiltreLib.Tests
             {
                 filter.Show();
                 Uys.Bar(filter, "Arabul");
-                var grid = Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First();
-                var secim = grid.Columns.OfType<DataGridViewCheckBoxColumn>().First().Index;
-                grid.Rows.Cast<DataGridViewRow>().First(r => r.Cells.Cast<DataGridViewCell>().Any(c => "Tan".Equals(c.Value))).Cells[secim].Value = true;
+                Uys.Check(Uys.Row(Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First(), "Tan"));
                 Assert.Equal(new[] { "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres));
                 Uys.Find<SimpleButton>(filter, "CmdTumunuSec").PerformClick();
                 Assert.Equal(new[] { "ayse@uye.com", "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres).OrderBy(x => x));
@@ -91,12 +87,11 @@ namespace UysFiltreLib.Tests
                 var chooser = view.CustomizationForm.Controls.OfType<CheckedListBox>().First();
                 chooser.SetItemChecked(chooser.Items.Cast<GridColumn>().ToList().FindIndex(c => c.FieldName == "Meslek"), true);
                 Uys.Bar(filter, "Yinele");
-                Assert.Equal(new[] { "Avukat", "Mimar" }, Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Meslek")).OrderBy(x => x));
-                var grid = Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First();
-                grid.Rows.Cast<DataGridViewRow>().First(r => r.Cells.Cast<DataGridViewCell>().Any(c => "Ayse".Equals(c.Value))).Cells[0].Value = true;
+                Assert.Equal(new[] { "Avukat", "Mimar" }, Uys.Column(view, "Meslek").OrderBy(x => x));
+                Uys.Check(Uys.Row(Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First(), "Ayse"));
                 Uys.Find<SimpleButton>(filter, "CmdGridFiltre").PerformClick();
                 Uys.All<TextBox>(Uys.Find<GridControl>(filter, "gridUyeListe")).First().Text = "1";
-                Assert.Equal(new[] { "Ayse" }, Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Ad")));
+                Assert.Equal(new[] { "Ayse" }, Uys.Column(view, "Ad"));
             }
         }
     }

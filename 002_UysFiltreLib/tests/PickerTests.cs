@@ -17,7 +17,7 @@ namespace UysFiltreLib.Tests
         {
             Uys.Bar(filter, "Arabul");
             var view = (GridView)Uys.Find<GridControl>(filter, "gridUyeListe").MainView;
-            return Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Ad")).OrderBy(x => x).ToArray();
+            return Uys.Column(view, "Ad").OrderBy(x => x).ToArray();
         }
 
         [Fact]
@@ -99,11 +99,11 @@ namespace UysFiltreLib.Tests
                 var arama = (ButtonEdit)Uys.All<ToolStrip>(popup).SelectMany(s => s.Items.OfType<ToolStripControlHost>()).First().Control;
                 arama.Text = "Be";
                 arama.PerformClick(arama.Properties.Buttons[0]);
-                grid.Rows[0].Cells[grid.Columns.OfType<DataGridViewCheckBoxColumn>().First().Index].Value = true;
+                Uys.Check(grid.Rows[0]);
                 arama.Text = "Alfa";
                 arama.PerformClick(arama.Properties.Buttons[0]);
                 Assert.Equal(2, grid.Rows.Count);
-                grid.Rows[0].Cells[grid.Columns.OfType<DataGridViewCheckBoxColumn>().First().Index].Value = true;
+                Uys.Check(grid.Rows[0]);
                 popup.FindForm().Close();
                 Assert.Equal("Beta;Alfa;", firmalar.Text);
                 Assert.Equal(new[] { "Birinci", "Ikinci" }, Members(filter));

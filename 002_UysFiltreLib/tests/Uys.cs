@@ -4,6 +4,7 @@ using System.Data.SqlClient;
 using System.Linq;
 using System.Reflection;
 using System.Windows.Forms;
+using DevExpress.XtraGrid.Views.Grid;
 using Xunit;
 
 [assembly: CollectionBehavior(DisableTestParallelization = true)]
@@ -45,6 +46,18 @@ namespace UysFiltreLib.Tests
             tree.SelectedNode = Nodes(tree.Nodes).First(n => n.Text.Trim() == text);
             typeof(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(tree, new object[] { new KeyEventArgs(Keys.Space) });
         }
+
+        // The first row of the grid that holds this text.
+        public static DataGridViewRow Row(DataGridView grid, string text) =>
+            grid.Rows.Cast<DataGridViewRow>().First(r => r.Cells.Cast<DataGridViewCell>().Any(c => text.Equals(c.Value)));
+
+        // Ticks the row's check box, as a user clicks it.
+        public static void Check(DataGridViewRow row) =>
+            row.Cells[row.DataGridView.Columns.OfType<DataGridViewCheckBoxColumn>().First().Index].Value = true;
+
+        // The values of a field in the rows the view shows, in their order.
+        public static string[] Column(GridView view, string field) =>
+            Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, field)).ToArray();
 
         public static IEnumerable<TreeNode> Nodes(TreeNodeCollection level) => level.Cast<TreeNode>().SelectMany(n => new[] { n }.Concat(Nodes(n.Nodes)));
 

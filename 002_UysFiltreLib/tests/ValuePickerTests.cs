@@ -20,7 +20,7 @@ namespace UysFiltreLib.Tests
                 dialogs.Step<FrmSecim_GrupBy>(picker =>
                 {
                     var view = (GridView)Uys.Find<GridControl>(picker, "gridControl1").MainView;
-                    var values = Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "AlanAd")).ToList();
+                    var values = Uys.Column(view, "AlanAd").ToList();
                     Assert.Equal(new[] { "Avukat", "Doktor", "Mimar" }, values);
                     view.SetRowCellValue(values.IndexOf("Mimar"), "Secim", true);
                     view.SetRowCellValue(values.IndexOf("Avukat"), "Secim", true);
