@@ -1,13 +1,9 @@
 Imports System.Reflection
-Imports System.Text
 Imports DevExpress.XtraCharts
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Views.Grid
 
 ' The bulk mail window's files, sending, sent list, bad addresses and chart, against the mail API
 ' and FTP stand-ins (FTP files land in $DATA/ftp/<key>, the API's state is $DATA/web/mail.json).
 Public Class MailSendTests
-    Private Shared ReadOnly Data As String = Environment.GetEnvironmentVariable("DATA")
     Private Key As String
 
     ' Logs in, points the account's FTP settings at the stand-in (folder = key, web page
@@ -24,8 +20,7 @@ Public Class MailSendTests
         For Each f In Application.OpenForms.OfType(Of FrmMailGonder)().ToArray()
             f.Close() ' a window left open by another test would show that test's account
         Next
-        Ctl(Of Button)(Application.OpenForms.OfType(Of FrmAnaMenu)().Last(), "cmdTopluMail").PerformClick()
-        Return Application.OpenForms.OfType(Of FrmMailGonder)().Single()
+        Return Menu(Of FrmMailGonder)("cmdTopluMail")
     End Function
 
     ' Brings the control's tab pages to the front (a hidden button does not click) and clicks it.
@@ -39,24 +34,11 @@ Public Class MailSendTests
         b.PerformClick()
     End Sub
 
-    Private Shared Function Rows(frm As Form, grid As String) As DataTable
-        Return CType(Ctl(Of GridControl)(frm, grid).DataSource, DataTable)
-    End Function
-
     Private Shared Function TempFile(name As String, size As Integer) As String
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), name)
         Directory.CreateDirectory(Path.GetDirectoryName(file))
         IO.File.WriteAllBytes(file, Enumerable.Range(0, size).Select(Function(i) CByte(i Mod 251)).ToArray())
         Return file
-    End Function
-
-    ' Calls the mail API stand-in as the account (form values in name/value pairs).
-    Private Function Api(path As String, ParamArray pairs() As String) As String
-        Dim v As New Specialized.NameValueCollection From {{"api_key", Key}}
-        For i = 0 To pairs.Length - 2 Step 2
-            v.Add(pairs(i), pairs(i + 1))
-        Next
-        Return Encoding.UTF8.GetString(New Net.WebClient().UploadValues(Web & path, v))
     End Function
 
     ' The account's mails as the API stand-in recorded them.
@@ -132,8 +114,8 @@ Public Class MailSendTests
     Private Function OpenWithPool(ParamArray setup() As String) As FrmMailGonder
         Dim frm = Open(setup.Concat({"INSERT INTO TblMail_RedLine (ApiKey, BouncedMail, BouncedDurum) VALUES (@p0, 'kara@x.com', 'KaraListe')",
             "INSERT INTO TblMail_MailList (ApiKey, GrupAd, EMailAdres, AdSoyad) VALUES (@p0, 'G1', 'ali@x.com', 'Ali'), (@p0, 'G1', 'gone@y.invalid', 'Eski'), (@p0, 'G1', 'kara@x.com', 'Kara'), (@p0, 'G2', 'ali@x.com', 'Ali'), (@p0, 'G2', 'veli@x.com', 'Veli')"}).ToArray())
-        Api("/mailer/send", "to", "gone@y.invalid", "subject", "Eski")
-        Dim groups = CType(Ctl(Of GridControl)(frm, "grdMailGrup").MainView, GridView)
+        Api(Key, "/mailer/send", "to", "gone@y.invalid", "subject", "Eski")
+        Dim groups = View(frm, "grdMailGrup")
         For h = 0 To groups.RowCount - 1
             groups.SetRowCellValue(h, "Secim", 1)
         Next
@@ -141,19 +123,25 @@ Public Class MailSendTests
         Return frm
     End Function
 
+    ' Attaches rapor.pdf, types the subject "Duyuru" and the body and sends, answering Yes; returns
+    ' the message texts.
+    Private Shared Function Send(frm As FrmMailGonder, body As String) As List(Of String)
+        Using p As New FilePick(TempFile("rapor.pdf", 2000))
+            Press(frm, "cmdDosyaEkle")
+        End Using
+        Ctl(Of Control)(frm, "txtMailKonu").Text = "Duyuru"
+        frm.txtMailHTML.BodyHtml = body
+        Using d As New Dialogs("Yes")
+            Press(frm, "cmdSendMail")
+            Return d.Texts
+        End Using
+    End Function
+
     <Fact>
     Public Sub MailGoesOnceToEachUnsuppressedAddressFilledAndWithFilesAndIsLogged()
         Dim frm = OpenWithPool()
         Try
-            Using p As New FilePick(TempFile("rapor.pdf", 2000))
-                Press(frm, "cmdDosyaEkle")
-            End Using
-            Ctl(Of Control)(frm, "txtMailKonu").Text = "Duyuru"
-            frm.txtMailHTML.BodyHtml = "<p>Merhaba {AdSoyad}</p>"
-            Using d As New Dialogs("Yes")
-                Press(frm, "cmdSendMail")
-                Assert.Equal({"2. Adet Mail Göndermek İstediğinize Emin misiniz?", "Mail Başarı İle Gönderilmiştir. Durum Raporundan Kontrol Edebilirsiniz."}, d.Texts)
-            End Using
+            Assert.Equal({"2. Adet Mail Göndermek İstediğinize Emin misiniz?", "Mail Başarı İle Gönderilmiştir. Durum Raporundan Kontrol Edebilirsiniz."}, Send(frm, "<p>Merhaba {AdSoyad}</p>"))
             Dim acc = Mails()
             Dim mail = acc("mails")(1)
             Assert.Equal({"ali@x.com", "veli@x.com"}, CType(mail("recipients"), Object()).Select(Function(r) r("to")))
@@ -183,14 +171,7 @@ Public Class MailSendTests
         End Try
         frm = OpenWithPool("UPDATE TblMail_Kullanici SET DosyaCalismaTip = 0 WHERE ApiKey = @p0")
         Try
-            Using p As New FilePick(TempFile("rapor.pdf", 2000))
-                Press(frm, "cmdDosyaEkle")
-            End Using
-            Ctl(Of Control)(frm, "txtMailKonu").Text = "Duyuru"
-            frm.txtMailHTML.BodyHtml = "<p>Merhaba</p>"
-            Using d As New Dialogs("Yes")
-                Press(frm, "cmdSendMail")
-            End Using
+            Send(frm, "<p>Merhaba</p>")
             Dim mail = Mails()("mails")(1)
             Assert.Equal("<table><tr> <td><a href=""http://dosya.example/" & Key & "/rapor.pdf"">rapor.pdf</a></td> </tr></table><br><p>Merhaba</p>", mail("bodyHtml"))
             Assert.Empty(mail("attachments"))
@@ -202,7 +183,7 @@ Public Class MailSendTests
     Public Sub SentMailGetsItsStatusSavedAndLoadsBackWithItsFiles()
         Dim frm = Open()
         Try
-            Dim id = Api("/mailer/send", "to", "ali@x.com;veli@x.com;yok@y.invalid", "subject", "Duyuru")
+            Dim id = Api(Key, "/mailer/send", "to", "ali@x.com;veli@x.com;yok@y.invalid", "subject", "Duyuru")
             For Each hit In {"open?to=ali@x.com", "open?to=veli@x.com", "click?to=ali@x.com"}
                 Call New Net.WebClient().DownloadString(Web & "/stand-in/" & hit)
             Next
@@ -229,7 +210,7 @@ Public Class MailSendTests
     Public Sub BadAddressListsDeliveryLogRedLineRefreshAndTakeBack()
         Dim frm = Open("INSERT INTO TblMail_RedLine (ApiKey, BouncedMail, BouncedDurum) VALUES (@p0, 'eski@z.com', 'KaraListe'), (@p0, 'eski2@z.com', 'NoMailbox')")
         Try
-            Api("/mailer/send", "to", "dnsproblem@y.invalid;timeout@y.invalid;spam@y.invalid;sikayet@x.com;iptal@x.com", "subject", "Duyuru")
+            Api(Key, "/mailer/send", "to", "dnsproblem@y.invalid;timeout@y.invalid;spam@y.invalid;sikayet@x.com;iptal@x.com", "subject", "Duyuru")
             Call New Net.WebClient().DownloadString(Web & "/stand-in/complain?to=sikayet@x.com")
             Call New Net.WebClient().DownloadString(Web & "/stand-in/unsubscribe?to=iptal@x.com")
             Press(frm, "cmdHataliMailList")

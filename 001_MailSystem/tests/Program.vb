@@ -1,6 +1,8 @@
 Imports System.Data.SqlClient
 Imports System.Reflection
+Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Grid
 
 ' The program as its user meets it, against the stand-ins test.sh starts: the database, an
 ' account of the test's own, the licence file and the login form.
@@ -9,8 +11,9 @@ Public Module Program
     Public ReadOnly Ini As String = Path.Combine(Application.StartupPath, "TurboSMTP.ini")
 
     Public ReadOnly UysConn As String = MainConn.Replace("MailSystem", "UyeKayitDB")
-    ' The web services stand-in.
+    ' The web services stand-in and the stand-ins' data folder.
     Public ReadOnly Web As String = "http://127.0.0.1:" & Environment.GetEnvironmentVariable("WEB_PORT")
+    Public ReadOnly Data As String = Environment.GetEnvironmentVariable("DATA")
 
     ' Runs SQL on the program's database with @p0, @p1... bound to values; returns what it selects.
     Public Function Db(sql As String, ParamArray values() As Object) As DataTable
@@ -37,6 +40,25 @@ Public Module Program
     ' The rows Db selects, each as its values joined with "|".
     Public Function Rows(sql As String, ParamArray values() As Object) As String()
         Return Db(sql, values).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+    End Function
+
+    ' The table a grid of the form shows.
+    Public Function Rows(frm As Form, grid As String) As DataTable
+        Return CType(Ctl(Of GridControl)(frm, grid).DataSource, DataTable)
+    End Function
+
+    ' The main view of a grid of the form.
+    Public Function View(frm As Form, grid As String) As GridView
+        Return CType(Ctl(Of GridControl)(frm, grid).MainView, GridView)
+    End Function
+
+    ' Calls the mail API stand-in as the account (form values in name/value pairs).
+    Public Function Api(key As String, path As String, ParamArray pairs() As String) As String
+        Dim v As New Specialized.NameValueCollection From {{"api_key", key}}
+        For i = 0 To pairs.Length - 2 Step 2
+            v.Add(pairs(i), pairs(i + 1))
+        Next
+        Return Text.Encoding.UTF8.GetString(New Net.WebClient().UploadValues(Web & path, v))
     End Function
 
     Public Function Ctl(Of T As Control)(parent As Control, name As String) As T

@@ -1,9 +1,6 @@
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Views.Grid
-
 ' The SMS jobs against the gateway stand-in, whose state is $DATA/web/sms.json.
 Public Class SmsTests
-    Shared ReadOnly SmsFile As String = Path.Combine(Environment.GetEnvironmentVariable("DATA"), "web", "sms.json")
+    Shared ReadOnly SmsFile As String = Path.Combine(Data, "web", "sms.json")
 
     ' The gateway holds account ka with the given password and credit, titles FIRMA and the saved
     ' default 08501112233, and one message received on 08501112233; no packages.
@@ -25,10 +22,6 @@ Public Class SmsTests
         Dim frm As New FrmSMSGonder
         frm.Show()
         Return frm
-    End Function
-
-    Shared Function View(frm As Form, grid As String) As GridView
-        Return CType(Ctl(Of GridControl)(frm, grid).MainView, GridView)
     End Function
 
     Shared Sub Send(frm As Form, text As String, ParamArray groups As Integer())
@@ -158,7 +151,7 @@ Public Class SmsTests
             Click(Cell(frm.grdList, 1, "cmdIleriTarihMesajIptal"))
             Assert.Equal("İptal işlemi başarı ile gerçekleştirilmiştir.2 Adet Kontürünüz geri yüklenmiştir.", d.Texts(5))
             Click(Cell(frm.grdList, 0, "cmdSmsDetayDurum"))
-            Dim detay = CType(Ctl(Of GridControl)(frm, "grdMesajDetay").DataSource, DataTable)
+            Dim detay = Rows(frm, "grdMesajDetay")
             Assert.Equal({"5551110001 BASARILI", "5551110002 BASARILI"}, detay.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)))
             frm.Close()
         End Using
@@ -173,7 +166,7 @@ Public Class SmsTests
             frm.Show()
             Assert.Equal("08501112233", Ctl(Of DevExpress.XtraEditors.ComboBoxEdit)(frm, "txtSmsDefaultBaslik").EditValue)
             Ctl(Of Button)(frm, "cmdYenile").PerformClick()
-            Dim dt = CType(Ctl(Of GridControl)(frm, "grdGelenMesaj").DataSource, DataTable)
+            Dim dt = Rows(frm, "grdGelenMesaj")
             Assert.Equal({"905321234567", "Toplanti saat 3te"}, {dt.Rows.Cast(Of DataRow)().Single()("CepTelefon"), dt.Rows(0)("Mesaj")})
             Gateway(10, "degisti")
             Ctl(Of Button)(frm, "cmdYenile").PerformClick()

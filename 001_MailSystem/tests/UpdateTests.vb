@@ -1,7 +1,7 @@
 Public Class UpdateTests
     <Fact>
     Public Sub TheUpdateDownloadsWithProgressCancelStopsItAndCompletionEndsTheProgram()
-        IO.File.WriteAllBytes(Path.Combine(Environment.GetEnvironmentVariable("DATA"), "web", "TurboSMTPGuncel.exe"), New Byte(8 * 1024 * 1024) {})
+        IO.File.WriteAllBytes(Path.Combine(Data, "web", "TurboSMTPGuncel.exe"), New Byte(8 * 1024 * 1024) {})
         Dim wait = Sub(done As Func(Of Boolean))
                        Dim deadline = Now.AddSeconds(30)
                        Do Until done() OrElse Now > deadline

@@ -1,5 +1,4 @@
 Imports System.Net
-Imports DevExpress.XtraGrid
 Imports DevExpress.XtraTab
 Imports UysFiltreLib
 
@@ -27,12 +26,10 @@ Public Class UysTests
     ' A mail sent through the mail API (it bounces from an address ending in .invalid); the
     ' recipients given as unsubscribe then unsubscribe from it.
     Sub Send(key As String, address As String, ParamArray unsubscribe As String())
-        Using wc As New WebClient()
-            wc.UploadValues(Web & "/mailer/send", New Specialized.NameValueCollection From {{"api_key", key}, {"to", address}, {"subject", "s"}})
-            For Each a In unsubscribe
-                wc.DownloadString(Web & "/stand-in/unsubscribe?to=" & a)
-            Next
-        End Using
+        Api(key, "/mailer/send", "to", address, "subject", "s")
+        For Each a In unsubscribe
+            Call New WebClient().DownloadString(Web & "/stand-in/unsubscribe?to=" & a)
+        Next
     End Sub
 
     Shared Sub Bar(form As Control, caption As String)
@@ -63,7 +60,7 @@ Public Class UysTests
             Pick(d, "CmdIptal")
             Ctl(Of Button)(frm, "cmdUyeListesi").PerformClick()
         End Using
-        Dim pool = CType(Ctl(Of GridControl)(frm, "grdGonderiMail").DataSource, DataTable)
+        Dim pool = Rows(frm, "grdGonderiMail")
         Assert.Equal({"ayse@uye.com|Ayse Uye"}, pool.Rows.Cast(Of DataRow)().Select(Function(r) r("EMailAdres") & "|" & r("AdSoyad")))
     End Sub
 
@@ -84,7 +81,7 @@ Public Class UysTests
             frm.Show()
             Ctl(Of XtraTabControl)(frm, "TabUYS").SelectedTabPage = Ctl(Of XtraTabPage)(frm, "XtraTabPage1")
             Ctl(Of Button)(frm, "cmdUyeKategorileri").PerformClick()
-            Assert.Contains(grup, CType(Ctl(Of GridControl)(frm, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("GrupAd").ToString()))
+            Assert.Contains(grup, Rows(frm, "GridControl1").Rows.Cast(Of DataRow)().Select(Function(r) r("GrupAd").ToString()))
             Ctl(Of Button)(frm, "cmdMailGruplariOlustur").PerformClick()
             Assert.Equal({"aktif@uye.com;nomailbox." & Sube & "@uye.invalid|Aktif Uye|Firma|Dernek"},
                          Db("SELECT * FROM TblMail_MailList WHERE ApiKey = @p0 AND GrupAd = @p1", key, grup).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r("EMailAdres"), r("AdSoyad"), r("FirmaAd"), r("OzelAlan1"))))
