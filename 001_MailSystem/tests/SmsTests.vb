@@ -1,10 +1,6 @@
-Imports System.Reflection
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Views.Grid
-
 ' The SMS jobs against the gateway stand-in, whose state is $DATA/web/sms.json.
 Public Class SmsTests
-    Shared ReadOnly SmsFile As String = Path.Combine(Environment.GetEnvironmentVariable("DATA"), "web", "sms.json")
+    Shared ReadOnly SmsFile As String = Path.Combine(Data, "web", "sms.json")
 
     ' The gateway holds account ka with the given password and credit, titles FIRMA and the saved
     ' default 08501112233, and one message received on 08501112233; no packages.
@@ -28,23 +24,12 @@ Public Class SmsTests
         Return frm
     End Function
 
-    Shared Function View(frm As Form, grid As String) As GridView
-        Return CType(Ctl(Of GridControl)(frm, grid).MainView, GridView)
-    End Function
-
     Shared Sub Send(frm As Form, text As String, ParamArray groups As Integer())
         Ctl(Of Control)(frm, "txtMesaj").Text = text
         For Each g In groups
             View(frm, "grdSmsGrup").SetRowCellValue(g, "Secim", 1)
         Next
         Ctl(Of Button)(frm, "cmdSMSGonder").PerformClick()
-    End Sub
-
-    ' Presses a grid row's button cell as a click on it does.
-    Shared Sub ClickCell(frm As Form, grid As String, row As Integer, column As String)
-        Dim g = Ctl(Of GridControl)(frm, grid).Controls.OfType(Of DataGridView)().First()
-        Dim m = GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        m.Invoke(g, {New DataGridViewCellEventArgs(g.Columns(column).Index, row)})
     End Sub
 
     <Fact>
@@ -163,10 +148,10 @@ Public Class SmsTests
             Dim v = View(frm, "grdList")
             Assert.Equal(2, v.RowCount)
             Assert.Equal({"GÖNDERİLDİ", "BEKLEMEDE"}, {v.GetRowCellValue(0, "SMSDURUM"), v.GetRowCellValue(1, "SMSDURUM")})
-            ClickCell(frm, "grdList", 1, "GridColumn1")
+            Click(Cell(frm.grdList, 1, "cmdIleriTarihMesajIptal"))
             Assert.Equal("İptal işlemi başarı ile gerçekleştirilmiştir.2 Adet Kontürünüz geri yüklenmiştir.", d.Texts(5))
-            ClickCell(frm, "grdList", 0, "GridColumn4")
-            Dim detay = CType(Ctl(Of GridControl)(frm, "grdMesajDetay").DataSource, DataTable)
+            Click(Cell(frm.grdList, 0, "cmdSmsDetayDurum"))
+            Dim detay = Rows(frm, "grdMesajDetay")
             Assert.Equal({"5551110001 BASARILI", "5551110002 BASARILI"}, detay.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)))
             frm.Close()
         End Using
@@ -181,7 +166,7 @@ Public Class SmsTests
             frm.Show()
             Assert.Equal("08501112233", Ctl(Of DevExpress.XtraEditors.ComboBoxEdit)(frm, "txtSmsDefaultBaslik").EditValue)
             Ctl(Of Button)(frm, "cmdYenile").PerformClick()
-            Dim dt = CType(Ctl(Of GridControl)(frm, "grdGelenMesaj").DataSource, DataTable)
+            Dim dt = Rows(frm, "grdGelenMesaj")
             Assert.Equal({"905321234567", "Toplanti saat 3te"}, {dt.Rows.Cast(Of DataRow)().Single()("CepTelefon"), dt.Rows(0)("Mesaj")})
             Gateway(10, "degisti")
             Ctl(Of Button)(frm, "cmdYenile").PerformClick()

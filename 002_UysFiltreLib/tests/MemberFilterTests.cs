@@ -9,25 +9,14 @@ using Xunit;
 
 namespace UysFiltreLib.Tests
 {
-    public class MemberFilterTests : IDisposable
+    public class MemberFilterTests : UysTest
     {
-        readonly int d = Uys.NewId();
-        public MemberFilterTests() { Variables.DernekId = d; }
-        public void Dispose() { Variables.DernekId = -1; }
-
-        void Member(string ad, string soyad, int durum, int no, DateTime tarih, decimal bakiye, int sms, string firma, string mail = null) =>
-            Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, UyeDurumID, UyeNo, UyelikTarih, UBakiye, ChSms, EMailAdres, FirmaID) " +
-                "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, (SELECT FirmaID FROM M_FirmaKart WHERE DernekID = @p0 AND FirmaAd = @p9))",
-                d, ad, soyad, durum, no, tarih, bakiye, sms, mail, firma);
-
-        static string[] Names(GridView view) => Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Isim")).OrderBy(x => x).ToArray();
-
         [Fact]
         public void EachCriterionNarrowsTheMembers()
         {
             string tag = "Qz" + d;
             Uys.Run("INSERT INTO P_UyeDurum (UyeDurumID, UyeDurumAd) VALUES (@p0, @p1)", d, "Aktif " + d);
-            foreach (var firma in new[] { "Acme", "Zeta" }) Uys.Run("INSERT INTO M_FirmaKart (DernekID, KartTipi, IsDeleted, FirmaAd) VALUES (@p0, 1, 0, @p1)", d, firma);
+            foreach (var firma in new[] { "Acme", "Zeta" }) Firm(firma);
             var day = new DateTime(2020, 6, 1);
             Member("Ali", tag, d, 5, day, 50, 1, "Acme");
             // Each of these fails one criterion only: name, status, number, date, debt, flag, quick search, firm.
@@ -56,7 +45,7 @@ namespace UysFiltreLib.Tests
                 Uys.All<ToolStrip>(filter).SelectMany(s => s.Items.OfType<ToolStripControlHost>()).First().Control.Text = tag;
                 Uys.Bar(filter, "Arabul");
                 var view = (GridView)Uys.Find<GridControl>(filter, "gridUyeListe").MainView;
-                Assert.Equal(new[] { "Ali " + tag }, Names(view));
+                Assert.Equal(new[] { "Ali " + tag }, Uys.Column(view, "Isim").OrderBy(x => x));
             }
         }
 
@@ -70,9 +59,7 @@ namespace UysFiltreLib.Tests
             {
                 filter.Show();
                 Uys.Bar(filter, "Arabul");
-                var grid = Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First();
-                var secim = grid.Columns.OfType<DataGridViewCheckBoxColumn>().First().Index;
-                grid.Rows.Cast<DataGridViewRow>().First(r => r.Cells.Cast<DataGridViewCell>().Any(c => "Tan".Equals(c.Value))).Cells[secim].Value = true;
+                Uys.Check(Uys.Row(Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First(), "Tan"));
                 Assert.Equal(new[] { "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres));
                 Uys.Find<SimpleButton>(filter, "CmdTumunuSec").PerformClick();
                 Assert.Equal(new[] { "ayse@uye.com", "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres).OrderBy(x => x));
@@ -89,7 +76,7 @@ namespace UysFiltreLib.Tests
         public void ColumnChooserAddsAFieldAndTheFilterRowNarrowsTheList()
         {
             foreach (var (ad, meslek) in new[] { ("Ayse", "Mimar"), ("Can", "Avukat") })
-                Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, Meslek) VALUES (@p0, @p1, 'Uye', @p2)", d, ad, meslek);
+                Member(ad, meslek: meslek);
             using (new Dialogs())
             using (var filter = new FrmFltUyeFiltre())
             {
@@ -100,12 +87,11 @@ namespace UysFiltreLib.Tests
                 var chooser = view.CustomizationForm.Controls.OfType<CheckedListBox>().First();
                 chooser.SetItemChecked(chooser.Items.Cast<GridColumn>().ToList().FindIndex(c => c.FieldName == "Meslek"), true);
                 Uys.Bar(filter, "Yinele");
-                Assert.Equal(new[] { "Avukat", "Mimar" }, Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Meslek")).OrderBy(x => x));
-                var grid = Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First();
-                grid.Rows.Cast<DataGridViewRow>().First(r => r.Cells.Cast<DataGridViewCell>().Any(c => "Ayse".Equals(c.Value))).Cells[0].Value = true;
+                Assert.Equal(new[] { "Avukat", "Mimar" }, Uys.Column(view, "Meslek").OrderBy(x => x));
+                Uys.Check(Uys.Row(Uys.All<DataGridView>(Uys.Find<GridControl>(filter, "gridUyeListe")).First(), "Ayse"));
                 Uys.Find<SimpleButton>(filter, "CmdGridFiltre").PerformClick();
                 Uys.All<TextBox>(Uys.Find<GridControl>(filter, "gridUyeListe")).First().Text = "1";
-                Assert.Equal(new[] { "Ayse" }, Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, "Ad")));
+                Assert.Equal(new[] { "Ayse" }, Uys.Column(view, "Ad"));
             }
         }
     }

@@ -4,6 +4,7 @@ using System.Data.SqlClient;
 using System.Linq;
 using System.Reflection;
 using System.Windows.Forms;
+using DevExpress.XtraGrid.Views.Grid;
 using Xunit;
 
 [assembly: CollectionBehavior(DisableTestParallelization = true)]
@@ -13,8 +14,7 @@ namespace UysFiltreLib.Tests
     // The membership database of the SQL stand-in that test.sh starts, and a way to write rows.
     static class Uys
     {
-        public static readonly string Conn = "Data Source=127.0.0.1," +
-            (Environment.GetEnvironmentVariable("SQL_PORT") ?? "14330") + ";Initial Catalog=UyeKayitDB;User ID=sa;Password=sa";
+        public static readonly string Conn = Environment.GetEnvironmentVariable("MAIN_CONN").Replace("Initial Catalog=MailSystem", "Initial Catalog=UyeKayitDB");
 
         static Uys() { Variables.ConnectionString = Conn; }
 
@@ -47,10 +47,40 @@ namespace UysFiltreLib.Tests
             typeof(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(tree, new object[] { new KeyEventArgs(Keys.Space) });
         }
 
+        // The first row of the grid that holds this text.
+        public static DataGridViewRow Row(DataGridView grid, string text) =>
+            grid.Rows.Cast<DataGridViewRow>().First(r => r.Cells.Cast<DataGridViewCell>().Any(c => text.Equals(c.Value)));
+
+        // Ticks the row's check box, as a user clicks it.
+        public static void Check(DataGridViewRow row) =>
+            row.Cells[row.DataGridView.Columns.OfType<DataGridViewCheckBoxColumn>().First().Index].Value = true;
+
+        // The values of a field in the rows the view shows, in their order.
+        public static string[] Column(GridView view, string field) =>
+            Enumerable.Range(0, view.RowCount).Select(i => (string)view.GetRowCellValue(i, field)).ToArray();
+
         public static IEnumerable<TreeNode> Nodes(TreeNodeCollection level) => level.Cast<TreeNode>().SelectMany(n => new[] { n }.Concat(Nodes(n.Nodes)));
 
         // A number of its own for each test, used as the members' association so tests see only their own rows.
         public static int NewId() => new Random().Next(100000, 999999);
+    }
+
+    // A test with an association of its own (Variables.DernekId while it runs) and its firms and members.
+    public abstract class UysTest : IDisposable
+    {
+        protected readonly int d = Uys.NewId();
+        protected UysTest() { Variables.DernekId = d; }
+        public void Dispose() { Variables.DernekId = -1; }
+
+        protected void Firm(string ad, string sektorler = null) =>
+            Uys.Run("INSERT INTO M_FirmaKart (DernekID, KartTipi, IsDeleted, FirmaAd, SektorKodlar) VALUES (@p0, 1, 0, @p1, @p2)", d, ad, sektorler);
+
+        // firma names a firm of the association.
+        protected void Member(string ad, string soyad = "Uye", int? durum = null, int? no = null, DateTime? tarih = null, decimal? bakiye = null,
+            int? sms = null, string firma = null, string mail = null, string kategori = null, string meslek = null) =>
+            Uys.Run("INSERT INTO M_UyeKart (DernekID, Ad, Soyad, UyeDurumID, UyeNo, UyelikTarih, UBakiye, ChSms, EMailAdres, Kategori, Meslek, FirmaID) " +
+                "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, (SELECT FirmaID FROM M_FirmaKart WHERE DernekID = @p0 AND FirmaAd = @p11))",
+                d, ad, soyad, durum, no, tarih, bakiye, sms, mail, kategori, meslek, firma);
     }
 
     // Acts on the forms that open modally while a test runs: each Step gets the newest open form
