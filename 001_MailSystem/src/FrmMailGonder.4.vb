@@ -518,6 +518,7 @@ Partial Public Class FrmMailGonder
         ' The user data is reloaded so the new ApiGonderimAd takes effect without reopening the
         ' form.
         DBConn.PbKullaniciYukle()
+        GONDERENADI = dtKullanici.Rows(0).Item("ApiGonderimAd")
         MsgBox("Bilgileriniz Güncellenmiştir..", MsgBoxStyle.Information, "Uyarı")
     End Sub
 End Class

@@ -62,7 +62,8 @@ Public Class FrmMailList
     End Sub
 
     Private Sub cmdKaydet_Click(sender As Object, e As EventArgs) Handles cmdKaydet.Click
-        KartKaydet()
+        Dim Cevap As DialogResult = KartKaydet()
+        If Cevap = Windows.Forms.DialogResult.No OrElse Cevap = Windows.Forms.DialogResult.Cancel Then Exit Sub
         BsMail.AddNew()
         BsMail.MoveLast()
         BsMail.EndEdit()

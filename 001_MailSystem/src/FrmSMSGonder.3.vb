@@ -312,22 +312,22 @@ Hata:
                     Mesaji = ""
                     Mesaji = Mesaj
                     If InStr(Mesaji, "{AdSoyad}") > 0 Then
-                        Mesaji = Replace(Mesaji, "{AdSoyad}", dt.Rows(m)("AdSoyad"))
+                        Mesaji = Replace(Mesaji, "{AdSoyad}", NzStr(dt.Rows(m)("AdSoyad"), ""))
                     End If
                     If InStr(Mesaji, "{OzelAlan1}") > 0 Then
-                        Mesaji = Replace(Mesaji, "{OzelAlan1}", dt.Rows(m)("OzelAlan1"))
+                        Mesaji = Replace(Mesaji, "{OzelAlan1}", NzStr(dt.Rows(m)("OzelAlan1"), ""))
                     End If
                     If InStr(Mesaji, "{OzelAlan2}") > 0 Then
-                        Mesaji = Replace(Mesaji, "{OzelAlan2}", dt.Rows(m)("OzelAlan2"))
+                        Mesaji = Replace(Mesaji, "{OzelAlan2}", NzStr(dt.Rows(m)("OzelAlan2"), ""))
                     End If
                     If InStr(Mesaji, "{OzelAlan3}") > 0 Then
-                        Mesaji = Replace(Mesaji, "{OzelAlan3}", dt.Rows(m)("OzelAlan3"))
+                        Mesaji = Replace(Mesaji, "{OzelAlan3}", NzStr(dt.Rows(m)("OzelAlan3"), ""))
                     End If
                     If InStr(Mesaji, "{OzelAlan4}") > 0 Then
-                        Mesaji = Replace(Mesaji, "{OzelAlan4}", dt.Rows(m)("OzelAlan4"))
+                        Mesaji = Replace(Mesaji, "{OzelAlan4}", NzStr(dt.Rows(m)("OzelAlan4"), ""))
                     End If
                     If InStr(Mesaji, "{OzelAlan5}") > 0 Then
-                        Mesaji = Replace(Mesaji, "{OzelAlan5}", dt.Rows(m)("OzelAlan5"))
+                        Mesaji = Replace(Mesaji, "{OzelAlan5}", NzStr(dt.Rows(m)("OzelAlan5"), ""))
                     End If
                     ' Each call in this path carries a single number.
                     Cepler = dt.Rows(m)("CepTelefon")

@@ -151,7 +151,7 @@ L0:
 
         LcRequest = "<?xml version='1.0' encoding='UTF-8'?>" & _
                      "<increport aboneno='9" & LcTelefon & "' pwd='" & _
-                     GLCODE.LcSmsSifre & "' startdate='2014-04-01 14:30' enddate='2020-04-22 15:20' />"
+                     GLCODE.LcSmsSifre & "' startdate='2014-04-01 14:30' enddate='" & GLCODE.FcDateTime(Now) & "' />"
 
 
         Dim ReturnData As String

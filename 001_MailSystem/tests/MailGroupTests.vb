@@ -59,7 +59,7 @@ Public Class MailGroupTests
 
     <Fact>
     Public Sub AGroupsListAddsEditsDeletesAndSavesOnClose()
-        Using d As New Dialogs("Yes", "Yes")
+        Using d As New Dialogs("Yes", "Yes", "OK", "Yes")
             Login()
             Db("INSERT INTO TblMail_MailList (ApiKey, GrupAd, EMailAdres) VALUES (@p0, 'Liste', 'x1@firma.com'), (@p0, 'Liste', 'x2@firma.com')", GlApiKey)
             Dim frm = Menu(Of FrmMailGonder)("cmdTopluMail")
@@ -70,14 +70,17 @@ Public Class MailGroupTests
                                        f.ValidateChildren()
                                        f.cmdKaydet.PerformClick()
                                        f.cmdKaydet.PerformClick()
+                                       f.txtEmail.Text = "x4@firma.com"
+                                       f.ValidateChildren()
+                                       f.cmdKaydet.PerformClick()
                                        Cell(f.grdMailListesi, 0, "AdSoyad").Value = "Bir"
                                        Click(Cell(f.grdMailListesi, 1, "cmdMailSil"))
                                        f.Close()
                                    End Sub)
             Click(Cell(frm.grdMailGrup, 0, "cmdMailList"))
-            Assert.Equal("Lütfen Email adresini Giriniz.", d.Texts.Last())
-            Assert.Equal({"x1@firma.com|Bir", "x3@firma.com|Üç"}, Rows("SELECT EMailAdres, AdSoyad FROM TblMail_MailList WHERE ApiKey = @p0 AND GrupAd = 'Liste' ORDER BY 1", GlApiKey))
-            Assert.Equal("2", frm.grdMailGrupList.GetRowCellValue(0, "Sayisi").ToString())
+            Assert.Equal("Lütfen Email adresini Giriniz.", d.Texts(2))
+            Assert.Equal({"x1@firma.com|Bir", "x3@firma.com|Üç", "x4@firma.com|"}, Rows("SELECT EMailAdres, AdSoyad FROM TblMail_MailList WHERE ApiKey = @p0 AND GrupAd = 'Liste' ORDER BY 1", GlApiKey))
+            Assert.Equal("3", frm.grdMailGrupList.GetRowCellValue(0, "Sayisi").ToString())
             frm.Close()
         End Using
     End Sub

@@ -138,12 +138,17 @@ Public Class MailSendTests
     End Function
 
     <Fact>
-    Public Sub MailGoesOnceToEachUnsuppressedAddressFilledAndWithFilesAndIsLogged()
+    Public Sub MailGoesOnceToEachUnsuppressedAddressFilledAndWithFilesUnderTheJustSavedSenderNameAndIsLogged()
         Dim frm = OpenWithPool()
         Try
+            Ctl(Of Control)(frm, "txtApiGonderimAd").Text = "Örnek Kampanya Ekibi"
+            Using d As New Dialogs("Yes")
+                Press(frm, "btnOnay")
+            End Using
             Assert.Equal({"2. Adet Mail Göndermek İstediğinize Emin misiniz?", "Mail Başarı İle Gönderilmiştir. Durum Raporundan Kontrol Edebilirsiniz."}, Send(frm, "<p>Merhaba {AdSoyad}</p>"))
             Dim acc = Mails()
             Dim mail = acc("mails")(1)
+            Assert.Equal("Örnek Kampanya Ekibi", mail("fromName"))
             Assert.Equal({"ali@x.com", "veli@x.com"}, CType(mail("recipients"), Object()).Select(Function(r) r("to")))
             Assert.Equal({"<p>Merhaba Ali</p>", "<p>Merhaba Veli</p>"}, CType(mail("recipients"), Object()).Select(Function(r) r("bodyHtml")))
             Assert.Equal("rapor.pdf", acc("uploads")(mail("attachments")(0)))

@@ -3,10 +3,10 @@ Public Class SmsTests
     Shared ReadOnly SmsFile As String = Path.Combine(Data, "web", "sms.json")
 
     ' The gateway holds account ka with the given password and credit, titles FIRMA and the saved
-    ' default 08501112233, and one message received on 08501112233; no packages.
+    ' default 08501112233, and one message received today on 08501112233; no packages.
     Shared Sub Gateway(credit As Integer, Optional pwd As String = "pwd")
         File.WriteAllText(SmsFile, "{""accounts"":[{""user"":""ka"",""password"":""" & pwd & """,""credit"":" & credit & ",""titles"":[""FIRMA"",""08501112233""]}]," &
-            """incoming"":{""908501112233"":[{""date"":""2019-05-01T10:00:00"",""number"":""905321234567"",""text"":""Toplanti saat 3te""}]}}")
+            """incoming"":{""908501112233"":[{""date"":""" & Today.ToString("yyyy-MM-dd") & "T00:00:00"",""number"":""905321234567"",""text"":""Toplanti saat 3te""}]}}")
     End Sub
 
     Shared Function Packages() As String()
@@ -103,17 +103,18 @@ Public Class SmsTests
     End Sub
 
     <Fact>
-    Public Sub PlaceholderTextSendsOneMessagePerRowWithTheNameFilledIn()
+    Public Sub PlaceholderTextSendsOneMessagePerRowWithTheNameFilledInAndAnEmptyNameLeftOut()
         Gateway(10)
         Using d As New Dialogs("Yes")
-            Dim frm = SmsForm({"A", "5551110001", "Ali Veli"}, {"A", "5551110002", "Ayşe Kaya"})
+            Dim frm = SmsForm({"A", "5551110001", "Ali Veli"}, {"A", "5551110002", "Ayşe Kaya"}, {"A", "5551110003", Nothing})
             Send(frm, "Sayın {AdSoyad}", 0)
             frm.Close()
         End Using
         Dim p = Packages()
-        Assert.Equal(2, p.Length)
+        Assert.Equal(3, p.Length)
         Assert.Contains("""Sayin Ali Veli""", p(0))
         Assert.Contains("""Sayin Ayse Kaya""", p(1))
+        Assert.Contains("""Sayin """, p(2))
     End Sub
 
     <Fact>
@@ -158,7 +159,7 @@ Public Class SmsTests
     End Sub
 
     <Fact>
-    Public Sub IncomingWindowPreselectsThe08TitleListsItsMessagesAndShowsAnErrorReply()
+    Public Sub IncomingWindowPreselectsThe08TitleListsTodaysMessagesWithTheirTextOnScreenAndInPrintAndShowsAnErrorReply()
         Gateway(10)
         Login()
         Dim frm As New FrmGelenSMS
@@ -168,6 +169,14 @@ Public Class SmsTests
             Ctl(Of Button)(frm, "cmdYenile").PerformClick()
             Dim dt = Rows(frm, "grdGelenMesaj")
             Assert.Equal({"905321234567", "Toplanti saat 3te"}, {dt.Rows.Cast(Of DataRow)().Single()("CepTelefon"), dt.Rows(0)("Mesaj")})
+            Assert.Equal("Toplanti saat 3te", Cell(Ctl(Of Control)(frm, "grdGelenMesaj"), 0, "Mesaj").Value)
+            Dim printed As String() = Nothing
+            d.Step(Of DevExpress.XtraPrinting.PrintPreviewFormEx)(Sub(p)
+                                                                       printed = p.Controls.OfType(Of ListView)().Single().Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(i) i.Text).ToArray()
+                                                                       p.Close()
+                                                                   End Sub)
+            Ctl(Of Button)(frm, "cmdYazdir").PerformClick()
+            Assert.Contains("Toplanti saat 3te", printed)
             Gateway(10, "degisti")
             Ctl(Of Button)(frm, "cmdYenile").PerformClick()
             Assert.Equal({"23: Kullanıcı adı ya da parolanız hatalı."}, d.Texts)

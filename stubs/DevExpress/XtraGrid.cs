@@ -518,6 +518,14 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         List<GridColumn> Shown => Columns.Where(c => c.Visible).OrderBy(c => c.VisibleIndex).ToList();
 
+        // The shown columns, then (with preview on) the preview field's text as a read-only column.
+        List<GridColumn> ShownWith(bool preview)
+        {
+            var shown = Shown;
+            if (preview && !string.IsNullOrEmpty(PreviewFieldName)) shown.Add(new GridColumn { FieldName = PreviewFieldName, Caption = PreviewFieldName, OptionsColumn = { AllowEdit = false } });
+            return shown;
+        }
+
         void Wire(DataGridView g)
         {
             if (wired == g) return;
@@ -609,7 +617,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 g.MultiSelect = OptionsSelection.MultiSelect;
                 g.AutoSizeColumnsMode = OptionsView.ColumnAutoWidth ? DataGridViewAutoSizeColumnsMode.Fill : DataGridViewAutoSizeColumnsMode.None;
                 if (OptionsView.EnableAppearanceEvenRow && !Appearance.EvenRow.BackColor.IsEmpty) g.AlternatingRowsDefaultCellStyle.BackColor = Appearance.EvenRow.BackColor;
-                var shown = Shown;
+                var shown = ShownWith(OptionsView.ShowPreview);
                 foreach (var c in shown)
                 {
                     DataGridViewColumn dc;
@@ -682,7 +690,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         internal IEnumerable<string[]> Table()
         {
-            var shown = Shown.Where(c => !(c.ColumnEdit is RepositoryItemButtonEdit be) || be is RepositoryItemPopupBase).ToList();
+            var shown = ShownWith(OptionsPrint.PrintPreview).Where(c => !(c.ColumnEdit is RepositoryItemButtonEdit be) || be is RepositoryItemPopupBase).ToList();
             yield return shown.Select(c => c.Caption ?? c.FieldName).ToArray();
             for (int h = 0; h < RowCount; h++) yield return shown.Select(c => c.DisplayFormat.Format(GetRowCellValue(h, c.FieldName))).ToArray();
         }
