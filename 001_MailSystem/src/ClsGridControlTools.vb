@@ -35,7 +35,7 @@ Public Class ClsGridControlTools
     ''' </summary>
     Public Shared Sub DigerleriniSec(ByVal GelenGrid As GridView)
         For i As Integer = 0 To GelenGrid.RowCount - 1
-            If GelenGrid.GetRowCellValue(i, "Secim").ToString() = "1" Then
+            If GelenGrid.GetRowCellValue(i, "Secim") IsNot Nothing AndAlso GelenGrid.GetRowCellValue(i, "Secim").ToString() = "1" Then
                 GelenGrid.SetRowCellValue(i, "Secim", 0)
             Else
                 GelenGrid.SetRowCellValue(i, "Secim", 1)
@@ -184,13 +184,16 @@ Public Class ClsGridControlTools
         choofdlog.DefaultExt = ".pdf"
         choofdlog.OverwritePrompt = True
         choofdlog.Title = "Dosya Kaydet"
-        If choofdlog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Dim fileName As String = choofdlog.FileName.ToString()
+        Try
+            If choofdlog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                Dim fileName As String = choofdlog.FileName.ToString()
 
-            ps.ExportToPdf(fileName)
-        End If
-        ps.Dispose()
-        link1.Dispose()
+                ps.ExportToPdf(fileName)
+            End If
+        Finally
+            ps.Dispose()
+            link1.Dispose()
+        End Try
     End Sub
     Public Shared Sub PDFAktarTree(ByVal GelenGrid As GridControl)
 
@@ -216,18 +219,21 @@ Public Class ClsGridControlTools
         choofdlog.DefaultExt = ".pdf"
         choofdlog.OverwritePrompt = True
         choofdlog.Title = "Dosya Kaydet"
-        If choofdlog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Dim fileName As String = choofdlog.FileName.ToString()
+        Try
+            If choofdlog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                Dim fileName As String = choofdlog.FileName.ToString()
 
-            ps.ExportToPdf(fileName)
-        End If
-        ps.Dispose()
-        link1.Dispose()
+                ps.ExportToPdf(fileName)
+            End If
+        Finally
+            ps.Dispose()
+            link1.Dispose()
+        End Try
     End Sub
     Public Shared Function griddeSeciliOlanlariSay(ByVal KaynakView As DevExpress.XtraGrid.Views.Grid.GridView) As Integer
         Dim kayitSayisi As Integer = 0
         For i As Integer = 0 To KaynakView.RowCount - 1
-            If KaynakView.GetRowCellValue(i, "Secim").ToString = "1" Then
+            If KaynakView.GetRowCellValue(i, "Secim") IsNot Nothing AndAlso KaynakView.GetRowCellValue(i, "Secim").ToString = "1" Then
                 kayitSayisi += 1
             End If
         Next

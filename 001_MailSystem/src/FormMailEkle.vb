@@ -11,8 +11,8 @@ Public Class FormMailEkle
         txtEkleMailGrup.Properties.DataSource = DtMailGrup
     End Sub
     Private Sub cmdMailKaydet_Click(sender As Object, e As EventArgs) Handles cmdMailKaydet.Click
-        ' A statement that raises is skipped and the handler carries on with the next one.
-        On Error Resume Next
+        ' An error shows its message and leaves the addresses in the box, nothing saved.
+        On Error GoTo Hata
 
         If txtMailList.Text.Length < 5 Then
             MsgBox("Lütfen mail girişi yapınız.", MsgBoxStyle.Information, "Uyarı")
@@ -22,7 +22,7 @@ Public Class FormMailEkle
 
         ' Mode 1 needs an existing group and mode 2 a typed name. Mode 3 passes both checks, and
         ' the row then takes the typed name because any mode other than 1 does.
-        If txtEkleGrupCins.EditValue = 1 And IsNothing(txtEkleMailGrup.EditValue) Then
+        If txtEkleGrupCins.EditValue = 1 And (IsNothing(txtEkleMailGrup.EditValue) OrElse IsDBNull(txtEkleMailGrup.EditValue)) Then
             MsgBox("Lütfen grup seçimi yapınız.", MsgBoxStyle.Information, "Uyarı")
             txtEkleMailGrup.Focus()
             Exit Sub
@@ -105,6 +105,11 @@ Public Class FormMailEkle
         prgDurum.Visible = False
         txtMailList.Text = String.Empty
         txtEkleGrupAd.Text = String.Empty
+        Exit Sub
+
+Hata:
+        prgDurum.Visible = False
+        MsgBox("Hata oluştu : " & Err.Description, 16, "Hata Kodu : " & Err.Number.ToString)
     End Sub
     ''' <summary>
     ''' Each pasted line is split on tabs, and column i is stored in the field named by item i of
@@ -178,6 +183,8 @@ Public Class FormMailEkle
                         If LcArray(LcInxGrup).Length > 0 Then Drr("GrupAd") = LcArray(LcInxGrup)
                     Else
                         If txtEkleGrupCins.EditValue = 1 Then
+                            If IsNothing(txtEkleMailGrup.EditValue) OrElse IsDBNull(txtEkleMailGrup.EditValue) Then _
+                                MsgBox("Lütfen grup seçimi yapınız.", MsgBoxStyle.Information, "Uyarı") : txtEkleMailGrup.Focus() : Exit Sub
                             Drr("GrupAd") = txtEkleMailGrup.EditValue
                         Else
                             ' Without a group name the import stops at the first data row and
@@ -217,9 +224,9 @@ Public Class FormMailEkle
         End Using
         Exit Sub
 
-' After the message, Resume Next continues with the statement following the one that failed.
+' After the message the import stops: nothing is saved and the pasted rows stay in the box.
 hata:   MsgBox("Hata Sırası : " & recin.ToString & vbCrLf & Err.Description, 16, "Hata Kodu : " & Err.Number.ToString)
-        Resume Next
+        prgDurum.Visible = False
     End Sub
 
     Private Function FcMailDuzelt(ByVal LcMail As String) As String

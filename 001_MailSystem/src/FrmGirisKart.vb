@@ -117,7 +117,7 @@ Hata:
     End Sub
 
     Private Sub btnBaglanti_Click(sender As System.Object, e As System.EventArgs) Handles btnBaglanti.Click
-        On Error Resume Next
+        On Error GoTo Hata
 
         If txtKullanici.Text.Length = 0 Then
             MsgBox("Lütfen kullanıcı adınızı giriniz.", MsgBoxStyle.Information, "Uyarı")
@@ -129,8 +129,6 @@ Hata:
 
         Dim LcSQL As String = "Select * from TblMail_Kullanici Where ApiKey = '" & Replace(GlApiKey, "'", "''") & "' And KullaniciAd = '" & Replace(LcKullaniciAd, "'", "''") & "'"
         Dim LcDt As DataTable = oFactory.DataAdapter(CommandType.Text, LcSQL).Tables(0)
-        LcSmsKullanici = LcDt.Rows(0)("SmsKullanici")
-        LcSmsSifre = LcDt.Rows(0)("SmsSifre")
         If LcDt.Rows.Count = 0 Then
             MsgBox("Kullanıcı kaydı bulunamadı , lütfen tekrar deneyiniz", MsgBoxStyle.Critical, "Uyarı")
             txtKullanici.Focus()
@@ -139,6 +137,8 @@ Hata:
                 Application.Exit()
             End If
         Else
+            LcSmsKullanici = LcDt.Rows(0)("SmsKullanici")
+            LcSmsSifre = LcDt.Rows(0)("SmsSifre")
             If MsgBox("Kullanıcı Şifreniz Sayın " & LcDt.Rows(0)("YetkiliKisi") & " Cep Telefonuna Gönderilecektir. Göndermek İstiyorsanış EVET Seçeneğini Seçiniz", vbQuestion + vbYesNo, "Uyarı") = vbNo Then
                 Exit Sub
             End If
@@ -154,6 +154,10 @@ Hata:
             MsgBox("Kullanıcı Bilginiz Sistemde Yetkili " & LcDt.Rows(0)("YetkiliKisi") & "  Sistemde Kayıtlı Cep Telefonuna Gönderilmiştir.")
 
         End If
+        Exit Sub
+
+Hata:
+        MsgBox("Hata oluştu : " & Err.Description, 16, "Hata Kodu : " & Err.Number.ToString)
     End Sub
 
     Private Sub FrmGirisKart_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

@@ -3,6 +3,7 @@ Public Class FrmGuncelleme
     Dim client As New WebClient
 
     Private Sub btnStartDownload_Click(sender As Object, e As EventArgs) Handles btnStartDownload.Click
+        btnStartDownload.Enabled = False
         Application.DoEvents()
         lbAciklama.Text = "İnternet bağlantınız kontrol ediliyor..."
         Application.DoEvents()
@@ -15,12 +16,15 @@ Public Class FrmGuncelleme
             Threading.Thread.Sleep(3000)
         Else
             MsgBox("Bilgisayarınız İnternete Bağlı Değil. Lütfen Sistemi Kontrol Ediniz.")
+            btnStartDownload.Enabled = True
             Application.DoEvents()
             Threading.Thread.Sleep(3000)
             Exit Sub
         End If
 
 
+        RemoveHandler client.DownloadProgressChanged, AddressOf client_ProgressChanged
+        RemoveHandler client.DownloadFileCompleted, AddressOf client_DownloadCompleted
         AddHandler client.DownloadProgressChanged, AddressOf client_ProgressChanged
         AddHandler client.DownloadFileCompleted, AddressOf client_DownloadCompleted
 
@@ -52,11 +56,14 @@ Public Class FrmGuncelleme
 
     Private Sub client_DownloadCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
         On Error Resume Next
+        btnStartDownload.Text = "Güncelleme Dosyasını İndir"
+        btnStartDownload.Enabled = True
         If CDbl(Durum.Text) = 0 Then
             Exit Sub
+        ElseIf e.Error IsNot Nothing Then
+            MsgBox("Güncelleme dosyası indirilemedi : " & e.Error.Message, MsgBoxStyle.Critical, "Uyarı")
+            Exit Sub
         Else
-            btnStartDownload.Text = "Güncelleme Dosyasını İndir"
-            btnStartDownload.Enabled = True
             Threading.Thread.Sleep(2000)
             lbAciklama.Text = "%" & lbAciklama.Text & " Başarı İle İndirildi."
 

@@ -30,12 +30,15 @@ Public Class FrmMailList
     End Sub
 
     Private Sub PbMailListesi()
-        On Error Resume Next
+        On Error GoTo Hata
 
-        ' Any error here is skipped, leaving the grid with the previous or empty table. Quotes in
+        ' An error is shown and leaves the grid with the previous or empty table. Quotes in
         ' the group name are doubled for the SQL literal.
         dtMailTamList = DBConn.oFactory.DataAdapter(CommandType.Text, "Select * from TblMail_MailList Where ApiKey = '" & GLCODE.GlApiKey & "' And GrupAd = '" & Replace(LcGrubu, "'", "''") & "'").Tables(0)
         grdMailListesi.DataSource = dtMailTamList
+        Exit Sub
+Hata:
+        MsgBox("Hata oluştu : " & Err.Description, 16, "Hata Kodu : " & Err.Number.ToString)
     End Sub
 
     Private Sub FrmMailList_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -94,10 +97,13 @@ Public Class FrmMailList
                     Return (Windows.Forms.DialogResult.Cancel)
                 End If
                 wd = New DevExpress.Utils.WaitDialogForm("Kayıt Ekleniyor.", "Lütfen Bekleyiniz.")
-                KeyMailID = Convert.ToInt32(DBConn.oFactory.Fc_Kaydet(DtData, RecMode.Ekle, "Select * from TblMail_MailList Where ApiKey = '" & GLCODE.GlApiKey & "'"))
-                PbVeriYukle()
-                PbMailListesi()
-                wd.Dispose()
+                Try
+                    KeyMailID = Convert.ToInt32(DBConn.oFactory.Fc_Kaydet(DtData, RecMode.Ekle, "Select * from TblMail_MailList Where ApiKey = '" & GLCODE.GlApiKey & "'"))
+                    PbVeriYukle()
+                    PbMailListesi()
+                Finally
+                    wd.Dispose()
+                End Try
             End If
             Return (Cevap)
         ElseIf DtData.GetChanges(DataRowState.Modified) IsNot Nothing Then
@@ -107,10 +113,13 @@ Public Class FrmMailList
                     Return (Windows.Forms.DialogResult.Cancel)
                 End If
                 wd = New DevExpress.Utils.WaitDialogForm("Değişiklikler Kaydediliyor.", "Lütfen Bekleyiniz.")
-                DBConn.oFactory.Fc_Kaydet(DtData, RecMode.Guncelle, "Select * from TblMail_MailList Where ApiKey = '" & GLCODE.GlApiKey & "'")
-                PbVeriYukle()
-                PbMailListesi()
-                wd.Dispose()
+                Try
+                    DBConn.oFactory.Fc_Kaydet(DtData, RecMode.Guncelle, "Select * from TblMail_MailList Where ApiKey = '" & GLCODE.GlApiKey & "'")
+                    PbVeriYukle()
+                    PbMailListesi()
+                Finally
+                    wd.Dispose()
+                End Try
             End If
             Return (Cevap)
         End If

@@ -14,11 +14,11 @@ Module PassX
             AES.Key = hash
             AES.Mode = System.Security.Cryptography.CipherMode.ECB
             Dim DESEncrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateEncryptor
-            Dim Buffer As Byte() = System.Text.ASCIIEncoding.ASCII.GetBytes(input)
+            Dim Buffer As Byte() = System.Text.Encoding.UTF8.GetBytes(input)
             encrypted = System.Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
             Return encrypted
         Catch ex As Exception
-            Return 0
+            Return Nothing
         End Try
     End Function
     Public Function XValvitorCoz(ByVal input As String, ByVal pass As String) As String
@@ -34,10 +34,10 @@ Module PassX
             AES.Mode = System.Security.Cryptography.CipherMode.ECB
             Dim DESDecrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateDecryptor
             Dim Buffer As Byte() = System.Convert.FromBase64String(input)
-            decrypted = System.Text.ASCIIEncoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+            decrypted = System.Text.Encoding.UTF8.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
             Return decrypted
         Catch ex As Exception
-            Return 0
+            Return Nothing
         End Try
     End Function
 

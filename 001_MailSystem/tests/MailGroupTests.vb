@@ -4,7 +4,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Public Class MailGroupTests
     <Fact>
     Public Sub PastedAddressesFillNewAndExistingGroupsListedWithCountsAndOneDeleted()
-        Using d As New Dialogs("Yes")
+        Using d As New Dialogs("OK", "OK", "Yes")
             Login()
             Db("INSERT INTO TblMail_MailList (ApiKey, GrupAd, EMailAdres) VALUES (@p0, 'Eski', 'eski@firma.com')", GlApiKey)
             Dim frm = Menu(Of FrmMailGonder)("cmdTopluMail")
@@ -17,6 +17,11 @@ Public Class MailGroupTests
                                         f.txtEkleMailGrup.EditValue = "Eski"
                                         f.txtMailList.Text = "can@firma.com"
                                         f.cmdMailKaydet.PerformClick()
+                                        ' A new address sets "Aktif Grup" with no group: saved or imported, it is refused.
+                                        f.cmdYeniAdres.PerformClick()
+                                        f.txtMailList.Text = "yok@firma.com"
+                                        f.cmdMailKaydet.PerformClick()
+                                        f.cmdAdresBilgiKontrol.PerformClick()
                                         f.Close()
                                     End Sub)
             frm.cmdMailGrubuEkle.PerformClick()
@@ -24,7 +29,8 @@ Public Class MailGroupTests
             Dim v = frm.grdMailGrupList
             Assert.Equal({"Eski 2", "Yeni 2"}, {v.GetRowCellValue(0, "GrupAd") & " " & v.GetRowCellValue(0, "Sayisi"), v.GetRowCellValue(1, "GrupAd") & " " & v.GetRowCellValue(1, "Sayisi")})
             Click(Cell(frm.grdMailGrup, 1, "cmdGrupSil"))
-            Assert.StartsWith("Yeni Grup kaydını", d.Texts.Single())
+            Assert.Equal({"Lütfen grup seçimi yapınız.", "Lütfen grup seçimi yapınız."}, d.Texts.Take(2))
+            Assert.StartsWith("Yeni Grup kaydını", d.Texts(2))
             Assert.Equal({"Eski|2"}, Rows("SELECT GrupAd, COUNT(*) FROM TblMail_MailList WHERE ApiKey = @p0 GROUP BY GrupAd", GlApiKey))
             Assert.Equal(1, v.RowCount)
             frm.Close()

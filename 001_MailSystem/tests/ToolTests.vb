@@ -20,14 +20,14 @@ Public Class ToolTests
     Public Sub EncryptionToolDecryptsOnlyWithTheRightKey()
         Using frm As New PassxTest
             frm.Show()
-            frm.txtSafHali.Text = "Data Source=127.0.0.1;Initial Catalog=UyeKayitDB"
+            frm.txtSafHali.Text = "Data Source=127.0.0.1;Initial Catalog=ÜyeKayıtDB;User ID=şöğç"
             frm.cmdSifrele.PerformClick()
             frm.txtSifrem.Text = "<ENCRYPTION_PASSPHRASE>"
             frm.cmdCoz.PerformClick()
-            Assert.Equal("Data Source=127.0.0.1;Initial Catalog=UyeKayitDB", frm.txtCozulmusHali.Text)
+            Assert.Equal("Data Source=127.0.0.1;Initial Catalog=ÜyeKayıtDB;User ID=şöğç", frm.txtCozulmusHali.Text)
             frm.txtSifrem.Text = "baska"
             frm.cmdCoz.PerformClick()
-            Assert.Equal("0", frm.txtCozulmusHali.Text)
+            Assert.Equal("", frm.txtCozulmusHali.Text)
         End Using
     End Sub
 End Class

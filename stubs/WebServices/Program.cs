@@ -74,7 +74,7 @@ static string Encrypt(string input, string pass)
     Array.Copy(md5, 0, k, 15, 16);
     using var aes = Aes.Create();
     aes.Key = k;
-    return Convert.ToBase64String(aes.EncryptEcb(Encoding.ASCII.GetBytes(input), PaddingMode.PKCS7));
+    return Convert.ToBase64String(aes.EncryptEcb(Encoding.UTF8.GetBytes(input), PaddingMode.PKCS7));
 }
 
 static class Json
