@@ -6,7 +6,10 @@ namespace UysFiltreLib
         {
 
         }
-        public static string ConnectionString = "Data Source=(local);Initial Catalog=UyeKayitDB;pooling=true;Persist Security Info=True;User ID=sa;Password=<password>";
+        /// <summary>
+        /// Empty until the caller sets the membership database's connection string before opening a form.
+        /// </summary>
+        public static string ConnectionString = string.Empty;
 
         /// <summary>
         /// -1 means no association selected; valid ids are expected to differ from it.
