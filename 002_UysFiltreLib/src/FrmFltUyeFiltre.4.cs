@@ -50,9 +50,9 @@ namespace UysFiltreLib
                         if (gridView1.GetRowCellValue(i, "IsAdresiIl") != null) objUye.IsAdresiIl = gridView1.GetRowCellValue(i, "IsAdresiIl").ToString();
                         if (gridView1.GetRowCellValue(i, "IsAdresiIlce") != null) objUye.IsAdresiIlce = gridView1.GetRowCellValue(i, "IsAdresiIlce").ToString();
                         if (gridView1.GetRowCellValue(i, "UyeDurumAd") != null) objUye.UyeDurumAd = gridView1.GetRowCellValue(i, "UyeDurumAd").ToString();
-                        if (gridView1.GetRowCellValue(i, "UyeGrupAd") != null) objUye.UyeDurumAd = gridView1.GetRowCellValue(i, "UyeGrupAd").ToString();
-                        if (gridView1.GetRowCellValue(i, "DernekAd") != null) objUye.UyeDurumAd = gridView1.GetRowCellValue(i, "DernekAd").ToString();
-                        if (gridView1.GetRowCellValue(i, "SubeAd") != null) objUye.UyeDurumAd = gridView1.GetRowCellValue(i, "SubeAd").ToString();
+                        if (gridView1.GetRowCellValue(i, "UyeGrupAd") != null) objUye.UyeGrupAd = gridView1.GetRowCellValue(i, "UyeGrupAd").ToString();
+                        if (gridView1.GetRowCellValue(i, "DernekAd") != null) objUye.DernekAd = gridView1.GetRowCellValue(i, "DernekAd").ToString();
+                        if (gridView1.GetRowCellValue(i, "SubeAd") != null) objUye.SubeAd = gridView1.GetRowCellValue(i, "SubeAd").ToString();
                         ListSecimUyeler.Add(objUye);
                         // Marking the row as 1 is what keeps a later click from adding the same
                         // member again.

@@ -52,7 +52,10 @@ namespace UysFiltreLib.Tests
         [Fact]
         public void MembersAreTickedOneByOneOrAllClearedAndCancelled()
         {
-            Member("Ayse", "Kaya", 1, 1, DateTime.Today, 0, 1, null, "ayse@uye.com");
+            Uys.Run("INSERT INTO P_UyeDurum (UyeDurumID, UyeDurumAd) VALUES (@p0, @p1)", d, "Aktif " + d);
+            Uys.Run("INSERT INTO P_UyeGrubu (UyeGrupID, UyeGrupAd) VALUES (@p0, @p1)", d, "Genc " + d);
+            Member("Ayse", "Kaya", d, 1, DateTime.Today, 0, 1, null, "ayse@uye.com");
+            Uys.Run("UPDATE M_UyeKart SET UyeGrupID = @p0 WHERE DernekID = @p0", d);
             Member("Can", "Tan", 1, 2, DateTime.Today, 0, 1, null, "can@uye.com");
             using (new Dialogs())
             using (var filter = new FrmFltUyeFiltre())
@@ -63,6 +66,8 @@ namespace UysFiltreLib.Tests
                 Assert.Equal(new[] { "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres));
                 Uys.Find<SimpleButton>(filter, "CmdTumunuSec").PerformClick();
                 Assert.Equal(new[] { "ayse@uye.com", "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres).OrderBy(x => x));
+                var ayse = filter.ListSecimUyeler.Single(u => u.EMailAdres == "ayse@uye.com");
+                Assert.Equal(new[] { "Aktif " + d, "Genc " + d }, new[] { ayse.UyeDurumAd, ayse.UyeGrupAd });
                 Uys.Find<SimpleButton>(filter, "CmdSecimleriKaldir").PerformClick();
                 Assert.Empty(filter.ListSecimUyeler);
                 Uys.Find<SimpleButton>(filter, "CmdTumunuSec").PerformClick();
