@@ -273,7 +273,7 @@ namespace UysFiltreLib
         {
             FrmSecim_FirmaSektorArama objForm = new FrmSecim_FirmaSektorArama();
             objForm.SektorKodlar = SektorKodlar;
-            objForm.ShowDialog();
+            if (objForm.ShowDialog() != DialogResult.OK) return;
             SektorKodlar = objForm.SektorKodlar;
             InitSektorler(objForm.SektorKodlar);
         }

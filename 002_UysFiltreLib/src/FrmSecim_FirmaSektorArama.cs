@@ -196,8 +196,8 @@ namespace UysFiltreLib
         }
 
         /// <summary>
-        /// Confirming writes the selection back into SektorKodlar, which the caller reads after the
-        /// form closes.
+        /// Confirming writes the selection back into SektorKodlar and sets DialogResult to OK; the
+        /// caller reads SektorKodlar after the form closes only then.
         /// </summary>
         private void CmdTamam_Click(object sender, EventArgs e)
         {
@@ -207,12 +207,13 @@ namespace UysFiltreLib
             foreach (var item in items)
                 sb = sb + item.SektorId + ";";
             SektorKodlar = sb;
+            DialogResult = DialogResult.OK;
             this.Close();
         }
 
         /// <summary>
-        /// Cancel only closes the form, but SektorKodlar has already been updated by each tick, so
-        /// it still holds the ticked ids.
+        /// Cancel only closes the form. SektorKodlar has already been updated by each tick, but
+        /// with no OK result the caller does not take it.
         /// </summary>
         private void CmdIptal_Click(object sender, EventArgs e)
         {

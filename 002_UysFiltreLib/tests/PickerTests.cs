@@ -48,6 +48,14 @@ namespace UysFiltreLib.Tests
                 Assert.Equal("Gida " + d, chosen.Cast<TreeNode>().Single().Text.Trim());
                 Assert.Equal("Un " + d, chosen[0].Nodes.Cast<TreeNode>().Single().Text.Trim());
                 Assert.Equal(new[] { "Unlu" }, Members(filter));
+                // A tick undone by Cancel leaves the chosen sectors as they were.
+                dialogs.Step<FrmSecim_FirmaSektorArama>(picker =>
+                {
+                    Uys.Tick(Uys.Find<TreeList>(picker, "TreeSektorler"), "Seker " + d);
+                    Uys.Find<SimpleButton>(picker, "CmdIptal").PerformClick();
+                });
+                Uys.Find<SimpleButton>(filter, "CmdSektorSec").PerformClick();
+                Assert.Equal(new[] { "Unlu" }, Members(filter));
             }
         }
 
