@@ -68,6 +68,7 @@ namespace UysFiltreLib.Tests
             Member("Bir", kategori: "A" + a + ";");
             Member("Iki", kategori: "A" + a + ";A" + b + ";");
             Member("Yok");
+            bool keptAfterSearch = false;
             using (var dialogs = new Dialogs())
             using (var filter = new FrmFltUyeFiltre())
             {
@@ -76,15 +77,30 @@ namespace UysFiltreLib.Tests
                 {
                     Uys.Tick(picker, "Sanayi " + d);
                     Uys.Tick(picker, "Maden " + d);
+                    // A search reloads the tree with the ticks kept.
+                    var arama = Uys.Find<ButtonEdit>(picker, "KrArama");
+                    arama.Text = "Sanayi " + d;
+                    arama.PerformClick(arama.Properties.Buttons[0]);
+                    keptAfterSearch = Uys.Nodes(Uys.All<TreeView>(picker).First().Nodes).Single(n => n.Text == "Sanayi " + d).Checked;
                     picker.Close();
                 });
                 Uys.Find<DevExpress.XtraTab.XtraTabControl>(filter, "TabCtl").SelectedTab = Uys.Find<TabPage>(filter, "TabKategoriler");
                 Uys.Find<SimpleButton>(filter, "CmdKategoriSecim").PerformClick();
                 var list = Uys.Find<ImageListBoxControl>(filter, "listBoxGrupSecim");
+                Assert.True(keptAfterSearch);
                 Assert.Equal(new[] { "Sanayi " + d, "Maden " + d }, Enumerable.Range(0, list.ItemCount).Select(i => list.Items[i].ToString()));
                 Assert.Equal(new[] { "Bir", "Iki" }, Members(filter));
                 Uys.Find<RadioGroup>(filter, "KategoriKriterTip").SelectedIndex = 1;
                 Assert.Equal(new[] { "Iki" }, Members(filter));
+            }
+            // Assigning: the saved codes come up ticked, and OK hands back the ticked codes.
+            using (var atama = new FrmSecim_Kategoriler("UYE_KART") { IslemTip = "ATAMA", GrupKod = "A" + b + ";" })
+            {
+                atama.Show();
+                Assert.Equal(new[] { "Maden " + d }, Uys.Nodes(Uys.All<TreeView>(atama).First().Nodes).Where(n => n.Checked).Select(n => n.Text));
+                Uys.Tick(atama, "Sanayi " + d);
+                Uys.Find<SimpleButton>(atama, "CmdTamam").PerformClick();
+                Assert.Equal("A" + b + ";A" + a + ";", atama.Kategori);
             }
         }
 

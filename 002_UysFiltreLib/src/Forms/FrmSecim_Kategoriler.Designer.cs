@@ -67,6 +67,7 @@ namespace UysFiltreLib.Forms
             this.KrArama.Size = new System.Drawing.Size(478, 22);
             this.KrArama.TabIndex = 97;
             this.KrArama.ButtonClick += new DevExpress.XtraEditors.Controls.ButtonPressedEventHandler(this.KrArama_ButtonClick);
+            this.KrArama.KeyDown += new System.Windows.Forms.KeyEventHandler(this.KrArama_KeyDown);
             // 
             // CmdTamam
             // 
@@ -91,6 +92,7 @@ namespace UysFiltreLib.Forms
             this.Name = "FrmSecim_Kategoriler";
             this.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen;
             this.Text = "Kategoriler";
+            this.Load += new System.EventHandler(this.FrmFlt_CokluGrup_Load);
             ((System.ComponentModel.ISupportInitialize)(this.KrArama.Properties)).EndInit();
             this.ResumeLayout(false);
             this.PerformLayout();

@@ -126,7 +126,7 @@ namespace UysFiltreLib.Forms
                         }
                     }
                 }
-                catch { }
+                catch (Exception ex) { MessageBox.Show(ex.Message, "Hata"); }
                 finally
                 {
                     wait.Dispose();
@@ -165,8 +165,8 @@ namespace UysFiltreLib.Forms
         }
 
         /// <summary>
-        /// This also fires when loadChecked sets Checked in code, so reloading the ticks rewrites
-        /// DiziGrupKod as it goes.
+        /// This also fires when loadChecked sets Checked in code; Contains keeps a tick restored
+        /// that way from adding its code a second time.
         /// </summary>
         private void objTreeGrpKod1_AfterCheck(object sender, TreeViewEventArgs e)
         {
@@ -174,13 +174,16 @@ namespace UysFiltreLib.Forms
             string GrupKOD = e.Node.Tag.ToString().Substring(Index2 + 1, e.Node.Tag.ToString().Length - Index2 - 1);
 
             // In ARAMA mode, codes are stored bare and the shared ListBox mirrors the node text.
-            // Any other mode stores them with an "A" prefix, and Contains keeps duplicates out.
+            // Any other mode stores them with an "A" prefix. In both, Contains keeps duplicates out.
             if (IslemTip == "ARAMA")
             {
                 if (e.Node.Checked)
                 {
-                    ListBox.Items.Add(e.Node.Text, 0);
-                    DiziGrupKod.Add(GrupKOD);
+                    if (!DiziGrupKod.Contains(GrupKOD))
+                    {
+                        ListBox.Items.Add(e.Node.Text, 0);
+                        DiziGrupKod.Add(GrupKOD);
+                    }
                 }
                 else
                 {
@@ -241,7 +244,8 @@ namespace UysFiltreLib.Forms
             {
                 int Index = tNode.Tag.ToString().IndexOf("|");
                 string GrupKOD = tNode.Tag.ToString().Substring(Index + 1, tNode.Tag.ToString().Length - Index - 1);
-                string AGrupKod = "A" + GrupKOD;
+                // ARAMA keeps bare codes, so the "A" prefix is added only in the other modes.
+                string AGrupKod = (IslemTip == "ARAMA" ? string.Empty : "A") + GrupKOD;
 
                 if (DiziGrupKod.Contains(AGrupKod))
                     tNode.Checked = true;
