@@ -76,9 +76,10 @@ namespace UysFiltreLib
         }
         
         /// <summary>
-        /// Takes the text between the first character and the first "]" of each operand, so
-        /// "[FirmaAd] = 'X'" gives "FirmaAd". New names are added to the passed list, which is also
-        /// returned. AlanDegisti is only ever set to true here.
+        /// Takes the text between the first "[" and the first "]" of each operand, so
+        /// "[FirmaAd] = 'X'" gives "FirmaAd", also inside a nested group or after "Not ". New names
+        /// are added to the passed list, which is also returned. AlanDegisti is only ever set to
+        /// true here.
         /// </summary>
         public static ArrayList GetGridColumnVisibleTrue(ArrayList GridColumnVisibleTrue,DevExpress.Data.Filtering.GroupOperator KriterOp, ref bool AlanDegisti)
         {
@@ -90,7 +91,8 @@ namespace UysFiltreLib
                     string quoteCounterStr = KriterOp.Operands[i].ToString();
                     if (quoteCounterStr != string.Empty)
                     {
-                        quoteCounterStr = quoteCounterStr.Substring(1, firstCounter - 1);
+                        int startCounter = quoteCounterStr.IndexOf("[") + 1;
+                        quoteCounterStr = quoteCounterStr.Substring(startCounter, firstCounter - startCounter);
                         if (!string.IsNullOrEmpty(quoteCounterStr) && !GridColumnVisibleTrue.Contains(quoteCounterStr))
                         {
                             GridColumnVisibleTrue.Add(quoteCounterStr);

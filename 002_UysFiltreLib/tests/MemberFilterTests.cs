@@ -1,5 +1,7 @@
 using System;
+using System.Collections;
 using System.Linq;
+using DevExpress.Data.Filtering;
 using System.Windows.Forms;
 using DevExpress.XtraEditors;
 using DevExpress.XtraGrid;
@@ -47,6 +49,10 @@ namespace UysFiltreLib.Tests
                 var view = (GridView)Uys.Find<GridControl>(filter, "gridUyeListe").MainView;
                 Assert.Equal(new[] { "Ali " + tag }, Uys.Column(view, "Isim").OrderBy(x => x));
             }
+            // A criterion whose first condition sits in a nested group still names its field.
+            var nested = new GroupOperator(GroupOperatorType.Or) { Operands = { new GroupOperator { Operands = { new BinaryOperator("Meslek", "Mimar", BinaryOperatorType.Equal), new BinaryOperator("Ad", "Ali", BinaryOperatorType.Equal) } }, new BinaryOperator("Ad", "Veli", BinaryOperatorType.Equal) } };
+            bool changed = false;
+            Assert.Equal(new[] { "Meslek" }, DBFunctions.GetGridColumnVisibleTrue(new ArrayList(), new GroupOperator { Operands = { nested } }, ref changed).Cast<string>());
         }
 
         [Fact]
