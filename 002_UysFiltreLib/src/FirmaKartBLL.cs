@@ -13,8 +13,8 @@ namespace UysFiltreLib
     {
         #region Sektor bloğu
         /// <summary>
-        /// Null until GetFirmaSektorler first runs. After that the same list is kept for the life
-        /// of the process and is never reloaded here. The one-argument GetFirmaBySektorId reads
+        /// Null until GetFirmaSektorler first loads it whole. After that the same list is kept for
+        /// the life of the process and is never reloaded here. The one-argument GetFirmaBySektorId reads
         /// this field directly.
         /// </summary>
         public static List<P_FirmaSektorler> FirmaSektorler = null;
@@ -27,7 +27,7 @@ namespace UysFiltreLib
         {
             if (FirmaSektorler == null)
             {
-                FirmaSektorler = new List<P_FirmaSektorler>();
+                List<P_FirmaSektorler> Sektorler = new List<P_FirmaSektorler>();
                 DataTable dt = DBFunctions.GetDataTable("Select SektorId, SektorAd, ParentId From P_FirmaSektorler Order By SektorAd");
                 // An empty filter and sort return every current row in the order the query
                 // produced.
@@ -38,8 +38,10 @@ namespace UysFiltreLib
                     packItem.SektorId = Convert.ToInt32(dr["SektorId"]);
                     packItem.SektorAd = dr["SektorAd"].ToString();
                     packItem.ParentId = Convert.ToInt32(dr["ParentId"]);
-                    FirmaSektorler.Add(packItem);
+                    Sektorler.Add(packItem);
                 }
+                // Kept only once every row is read, so a failed load is tried again on the next call.
+                FirmaSektorler = Sektorler;
             }
             return FirmaSektorler;
         }
