@@ -1,5 +1,7 @@
 using System;
+using System.Collections;
 using System.Linq;
+using DevExpress.Data.Filtering;
 using System.Windows.Forms;
 using DevExpress.XtraEditors;
 using DevExpress.XtraGrid;
@@ -47,12 +49,19 @@ namespace UysFiltreLib.Tests
                 var view = (GridView)Uys.Find<GridControl>(filter, "gridUyeListe").MainView;
                 Assert.Equal(new[] { "Ali " + tag }, Uys.Column(view, "Isim").OrderBy(x => x));
             }
+            // A criterion whose first condition sits in a nested group still names its field.
+            var nested = new GroupOperator(GroupOperatorType.Or) { Operands = { new GroupOperator { Operands = { new BinaryOperator("Meslek", "Mimar", BinaryOperatorType.Equal), new BinaryOperator("Ad", "Ali", BinaryOperatorType.Equal) } }, new BinaryOperator("Ad", "Veli", BinaryOperatorType.Equal) } };
+            bool changed = false;
+            Assert.Equal(new[] { "Meslek" }, DBFunctions.GetGridColumnVisibleTrue(new ArrayList(), new GroupOperator { Operands = { nested } }, ref changed).Cast<string>());
         }
 
         [Fact]
         public void MembersAreTickedOneByOneOrAllClearedAndCancelled()
         {
-            Member("Ayse", "Kaya", 1, 1, DateTime.Today, 0, 1, null, "ayse@uye.com");
+            Uys.Run("INSERT INTO P_UyeDurum (UyeDurumID, UyeDurumAd) VALUES (@p0, @p1)", d, "Aktif " + d);
+            Uys.Run("INSERT INTO P_UyeGrubu (UyeGrupID, UyeGrupAd) VALUES (@p0, @p1)", d, "Genc " + d);
+            Member("Ayse", "Kaya", d, 1, DateTime.Today, 0, 1, null, "ayse@uye.com");
+            Uys.Run("UPDATE M_UyeKart SET UyeGrupID = @p0 WHERE DernekID = @p0", d);
             Member("Can", "Tan", 1, 2, DateTime.Today, 0, 1, null, "can@uye.com");
             using (new Dialogs())
             using (var filter = new FrmFltUyeFiltre())
@@ -63,6 +72,8 @@ namespace UysFiltreLib.Tests
                 Assert.Equal(new[] { "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres));
                 Uys.Find<SimpleButton>(filter, "CmdTumunuSec").PerformClick();
                 Assert.Equal(new[] { "ayse@uye.com", "can@uye.com" }, filter.ListSecimUyeler.Select(u => u.EMailAdres).OrderBy(x => x));
+                var ayse = filter.ListSecimUyeler.Single(u => u.EMailAdres == "ayse@uye.com");
+                Assert.Equal(new[] { "Aktif " + d, "Genc " + d }, new[] { ayse.UyeDurumAd, ayse.UyeGrupAd });
                 Uys.Find<SimpleButton>(filter, "CmdSecimleriKaldir").PerformClick();
                 Assert.Empty(filter.ListSecimUyeler);
                 Uys.Find<SimpleButton>(filter, "CmdTumunuSec").PerformClick();
