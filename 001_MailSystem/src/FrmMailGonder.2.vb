@@ -285,10 +285,9 @@ Partial Public Class FrmMailGonder
                 Next
             Next
 
-            ' The folder c:\Torrano_Y must already exist, or WriteAllText throws and no mail is
-            ' sent.
-            System.IO.File.WriteAllText("c:\Torrano_Y\test.csv", sAlan)
-            Dim strDosyaAd As String = "c:\Torrano_Y\test.csv"
+            ' The file goes to the user's temporary folder, which always exists.
+            Dim strDosyaAd As String = Path.Combine(Path.GetTempPath(), "test.csv")
+            System.IO.File.WriteAllText(strDosyaAd, sAlan)
             sAlan = File.ReadAllText(strDosyaAd)
             Dim fileName As String = "test.csv"
             Dim ms As MemoryStream = New MemoryStream(Encoding.UTF8.GetBytes(sAlan))
@@ -299,6 +298,7 @@ Partial Public Class FrmMailGonder
             req.ContentLength = ms.Length
             Dim dStream As Stream = req.GetRequestStream()
             ms.CopyTo(dStream, 4096)
+            dStream.Close()
             ms.Close()
 
             Dim webResponse As WebResponse = req.GetResponse()
@@ -365,14 +365,18 @@ Partial Public Class FrmMailGonder
 
         Dim filestream As FileStream = System.IO.File.OpenRead(filepath)
 
-        req = WebRequest.Create(Convert.ToString(My.Settings.MailApiAdresi & "/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=") & filename)
-        req.Method = "PUT"
-        ' ContentLength has to be set before GetRequestStream, because the body is written with a
-        ' fixed length.
-        req.ContentLength = filestream.Length
-        dStream = req.GetRequestStream()
-        filestream.CopyTo(dStream, 4096)
-        filestream.Close()
+        Try
+            req = WebRequest.Create(Convert.ToString(My.Settings.MailApiAdresi & "/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=") & filename)
+            req.Method = "PUT"
+            ' ContentLength has to be set before GetRequestStream, because the body is written with a
+            ' fixed length.
+            req.ContentLength = filestream.Length
+            dStream = req.GetRequestStream()
+            filestream.CopyTo(dStream, 4096)
+            dStream.Close()
+        Finally
+            filestream.Close()
+        End Try
 
         webResponse = req.GetResponse()
         Dim result As String = New StreamReader(webResponse.GetResponseStream(), Encoding.UTF8).ReadToEnd()

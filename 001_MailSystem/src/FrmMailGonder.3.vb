@@ -77,11 +77,12 @@ Partial Public Class FrmMailGonder
 
     End Sub
     ''' <summary>
-    ''' Because of On Error Resume Next, a failed request or decode leaves the return value as
-    ''' Nothing instead of throwing.
+    ''' Because of On Error Resume Next, a failed request or decode leaves the return value empty
+    ''' instead of throwing, and the caller's parse then reports the failure.
     ''' </summary>
     Shared Function DurumEmail(ByVal status As String) As String
         On Error Resume Next
+        DurumEmail = String.Empty
         Dim wc As New WebClient()
 
         Dim vals As New NameValueCollection()
@@ -309,6 +310,7 @@ Partial Public Class FrmMailGonder
         grdDetayliHataliMailList.DataSource = dtDetayliHatali
     End Sub
     Private Sub cmdGonderimDurum_Click(sender As Object, e As EventArgs) Handles cmdGonderimDurum.Click
+        On Error GoTo Hata
 
         Dim wc As New WebClient()
 
@@ -357,7 +359,10 @@ Partial Public Class FrmMailGonder
         End Using
 
         grdDetayliMailDurumlari.DataSource = dtGonderilenMailler
+        Exit Sub
 
+Hata:
+        MsgBox("Gönderim durum kayıtları alınamadı : " & Err.Description, MsgBoxStyle.Critical, "Uyarı")
     End Sub
 
 #End Region
@@ -393,6 +398,7 @@ Partial Public Class FrmMailGonder
                 End While
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Uyarı")
         End Try
 
         Return csvData
@@ -458,16 +464,15 @@ Partial Public Class FrmMailGonder
 
     Private Sub cmdYeniImza_Click(sender As Object, e As EventArgs) Handles cmdYeniImza.Click
 
-        ' With On Error Resume Next, a failure in any later step, including the save, ends without
-        ' a message.
-        On Error Resume Next
-        If IsNothing(txtMailKonu.Text) Then
+        ' A failure in any later step, including the save, is reported and the unsaved row dropped.
+        On Error GoTo Hata
+        If String.IsNullOrEmpty(txtMailKonu.Text) Then
             MsgBox("Lütfen imza için mail konusu girişi yapınız.", MsgBoxStyle.Information, "Uyarı")
             txtMailKonu.Focus()
             Exit Sub
         End If
 
-        If txtMailHTML.BodyHtml.Length < 10 Then
+        If Len(txtMailHTML.BodyHtml) < 10 Then
             MsgBox("Lütfen imza için mail tasarımı üzerinde çalışmanızı yapınız", MsgBoxStyle.Information, "Uyarı")
             txtMailHTML.Focus()
             Exit Sub
@@ -485,19 +490,23 @@ Partial Public Class FrmMailGonder
         dtApiImza.Rows.Add(dr)
 
         DBConn.oFactory.Fc_Kaydet(dtApiImza, 1, "Select * from TblMail_MailImza Where ApiSira=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
+        Exit Sub
 
+Hata:
+        dtApiImza.RejectChanges()
+        MsgBox("İmzanız kaydedilemedi : " & Err.Description, MsgBoxStyle.Critical, "Uyarı")
     End Sub
 
     Private Sub cmdYeniSablon_Click(sender As Object, e As EventArgs) Handles cmdYeniSablon.Click
 
-        On Error Resume Next
-        If IsNothing(txtMailKonu.Text) Then
+        On Error GoTo Hata
+        If String.IsNullOrEmpty(txtMailKonu.Text) Then
             MsgBox("Lütfen imza için mail konusu girişi yapınız.", MsgBoxStyle.Information, "Uyarı")
             txtMailKonu.Focus()
             Exit Sub
         End If
 
-        If txtMailHTML.BodyHtml.Length < 10 Then
+        If Len(txtMailHTML.BodyHtml) < 10 Then
             MsgBox("Lütfen imza için mail tasarımı üzerinde çalışmanızı yapınız", MsgBoxStyle.Information, "Uyarı")
             txtMailHTML.Focus()
             Exit Sub
@@ -515,7 +524,11 @@ Partial Public Class FrmMailGonder
         dtApiImza.Rows.Add(dr)
 
         DBConn.oFactory.Fc_Kaydet(dtApiImza, 1, "Select * from TblMail_MailImza Where ApiSira=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
+        Exit Sub
 
+Hata:
+        dtApiImza.RejectChanges()
+        MsgBox("Tasarımınız kaydedilemedi : " & Err.Description, MsgBoxStyle.Critical, "Uyarı")
     End Sub
 
 #End Region

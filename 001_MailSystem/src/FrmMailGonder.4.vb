@@ -14,7 +14,8 @@ Partial Public Class FrmMailGonder
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub cmdRedLine_Click(sender As Object, e As EventArgs) Handles cmdRedLine.Click
-        On Error Resume Next
+        ' A failed download or a short log line stops here with a message, before the delete below.
+        On Error GoTo Hata
         Dim webClient As New WebClient
         Dim line As String
         Dim MailAdres As String
@@ -75,7 +76,7 @@ Partial Public Class FrmMailGonder
         ' TblMail_RedLine is rebuilt for this ApiKey from the log. The delete below keeps only
         ' rows marked KaraListe, DNSProblem or AccountProblem, so those survive every refresh.
         ' Every other category is removed and then re-added only if it is still in the log for the
-        ' chosen dates.
+        ' chosen dates. An address already listed with the same category is not added again.
         Me.ProgressBarHatali.Properties.Maximum = dr2.Count
         Me.ProgressBarHatali.Properties.Minimum = 0
         ' Hataları sil
@@ -92,9 +93,15 @@ Partial Public Class FrmMailGonder
             If Durum = "ConnectionTerminated" Or Durum = "Ignore" Or Durum = "Timeout" Or Durum = "Unknown" Or Durum = "GreyListed" Or Durum = "NotDelivered" Then
             Else
                 Dim arrList() As String = MailAdres.Split(CType("@", Char))
-                Adress = arrList(1)
+                Adress = If(arrList.Length > 1, arrList(1), String.Empty)
                 sql = "Insert Into TblMail_RedLine(ApiKey,BouncedMail,BouncedDurum,BouncedDomain) Values('" & Replace(GLCODE.GlApiKey, "'", "''") & "','" & Replace(MailAdres, "'", "''") & "','" & Replace(Durum, "'", "''") & "','" & Replace(Adress, "'", "''") & "')"
-                DBConn.oFactory.ExecuteNonQuery(CommandType.Text, sql)
+                Dim _Parameters(2) As DBHelper.Parameters
+                _Parameters(0).ParamName = "@ApiKey" : _Parameters(0).ParamValue = GLCODE.GlApiKey
+                _Parameters(1).ParamName = "@BouncedMail" : _Parameters(1).ParamValue = MailAdres
+                _Parameters(2).ParamName = "@BouncedDurum" : _Parameters(2).ParamValue = Durum
+                If DBConn.oFactory.DataAdapter(CommandType.Text, "Select MailDurumID From TblMail_RedLine Where ApiKey = @ApiKey And BouncedMail = @BouncedMail And BouncedDurum = @BouncedDurum", _Parameters).Tables(0).Rows.Count = 0 Then
+                    DBConn.oFactory.ExecuteNonQuery(CommandType.Text, sql)
+                End If
             End If
 
             ' DoEvents repaints the progress bar, but it also lets other clicks on this form run
@@ -105,6 +112,10 @@ Partial Public Class FrmMailGonder
 
 
         Pb2SeviyeHataliYukle() ' 2. Seviye Red Edilen Eposta Listesine Ekliyor
+        Exit Sub
+
+Hata:
+        MsgBox("Gönderim durum kayıtları alınamadı : " & Err.Description, MsgBoxStyle.Critical, "Uyarı")
     End Sub
 
     Private Sub cmd2SeviyeSil_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles cmd2SeviyeSil.ButtonClick
@@ -214,12 +225,12 @@ Partial Public Class FrmMailGonder
 
                 _Stream.Write(buff, 0, contentLen)
 
-                contentLen = fs.Read(buff, 0, buffLength)
-
                 ' ### Progress Bar ###
                 ProgressBarControl1.EditValue += contentLen
                 Application.DoEvents()
                 ' ### Progress Bar ###
+
+                contentLen = fs.Read(buff, 0, buffLength)
             Loop
 
             ' Closing the request stream ends the transfer on the server side.
@@ -241,6 +252,8 @@ Partial Public Class FrmMailGonder
 
             MessageBox.Show(_Exception.Message, "Ftp'ye Dosya Gönderilirken Hata Oluştu... ", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+            fs.Close()
+            _FtpWebRequest.Abort()
             Return False
 
         End Try
@@ -275,8 +288,12 @@ Partial Public Class FrmMailGonder
         chart.RuntimeSeriesSelectionMode = SeriesSelectionMode.Series
 
         chart.Dock = DockStyle.Fill
-        ' Clearing first keeps only the newest chart inside chartDurum.
+        ' Clearing first keeps only the newest chart inside chartDurum; the older ones are disposed.
+        Dim eskiler = chartDurum.Controls.Cast(Of Control)().ToArray()
         chartDurum.Controls.Clear()
+        For Each eski In eskiler
+            eski.Dispose()
+        Next
         chartDurum.Controls.Add(chart)
 
     End Sub
@@ -328,6 +345,8 @@ Partial Public Class FrmMailGonder
                 FTPFilename = FcMailDuzelt(Mid(strFileName.Substring(strFileName.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100))
                 FTPAddress = "ftp://" & dtKullanici.Rows(0)("FtpHost") & "/" & dtKullanici.Rows(0)("FtpFolder") & "/" & FTPFilename
                 _Status = UploadFile(strFileName, FTPAddress, dtKullanici.Rows(0)("FtpKullaniciAd"), dtKullanici.Rows(0)("FtpSifre"))
+                ' An image whose FTP upload fails is not put into the mail.
+                If Not _Status Then Continue For
                 img = "<td><img src=" & """" & dtKullanici.Rows(0)("FtpWebSayfasi") & "/" & FTPFilename & """" & "></td>"
                 txtMailHTML.Content.InsertHtml(img, True)
                 Application.DoEvents()
@@ -382,6 +401,7 @@ Partial Public Class FrmMailGonder
                     If foo.Length > 0 Then
                         Dim dr As DataRow = dtGonderiList.NewRow()
                         dr("KayitID") = sayac + 1
+                        sayac += 1
                         dr("GrupAd") = s.UyeGrupAd
                         dr("EMailAdres") = s.EMailAdres
                         dr("AdSoyad") = s.Isim

@@ -72,6 +72,21 @@ Public Class MailSendTests
         End Sub
     End Class
 
+    ' Points the program's mail API address at a closed port until disposed, as when the network fails.
+    Private Class ApiDown
+        Implements IDisposable
+        Private ReadOnly Settings As Configuration.ApplicationSettingsBase = GetType(FrmMailGonder).Assembly.GetType("MailSystem.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        Private ReadOnly Address As Object = Settings("MailApiAdresi")
+
+        Public Sub New()
+            Settings("MailApiAdresi") = "http://127.0.0.1:1"
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Settings("MailApiAdresi") = Address
+        End Sub
+    End Class
+
     <Fact>
     Public Sub FileAttachedGoesUpByFtpAndIsRemovedImageGoesUpIntoTheBody()
         Dim frm = Open()
@@ -202,6 +217,10 @@ Public Class MailSendTests
             End Using
             Dim r = Db("SELECT Durum, Gonderilen, Teslim, Hatali, Acilan, LinkTiklanan, Beklemede FROM TblMail_Gonderiler WHERE KayitID = @p0", kayit).Rows(0)
             Assert.Equal({"complete", 3, 2, 1, 3, 1, 0}, r.ItemArray)
+            Using d As New Dialogs(), down As New ApiDown()
+                Click(Cell(frm.grdGonderilmisListe, 0, "cmdGonderiKontrol"))
+                Assert.StartsWith("Seçili paketin durum kaydını alamazsınız.", d.Texts.Single())
+            End Using
             Click(Cell(frm.grdGonderilmisListe, 0, "cmdMailGetir"))
             Assert.Equal("Duyuru", Ctl(Of Control)(frm, "txtMailKonu").Text)
             Assert.Equal("<p>Merhaba</p>", frm.txtMailHTML.BodyHtml)
@@ -224,8 +243,16 @@ Public Class MailSendTests
             Press(frm, "cmdGonderimDurum")
             Assert.Equal(5, Rows(frm, "grdDetayliMailDurumlari").Rows.Count)
             Press(frm, "cmdRedLine")
+            Press(frm, "cmdRedLine")
             Dim red = Function() Db("SELECT BouncedMail, BouncedDurum FROM TblMail_RedLine WHERE ApiKey = @p0 ORDER BY MailDurumID", Key).Rows.Cast(Of DataRow)().Select(Function(x) x(0) & " " & x(1)).ToArray()
-            Assert.Equal({"eski@z.com KaraListe", "DNSProblem@y.invalid DNSProblem", "Spam@y.invalid Spam"}, red())
+            Dim listed = {"eski@z.com KaraListe", "DNSProblem@y.invalid DNSProblem", "Spam@y.invalid Spam"}
+            Assert.Equal(listed, red())
+            Using d As New Dialogs(), down As New ApiDown()
+                Press(frm, "cmdGonderimDurum")
+                Press(frm, "cmdRedLine")
+                Assert.Equal(2, d.Texts.Count)
+            End Using
+            Assert.Equal(listed, red())
             Using d As New Dialogs("Yes")
                 Click(Cell(frm.grdDetayliHataliMailList, 0, "cmd2SeviyeSil"))
             End Using
