@@ -22,7 +22,7 @@ Public Class FormUYSHataliMailKontrol
 
     Private Sub cmdDuzeltmeIslemi_Click(sender As Object, e As EventArgs) Handles cmdDuzeltmeIslemi.Click
         ' Load can exit before strConnString is set, so the same check is repeated here.
-        If IsDBNull(GLCODE.dtKullanici.Rows(0).Item("UYSVeritabaniBaglanti")) Then
+        If GLCODE.dtKullanici.Rows.Count = 0 OrElse IsDBNull(GLCODE.dtKullanici.Rows(0).Item("UYSVeritabaniBaglanti")) Then
             MsgBox("UYS Veritabanı bağlantı işleminiz yapılmamıştır." & vbCrLf & "UYS bağlantılı olarak çalışmak istiyorsanız lütfen Örnek Yazılım Destek : 555 010 00 00 telefonundan ulaşarak isteğinizi belirtiniz.", MsgBoxStyle.Information, "Uyarı")
             Exit Sub
         End If
@@ -60,20 +60,22 @@ Public Class FormUYSHataliMailKontrol
             Application.DoEvents()
             ProgressBarControl1.EditValue = i
             Hatali = DtHatali.Rows(i).Item("HataliMailler")
-            Dim UyeRow = (From mail In DtMailler.Select("EMailAdres Like '%" & Replace(Hatali, "'", "''") & "%'") Select mail).FirstOrDefault()
-            If Not UyeRow Is Nothing Then
+            ' The bad address matches only a whole entry of the address field (entries parted by
+            ' ; , or spaces), in any letter case, and is taken out of every member holding it.
+            Dim Desen As String = "(?<![^;,\s])" & RegularExpressions.Regex.Escape(Hatali) & "(?![^;,\s])"
+            Dim UyeRows = (From mail In DtMailler.Select("EMailAdres Like '%" & Replace(Hatali, "'", "''") & "%'") Where RegularExpressions.Regex.IsMatch(mail("EMailAdres"), Desen, RegularExpressions.RegexOptions.IgnoreCase) Select mail).ToArray()
+            If UyeRows.Length > 0 Then
                 BulunanMailSayısı = BulunanMailSayısı + 1
-                UyeRow("EMailAdres") = Replace(UyeRow("EMailAdres"), Hatali, "")
+            End If
+            For Each UyeRow In UyeRows
+                UyeRow("EMailAdres") = RegularExpressions.Regex.Replace(UyeRow("EMailAdres"), Desen, "", RegularExpressions.RegexOptions.IgnoreCase)
                 UyeRow("OzelAlan15") = Hatali
-                ' This holds the length of what is left as a number, so the next test checks how
-                ' many digits that length has.
+                ' The length of what is left: under 5 characters no address remains.
                 Dim strMailKontrol = Len(UyeRow("EMailAdres"))
-                ' A length under 10000 has fewer than 5 digits, so this is true for any shorter
-                ' remaining text.
-                If strMailKontrol.ToString.Length < 5 Then
+                If strMailKontrol < 5 Then
                     UyeRow("ChEmail") = 0
                 End If
-            End If
+            Next
             ' i is zero-based, so the second number is one less than the rows processed.
             LbBulunan.Text = "Bulunan Mail Sayısı: " & BulunanMailSayısı.ToString & "/" & i.ToString & " .Adet Düzenleniyor...."
         Next i
@@ -85,7 +87,7 @@ Public Class FormUYSHataliMailKontrol
 
         ' UyeID=-1 makes this query return no rows, so only its table and column list carry
         ' information.
-        Db.Fc_Kaydet(DtMailler, DbHelperExt.RecMode.InsUp, "Select UyeID,  EMailAdres, OzelAlan15  from M_UyeKart Where UyeID=-1")
+        Db.Fc_Kaydet(DtMailler, DbHelperExt.RecMode.InsUp, "Select UyeID,  EMailAdres, OzelAlan15, ChEmail  from M_UyeKart Where UyeID=-1")
         MsgBox("Üye yönetim sistemi içerisinde üyeler üzerinde mail doğrulaması yapılmıştır. Lütfen hatalı mail alanından kontrol ediniz", MsgBoxStyle.Information, "Uyarı")
 
     End Sub
@@ -203,8 +205,14 @@ Public Class FormUYSHataliMailKontrol
     End Sub
 
     Private Sub FormUYSHataliMailKontrol_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Any failing statement below is skipped, and execution continues with the next one.
-        On Error Resume Next
+        ' Any failure here shows the error and closes the form.
+        On Error GoTo L0
+        ' PbHataListesiGetir fills rows by these column names, so they exist even when Load exits
+        ' early. The guard keeps Columns.Add from running twice on the same table.
+        If IsNothing(DtHatali.Columns("HataliMailler")) Then
+            DtHatali.Columns.Add("HataliMailler", Type.[GetType]("System.String"))
+            DtHatali.Columns.Add("HataSebebi", Type.[GetType]("System.String"))
+        End If
         ' Quotes in the key are doubled so they stay inside the SQL string literal.
         GLCODE.dtKullanici = DBConn.oFactory.DataAdapter(Data.CommandType.Text, "Select * from TblMail_Kullanici Where ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'").Tables(0)
         If GLCODE.dtKullanici.Rows.Count = 0 Then
@@ -217,13 +225,11 @@ Public Class FormUYSHataliMailKontrol
             Exit Sub
         End If
 
-        ' The guard keeps Columns.Add from running twice on the same table.
-        If IsNothing(DtHatali.Columns("HataliMailler")) Then
-            DtHatali.Columns.Add("HataliMailler", Type.[GetType]("System.String"))
-            DtHatali.Columns.Add("HataSebebi", Type.[GetType]("System.String"))
-        End If
-
         ' This is the only place strConnString is set. If Load exits earlier, it stays empty.
         strConnString = PassX.XValvitorCoz(GLCODE.dtKullanici.Rows(0).Item("UYSVeritabaniBaglanti"), "YOUR_DECRYPTION_KEY")
+        Exit Sub
+L0:
+        MsgBox("Veritabanı bağlantısı yapılamadı.Hata : " & Err.Description, MsgBoxStyle.Information, "Uyarı")
+        Me.Close()
     End Sub
 End Class

@@ -174,8 +174,8 @@ Public Class FrmUysEntegrasyon
 
         If Dt.Rows.Count = 0 Then
             MsgBox("Tanımlı kullanıcı bilginiz bulunmamaktadır.", 64, "Uyarı")
-            ' Leaving here keeps the form open with an empty connection string and no columns in
-            ' DtHatali.
+            ' Without an account there is no connection string, so the form closes.
+            Me.Close()
             Exit Sub
         End If
 
@@ -257,14 +257,15 @@ L0:
         For i As Integer = 0 To DtHatali.Rows.Count - 1
             Application.DoEvents()
             LcMail = DtHatali.Rows(i)("HataliMailler")
-            ' The match is a substring LIKE, so the bad address is also found inside a field
-            ' holding several addresses; only the first matching member is changed, and OzelAlan15
-            ' is overwritten with the removed address.
-            Dim row As DataRow = Dt.Select("EMailAdres Like '%" & Replace(LcMail, "'", "''") & "%'").FirstOrDefault
-            If Not row Is Nothing Then
-                row("EMailAdres") = Replace(row("EMailAdres"), LcMail, "")
+            ' The bad address matches only a whole entry of the address field (entries parted by
+            ' ; , or spaces), in any letter case, so it is also found in a field holding several
+            ' addresses; every member holding it is changed, and OzelAlan15 is overwritten with the
+            ' removed address.
+            Dim LcDesen As String = "(?<![^;,\s])" & Regex.Escape(LcMail) & "(?![^;,\s])"
+            For Each row As DataRow In Dt.Select("EMailAdres Like '%" & Replace(LcMail, "'", "''") & "%'").Where(Function(r) Regex.IsMatch(r("EMailAdres"), LcDesen, RegexOptions.IgnoreCase))
+                row("EMailAdres") = Regex.Replace(row("EMailAdres"), LcDesen, "", RegexOptions.IgnoreCase)
                 row("OzelAlan15") = LcMail
-            End If
+            Next
         Next
 
         oDb.Fc_Kaydet(Dt, DbHelperExt.RecMode.InsUp, "Select UyeID,  EMailAdres, OzelAlan15  from M_UyeKart Where UyeID=-1")

@@ -71,9 +71,11 @@ Public Class UysTests
         Uys("INSERT INTO P_TreeGrup (TabloAd, DernekID, GrupKod, GrupAd, SiraId) VALUES ('UYE_KART', 1, @p0, @p1, 1)", kod, grup)
         Uys("INSERT INTO M_DernekTanim (DernekID, DernekAd) VALUES (@p0, 'Dernek')", Sube)
         Uys("INSERT INTO M_FirmaKart (DernekID, KartTipi, IsDeleted, FirmaAd) VALUES (@p0, 1, 0, 'Firma')", Sube)
+        Member("Uzun", "a.nomailbox." & Sube & "@uye.invalid")
         Member("Aktif", "aktif@uye.com;nomailbox." & Sube & "@uye.invalid", 1, "A" & kod & ";")
         Member("Pasif", "pasif@uye.com", 2, "A" & kod & ";")
         Member("Adressiz", Nothing, 1, "A" & kod & ";")
+        Member("Buyuk", "NOMAILBOX." & Sube & "@UYE.INVALID")
         Db("INSERT INTO TblMail_MailList (ApiKey, GrupAd, EMailAdres) VALUES (@p0, @p1, 'eski@uye.com')", key, grup)
         Send(key, "nomailbox." & Sube & "@uye.invalid")
         Dim frm As New FrmUysEntegrasyon
@@ -88,23 +90,48 @@ Public Class UysTests
             Ctl(Of XtraTabControl)(frm, "TabUYS").SelectedTabPage = Ctl(Of XtraTabPage)(frm, "XtraTabPage2")
             Ctl(Of Button)(frm, "cmdHataliMailList").PerformClick()
         End Using
-        Assert.Equal({"aktif@uye.com;|nomailbox." & Sube & "@uye.invalid", "pasif@uye.com|", "|"}, Mails())
+        Assert.Equal({"a.nomailbox." & Sube & "@uye.invalid|", "aktif@uye.com;|nomailbox." & Sube & "@uye.invalid", "pasif@uye.com|", "|", "|nomailbox." & Sube & "@uye.invalid"}, Mails())
     End Sub
 
     <Fact>
     Public Sub BadAddressesAreSavedToTheMembersOnlyAfterConfirmation()
         Dim key = UysLogin()
+        Member("Sifir", "a.nomailbox." & Sube & "@uye.invalid")
         Member("Bir", "bir@uye.com;nomailbox." & Sube & "@uye.invalid")
         Member("Iki", "iki@uye.com;iptal" & Sube & "@uye.com")
+        Member("Uc", "NOMAILBOX." & Sube & "@UYE.INVALID")
+        Uys("UPDATE M_UyeKart SET ChEmail = 1 WHERE DernekID = @p0", Sube)
         Send(key, "nomailbox." & Sube & "@uye.invalid;iptal" & Sube & "@uye.com", "iptal" & Sube & "@uye.com")
         Dim frm As New FormUYSHataliMailKontrol
         Using d As New Dialogs("Yes", "No", "Yes")
             frm.Show()
             Ctl(Of Button)(frm, "cmdHataliMailList").PerformClick()
             Ctl(Of Button)(frm, "cmdDuzeltmeIslemi").PerformClick()
-            Assert.Equal({"bir@uye.com;nomailbox." & Sube & "@uye.invalid|", "iki@uye.com;iptal" & Sube & "@uye.com|"}, Mails())
+            Assert.Equal({"a.nomailbox." & Sube & "@uye.invalid|", "bir@uye.com;nomailbox." & Sube & "@uye.invalid|", "iki@uye.com;iptal" & Sube & "@uye.com|", "NOMAILBOX." & Sube & "@UYE.INVALID|"}, Mails())
             Ctl(Of Button)(frm, "cmdDuzeltmeIslemi").PerformClick()
         End Using
-        Assert.Equal({"bir@uye.com;|nomailbox." & Sube & "@uye.invalid", "iki@uye.com;|iptal" & Sube & "@uye.com"}, Mails())
+        Assert.Equal({"a.nomailbox." & Sube & "@uye.invalid|", "bir@uye.com;|nomailbox." & Sube & "@uye.invalid", "iki@uye.com;|iptal" & Sube & "@uye.com", "|nomailbox." & Sube & "@uye.invalid"}, Mails())
+        ' Only a member left without an address stops getting mail.
+        Assert.Equal({"1", "1", "1", "0"}, Uys("SELECT ChEmail FROM M_UyeKart WHERE DernekID = @p0 ORDER BY UyeID", Sube).Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()))
+    End Sub
+
+    <Fact>
+    Public Sub WithoutAUysConnectionOrAnAccountTheBadListStillShowsAndNothingIsChanged()
+        Dim key = Login()
+        Send(key, "nomailbox." & Sube & "@uye.invalid")
+        Using d As New Dialogs("OK", "Yes")
+            Dim frm As New FormUYSHataliMailKontrol
+            frm.Show()
+            Ctl(Of Button)(frm, "cmdHataliMailList").PerformClick()
+            Assert.Equal({"nomailbox." & Sube & "@uye.invalid"}, Rows(frm, "grdHataliMailList").Rows.Cast(Of DataRow)().Select(Function(r) r("HataliMailler")))
+            Db("DELETE FROM TblMail_Kullanici WHERE ApiKey = @p0", key)
+            Dim frm2 As New FormUYSHataliMailKontrol
+            frm2.Show()
+            Ctl(Of Button)(frm2, "cmdDuzeltmeIslemi").PerformClick()
+            Dim ent As New FrmUysEntegrasyon
+            ent.Show()
+            Assert.True(ent.IsDisposed)
+            Assert.Equal({"UYS Ver", "UYS ile", "Tanımlı", "UYS Ver", "Tanımlı"}, d.Texts.Select(Function(t) t.Substring(0, 7)))
+        End Using
     End Sub
 End Class
