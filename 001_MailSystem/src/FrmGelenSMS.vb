@@ -74,7 +74,7 @@ Public Class FrmGelenSMS
                 sTmp = SDizoki(x)
             End If
             txtSmsDefaultBaslik.Properties.Items.Add(sTmp)
-            If sTmp.Length > 0 Then
+            If sTmp.Length > 1 Then
                 ' A title starting with "08" becomes the default. If several match, the last one
                 ' wins.
                 If sTmp.Substring(0, 2) = "08" Then

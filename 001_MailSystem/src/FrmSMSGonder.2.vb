@@ -90,8 +90,11 @@ Partial Public Class FrmSMSGonder
         Thread.Sleep(10)
         Application.DoEvents()
 
+        Err.Clear()
         oFactory.Fc_Kaydet(dtSms, DBHelper.RecMode.AddOnly, "Select * from TblMail_SmsList Where KayitID=-1 And ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'")
         prgDurum.Visible = False
+        ' A failed save is shown and the typed numbers stay in the box.
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Hata Kodu : " & Err.Number.ToString()) : Exit Sub
 
         txtMailList.Text = String.Empty
         txtEkleGrupAd.Text = String.Empty
@@ -106,14 +109,15 @@ Partial Public Class FrmSMSGonder
         txtEkleMailGrup.Properties.DataSource = DtSmsGrup
     End Sub
     Private Sub PbSmsBaslikGetir()
-        ' Any failure, such as a provider error or no row in dtKullanici, ends at the settings
-        ' warning.
+        ' A provider error code is shown and ends the method. Any other failure, such as no reply
+        ' or no row in dtKullanici, ends at the settings warning.
         On Error GoTo L0
         Dim LcGelenCevap As String
         LcGelenCevap = Orjinatorler()
         ' A two-character reply is an error code, turned into text by Fc_SmsHataMesaji.
         If LcGelenCevap.Length = 2 Then  'Uzunlukları 2 ise hatalıdır.
             MsgBox(Fc_SmsHataMesaji(LcGelenCevap))
+            Exit Sub
         End If
         Dim LcBaslik As String = String.Empty
         ' Sender titles arrive separated by tabs.

@@ -129,10 +129,13 @@ Partial Public Class FrmSMSGonder
             Loop
 
             ' All collected rows are inserted in one call, after every line has passed the checks.
-            oFactory.Fc_Kaydet(DtProg, DBHelper.RecMode.Insert, "Select * from TblMail_SmsList Where KayitID=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
+            ' When the insert fails, Kayit keeps -1 and the pasted list stays for another try.
+            Dim Kayit As Long = -1
+            Kayit = oFactory.Fc_Kaydet(DtProg, DBHelper.RecMode.Insert, "Select * from TblMail_SmsList Where KayitID=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
             PbSmsGruplariYukle()
 
             prgDurum.Visible = False
+            If Kayit = -1 Then Exit Sub
             txtMailList.Text = String.Empty
 
             txtEkleGrupAd.Text = String.Empty
@@ -254,6 +257,7 @@ Hata:
         Dim dt As DataTable
         Dim Mesaj As String
         Dim Gonderildiri As String
+        Dim Hatali As String = "$"
 
         Gonderildiri = String.Empty
 
@@ -262,7 +266,7 @@ Hata:
         Dim i, m As Integer
         Dim Mesaji As String
         ' The title must be at least 3 characters long.
-        If txtSmsDefaultBaslik.EditValue.ToString.Length < 3 Then
+        If NzStr(txtSmsDefaultBaslik.EditValue, "").ToString.Length < 3 Then
             MsgBox("Lütfen mesaj başlığınızı seçiniz.", MsgBoxStyle.Information, "Uyarı")
             txtSmsDefaultBaslik.Focus()
             Exit Sub
@@ -330,13 +334,17 @@ Hata:
                         Mesaji = Replace(Mesaji, "{OzelAlan5}", NzStr(dt.Rows(m)("OzelAlan5"), ""))
                     End If
                     ' Each call in this path carries a single number.
-                    Cepler = dt.Rows(m)("CepTelefon")
+                    Cepler = NzStr(dt.Rows(m)("CepTelefon"), "")
 
                     If Not ChkIleriTarih.Checked Then
                         Gonderildiri = ModuleSmsGonder.FcSmsGonder(Mesaji, Cepler, ClsAktif.Simdi, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
                     Else
                         Gonderildiri = ModuleSmsGonder.FcSmsGonder(Mesaji, Cepler, txtIleriTarih.EditValue, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
                     End If
+                    ' A failed reply is kept, so a later success cannot hide it. With no reply at all
+                    ' (XMLPOST has shown why) the remaining rows are not tried.
+                    If Mid(Gonderildiri, 1, 1) <> "$" Then Hatali = Gonderildiri
+                    If Gonderildiri Is Nothing Then Exit For
 
                 Else
                     ' Numbers are joined as a comma list that keeps a trailing comma.
@@ -371,8 +379,11 @@ Hata:
 
         End If
 
-        ' In the per-row path this holds only the last call's reply. A reply starting with "$"
-        ' counts as success, and anything else is turned into an error text.
+        ' In the per-row path a failed reply wins over the last one. Nothing sent (no rows) or no
+        ' reply ends here. A reply starting with "$" counts as success, and anything else is
+        ' turned into an error text.
+        If Hatali <> "$" Then Gonderildiri = Hatali
+        If Gonderildiri = String.Empty Then Exit Sub
         Dim j2 As String = Gonderildiri.Substring(0, 1)
 
 
@@ -404,6 +415,9 @@ Hata:
         DtSMS.Columns.Add("IADE", System.Type.GetType("System.Double"))
 
         Dim Durum As String = ModuleSmsGonder.SmsDurumRaporu(GLCODE.FcDateTime(KrBasTarih.Value).ToString, GLCODE.FcDateTime(KrBitTarih.Value).ToString)
+        ' No reply (already shown) or a two-character error code is not report data.
+        If Durum Is Nothing Then Exit Sub
+        If Durum.Length = 2 Then MsgBox(Fc_SmsHataMesaji(Durum)) : Exit Sub
         Dim Sayac As Integer
         Dim dr As DataRow
 

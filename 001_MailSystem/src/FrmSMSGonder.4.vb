@@ -12,7 +12,7 @@ Partial Public Class FrmSMSGonder
         Dim sondurum As String = FcSmsIptal(PAKETKOD)
         ' A leading "$" marks success. The refunded count is the text between it and the last two
         ' characters, so a 6-character result shows characters 1 to 3.
-        If sondurum.Substring(0, 1) = "$" Then
+        If Mid(sondurum, 1, 1) = "$" Then
             MsgBox("İptal işlemi başarı ile gerçekleştirilmiştir." & sondurum.Substring(1, sondurum.Length - 3).ToString & " Adet Kontürünüz geri yüklenmiştir.", MsgBoxStyle.Information, "Uyarı") : Exit Sub
         Else
             MsgBox("İptal işlemi gerçekleştirilemedi.", MsgBoxStyle.Critical, "Uyarı") : Exit Sub
@@ -31,6 +31,9 @@ Partial Public Class FrmSMSGonder
         dt.Columns.Add("CEPTELEFONU", Type.GetType("System.String"))
         dt.Columns.Add("DURUM", Type.GetType("System.String"))
         Dim sondurum As String = SmsPaketDurumRapor(PAKETKOD)
+        ' No reply (already shown) or a two-character error code is not report data.
+        If sondurum Is Nothing Then Exit Sub
+        If sondurum.Length = 2 Then MsgBox(Fc_SmsHataMesaji(sondurum)) : Exit Sub
         Using sr As New IO.StringReader(sondurum)
             Dim stringReader As New IO.StringReader(sondurum)
             Do

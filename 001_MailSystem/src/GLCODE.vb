@@ -73,13 +73,14 @@ Module GLCODE
         Return (System.Text.Encoding.UTF8.GetString(responseData))
 
 Err:
-        ' This code shows a connection warning and returns Nothing. Any other error returns its
-        ' number as text in place of a reply.
+        ' This code shows a connection warning; any other error shows its description. Either way
+        ' the caller gets Nothing in place of a reply.
         If Err.Number = -2146697211 Then
             MsgBox("Lütfen internet bağlantınızı kontrol ediniz.", MsgBoxStyle.Information, "Uyarı")
             Exit Function
         End If
-        Return (Err.Number.ToString)
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Hata Kodu : " & Err.Number.ToString())
+        Return Nothing
     End Function
     Public Function FcDateTime(LcTarih As Date) As String
         Dim LcSonuc As String = 0

@@ -8,7 +8,7 @@ Module ModuleSmsGonder
             Case "20"
                 Fc_SmsHataMesaji = "20: Post edilen xml eksik veya hatalı."
             Case "21"
-                Fc_SmsHataMesaji = "20: Post edilen xml eksik veya hatalı."
+                Fc_SmsHataMesaji = "21: Post edilen xml eksik veya hatalı."
             Case "22"
                 fc_smsHataMesaji = "22:     Kontörünüz yetersiz"
             Case "23"
@@ -38,7 +38,8 @@ L0:
             MsgBox("Lütfen internet bağlantınızı kontrol ediniz.", MsgBoxStyle.Information, "Uyarı")
             Exit Function
         End If
-        Return Err.Number
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Hata Kodu : " & Err.Number.ToString())
+        Return Nothing
     End Function
 
     Public Function FcMesajKarakterDuzelt(ByVal LcMesaj As String) As String
@@ -116,6 +117,8 @@ L0:
         Dim ReturnData As String
         ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtcrdtex", reqstr)
 
+        ' Only a "$" reply carries the credit; an error code or no reply leaves none to read.
+        If Left(ReturnData, 1) <> "$" Then Return "0"
         Return ReturnData.Substring(1, ReturnData.Length - 3)
     End Function
 

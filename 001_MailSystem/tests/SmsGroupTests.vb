@@ -2,7 +2,7 @@
 Public Class SmsGroupTests
     <Fact>
     Public Sub PastedNumbersAreCleanedIntoNewAndExistingGroupsListedWithCountsAndOneDeleted()
-        Using d As New Dialogs("Yes")
+        Using d As New Dialogs("OK", "Yes")
             SmsTests.Gateway(100)
             Dim frm = SmsTests.SmsForm({"Eski", "05001112233", "Ali"})
             frm.TabAnaKontrol.SelectedTabPage = frm.XtraTabPage4
@@ -12,12 +12,17 @@ Public Class SmsGroupTests
             frm.txtEkleGrupCins.EditValue = 1
             frm.txtEkleMailGrup.EditValue = "Eski"
             frm.txtMailList.Text = "0544 000 11 22"
+            ' A save the database refuses is shown and keeps the numbers for the next try.
+            Araclar.DBHelper.S_CONNECTION = MainConn.Replace("MailSystem", "Bos")
+            frm.cmdMailKaydet.PerformClick()
+            Araclar.DBHelper.S_CONNECTION = MainConn
+            Assert.Equal("0544 000 11 22", frm.txtMailList.Text)
             frm.cmdMailKaydet.PerformClick()
             Assert.Equal({"Eski|05001112233", "Eski|05440001122", "Yeni|05321112233", "Yeni|05551234567"}, Rows("SELECT GrupAd, CepTelefon FROM TblMail_SmsList WHERE ApiKey = @p0 ORDER BY 1, 2", GlApiKey))
             Dim v = frm.grdSmsGrupList
             Assert.Equal({"Eski 2", "Yeni 2"}, {v.GetRowCellValue(0, "GrupAd") & " " & v.GetRowCellValue(0, "Sayisi"), v.GetRowCellValue(1, "GrupAd") & " " & v.GetRowCellValue(1, "Sayisi")})
             Click(Cell(frm.grdSmsGrup, 1, "cmdGrupSil"))
-            Assert.StartsWith("Yeni Grup kaydını", d.Texts.Single())
+            Assert.StartsWith("Yeni Grup kaydını", d.Texts(1))
             Assert.Equal({"Eski|2"}, Rows("SELECT GrupAd, COUNT(*) FROM TblMail_SmsList WHERE ApiKey = @p0 GROUP BY GrupAd", GlApiKey))
             Assert.Equal(1, v.RowCount)
             frm.Close()

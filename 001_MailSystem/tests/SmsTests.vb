@@ -73,7 +73,7 @@ Public Class SmsTests
     End Sub
 
     <Fact>
-    Public Sub SmsFormShowsTheCreditAndTheTitlesWithTheSavedDefault()
+    Public Sub SmsFormShowsTheCreditAndTheTitlesWithTheSavedDefaultAndForARefusedAccountItsErrorOnly()
         Gateway(42)
         Using d As New Dialogs()
             Dim frm = SmsForm()
@@ -82,6 +82,13 @@ Public Class SmsTests
             Assert.Equal({"FIRMA", "08501112233"}, baslik.Properties.Items.Cast(Of String)())
             Assert.Equal("08501112233", baslik.EditValue)
             Assert.Empty(d.Texts)
+            frm.Close()
+            Gateway(42, "degisti")
+            frm = New FrmSMSGonder
+            frm.Show()
+            Assert.Equal({"23: Kullanıcı adı ya da parolanız hatalı."}, d.Texts)
+            Assert.Empty(frm.txtSmsDefaultBaslik.Properties.Items)
+            Assert.Equal("0", frm.txtHesap.Text)
             frm.Close()
         End Using
     End Sub
@@ -103,11 +110,16 @@ Public Class SmsTests
     End Sub
 
     <Fact>
-    Public Sub PlaceholderTextSendsOneMessagePerRowWithTheNameFilledInAndAnEmptyNameLeftOut()
+    Public Sub PlaceholderTextSendsOneMessagePerRowWithTheNameFilledInAnEmptyNameLeftOutAndARowWithoutNumberReported()
         Gateway(10)
-        Using d As New Dialogs("Yes")
-            Dim frm = SmsForm({"A", "5551110001", "Ali Veli"}, {"A", "5551110002", "Ayşe Kaya"}, {"A", "5551110003", Nothing})
+        Using d As New Dialogs("Yes", "OK", "Yes")
+            Dim frm = SmsForm({"A", "5551110001", "Ali Veli"}, {"A", Nothing, "Can"}, {"A", "5551110002", "Ayşe Kaya"}, {"A", "5551110003", Nothing})
             Send(frm, "Sayın {AdSoyad}", 0)
+            Assert.Equal("21: Post edilen xml eksik veya hatalı.", d.Texts(1))
+            ' The group's rows are gone by the time of a second send: nothing is sent.
+            Db("DELETE FROM TblMail_SmsList WHERE ApiKey = @p0", GlApiKey)
+            Send(frm, "Sayın {AdSoyad}")
+            Assert.Equal(3, d.Texts.Count)
             frm.Close()
         End Using
         Dim p = Packages()
@@ -154,6 +166,11 @@ Public Class SmsTests
             Click(Cell(frm.grdList, 0, "cmdSmsDetayDurum"))
             Dim detay = Rows(frm, "grdMesajDetay")
             Assert.Equal({"5551110001 BASARILI", "5551110002 BASARILI"}, detay.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)))
+            ' An error reply is shown, not read as report lines.
+            Gateway(10, "degisti")
+            Ctl(Of Button)(frm, "cmdSmsDurumKontrol").PerformClick()
+            Click(Cell(frm.grdList, 0, "cmdSmsDetayDurum"))
+            Assert.Equal({"23: Kullanıcı adı ya da parolanız hatalı.", "23: Kullanıcı adı ya da parolanız hatalı."}, d.Texts.Skip(6))
             frm.Close()
         End Using
     End Sub
