@@ -177,6 +177,8 @@ Public Class FrmAyarlar
         strPost = GLCODE.XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtorgex", strOrgKontrol)
 
         strSifre = FCOrjinatorlerKontrol(txtSmsKullanici.Text.ToString, txtSmsSifre.Text.ToString)
+        ' No reply: XMLPOST has already shown why.
+        If strSifre Is Nothing Then Exit Sub
         If strSifre.Length = 2 Then
             MsgBox(Fc_SmsHataMesaji(strSifre))
             Exit Sub

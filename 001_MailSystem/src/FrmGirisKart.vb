@@ -147,6 +147,8 @@ Hata:
             Mesaj = "Sayın ," & LcDt.Rows(0)("YetkiliKisi") & " Torrano TurboSMTP Toplu Mail Programi Sifreniz : " & LcDt.Rows(0)("Sifre")
 
             Sonuc = FcSmsGonder(Mesaj.ToString, LcDt.Rows(0)("YetkiliCep"), FcDateTime(Now).ToString(), LcDt.Rows(0)("SmsDefaultBaslik"), FcDateTime(DateAdd(DateInterval.Day, 1, Now)).ToString, 1)
+            ' No reply: XMLPOST has already shown why.
+            If Sonuc Is Nothing Then Exit Sub
             If Sonuc.Substring(0, 1) <> "$" Then
                 MsgBox(Fc_SmsHataMesaji(Sonuc))
                 Exit Sub
