@@ -4,8 +4,9 @@ Imports DevExpress.XtraGrid.Views.Grid
 Public Class MailGroupTests
     <Fact>
     Public Sub PastedAddressesFillNewAndExistingGroupsListedWithCountsAndOneDeleted()
-        Using d As New Dialogs("OK", "OK", "Yes")
+        Using d As New Dialogs("OK", "OK", "OK", "Yes")
             Login()
+            Dim kept As String = Nothing
             Db("INSERT INTO TblMail_MailList (ApiKey, GrupAd, EMailAdres) VALUES (@p0, 'Eski', 'eski@firma.com')", GlApiKey)
             Dim frm = Menu(Of FrmMailGonder)("cmdTopluMail")
             frm.XtraTabControl1.SelectedTabPage = frm.XtraTabPage8
@@ -17,6 +18,12 @@ Public Class MailGroupTests
                                         f.txtEkleMailGrup.EditValue = "Eski"
                                         f.txtMailList.Text = "can@firma.com"
                                         f.cmdMailKaydet.PerformClick()
+                                        ' A save the database refuses is shown and keeps the addresses.
+                                        Araclar.DBHelper.S_CONNECTION = MainConn.Replace("MailSystem", "Bos")
+                                        f.txtMailList.Text = "dur@firma.com"
+                                        f.cmdMailKaydet.PerformClick()
+                                        Araclar.DBHelper.S_CONNECTION = MainConn
+                                        kept = f.txtMailList.Text
                                         ' A new address sets "Aktif Grup" with no group: saved or imported, it is refused.
                                         f.cmdYeniAdres.PerformClick()
                                         f.txtMailList.Text = "yok@firma.com"
@@ -29,8 +36,10 @@ Public Class MailGroupTests
             Dim v = frm.grdMailGrupList
             Assert.Equal({"Eski 2", "Yeni 2"}, {v.GetRowCellValue(0, "GrupAd") & " " & v.GetRowCellValue(0, "Sayisi"), v.GetRowCellValue(1, "GrupAd") & " " & v.GetRowCellValue(1, "Sayisi")})
             Click(Cell(frm.grdMailGrup, 1, "cmdGrupSil"))
-            Assert.Equal({"Lütfen grup seçimi yapınız.", "Lütfen grup seçimi yapınız."}, d.Texts.Take(2))
-            Assert.StartsWith("Yeni Grup kaydını", d.Texts(2))
+            Assert.Equal("dur@firma.com", kept)
+            Assert.StartsWith("Hata oluştu : ", d.Texts(0))
+            Assert.Equal({"Lütfen grup seçimi yapınız.", "Lütfen grup seçimi yapınız."}, d.Texts.Skip(1).Take(2))
+            Assert.StartsWith("Yeni Grup kaydını", d.Texts(3))
             Assert.Equal({"Eski|2"}, Rows("SELECT GrupAd, COUNT(*) FROM TblMail_MailList WHERE ApiKey = @p0 GROUP BY GrupAd", GlApiKey))
             Assert.Equal(1, v.RowCount)
             frm.Close()
