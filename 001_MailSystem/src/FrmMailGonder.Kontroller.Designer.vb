@@ -57,5 +57,22 @@ Partial Class FrmMailGonder
     Friend WithEvents cmdOzelAlan5 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdOzelAlan4 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdOzelAlan3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdOzelAlan2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdOzelAlan1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdFirmaAdEkle As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdAdEkle As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chartDurum As DevExpress.XtraCharts.ChartControl
+    Friend WithEvents cmdmailResimekle As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmdUyeListesi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grdGonderiMail As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdGonderiMailList As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents cmdSeciliGruplarEkle As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHavuzTemizle As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents XtraTabPage8 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents cmdMailGrubuEkle As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdImzalar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdUysHataliMailDuzelt As DevExpress.XtraEditors.SimpleButton
 
 End Class

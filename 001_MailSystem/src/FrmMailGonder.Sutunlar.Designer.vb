@@ -1,13 +1,6 @@
 Partial Class FrmMailGonder
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents cmdOzelAlan2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents cmdOzelAlan1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents cmdFirmaAdEkle As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents cmdAdEkle As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents chartDurum As DevExpress.XtraCharts.ChartControl
     Friend WithEvents GridColumn31 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
@@ -47,10 +40,6 @@ Partial Class FrmMailGonder
     Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn53 As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents cmdmailResimekle As System.Windows.Forms.ToolStripButton
-    Friend WithEvents cmdUyeListesi As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents grdGonderiMail As DevExpress.XtraGrid.GridControl
-    Friend WithEvents grdGonderiMailList As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents GridColumn66 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn67 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn68 As DevExpress.XtraGrid.Columns.GridColumn
@@ -61,10 +50,4 @@ Partial Class FrmMailGonder
     Friend WithEvents GridColumn73 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn74 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn75 As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents cmdSeciliGruplarEkle As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents cmdHavuzTemizle As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents XtraTabPage8 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents cmdMailGrubuEkle As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents cmdImzalar As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents cmdUysHataliMailDuzelt As DevExpress.XtraEditors.SimpleButton
 End Class
