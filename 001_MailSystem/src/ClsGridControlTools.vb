@@ -136,12 +136,12 @@ Public Class ClsGridControlTools
         GelenGrid.OptionsPrint.ExpandAllDetails = False
         GelenGrid.OptionsPrint.PrintDetails = False
 
-        Dim choofdlog As New SaveFileDialog()
-        choofdlog.DefaultExt = ".xls"
-        choofdlog.OverwritePrompt = True
-        choofdlog.Title = "Dosya Kaydet"
-        If choofdlog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Dim fileName As String = choofdlog.FileName.ToString()
+        Dim kaydetDialog As New SaveFileDialog()
+        kaydetDialog.DefaultExt = ".xls"
+        kaydetDialog.OverwritePrompt = True
+        kaydetDialog.Title = "Dosya Kaydet"
+        If kaydetDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            Dim fileName As String = kaydetDialog.FileName
 
             GelenGrid.ExportToXls(fileName)
         End If
@@ -151,12 +151,12 @@ Public Class ClsGridControlTools
         GelenGrid.OptionsPrint.ExpandAllDetails = True
         GelenGrid.OptionsPrint.PrintDetails = True
 
-        Dim choofdlog As New SaveFileDialog()
-        choofdlog.DefaultExt = ".xls"
-        choofdlog.OverwritePrompt = True
-        choofdlog.Title = "Dosya Kaydet"
-        If choofdlog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Dim fileName As String = choofdlog.FileName.ToString()
+        Dim kaydetDialog As New SaveFileDialog()
+        kaydetDialog.DefaultExt = ".xls"
+        kaydetDialog.OverwritePrompt = True
+        kaydetDialog.Title = "Dosya Kaydet"
+        If kaydetDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            Dim fileName As String = kaydetDialog.FileName
 
             GelenGrid.ExportToXls(fileName)
         End If
@@ -180,13 +180,13 @@ Public Class ClsGridControlTools
         ps.PageSettings.Landscape = True
         ps.PreviewFormEx.PrintingSystem.Document.AutoFitToPagesWidth = 1
 
-        Dim choofdlog As New SaveFileDialog()
-        choofdlog.DefaultExt = ".pdf"
-        choofdlog.OverwritePrompt = True
-        choofdlog.Title = "Dosya Kaydet"
+        Dim kaydetDialog As New SaveFileDialog()
+        kaydetDialog.DefaultExt = ".pdf"
+        kaydetDialog.OverwritePrompt = True
+        kaydetDialog.Title = "Dosya Kaydet"
         Try
-            If choofdlog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                Dim fileName As String = choofdlog.FileName.ToString()
+            If kaydetDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                Dim fileName As String = kaydetDialog.FileName
 
                 ps.ExportToPdf(fileName)
             End If
@@ -215,13 +215,13 @@ Public Class ClsGridControlTools
         ps.PageSettings.Landscape = True
         ps.PreviewFormEx.PrintingSystem.Document.AutoFitToPagesWidth = 1
 
-        Dim choofdlog As New SaveFileDialog()
-        choofdlog.DefaultExt = ".pdf"
-        choofdlog.OverwritePrompt = True
-        choofdlog.Title = "Dosya Kaydet"
+        Dim kaydetDialog As New SaveFileDialog()
+        kaydetDialog.DefaultExt = ".pdf"
+        kaydetDialog.OverwritePrompt = True
+        kaydetDialog.Title = "Dosya Kaydet"
         Try
-            If choofdlog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                Dim fileName As String = choofdlog.FileName.ToString()
+            If kaydetDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                Dim fileName As String = kaydetDialog.FileName
 
                 ps.ExportToPdf(fileName)
             End If

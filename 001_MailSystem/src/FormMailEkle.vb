@@ -47,7 +47,7 @@ Public Class FormMailEkle
         Nw = txtMailList.Text
 
         Nw = Replace(Nw, vbTab, ";")
-        Nw = Replace(Nw, Chr(34), ";")
+        Nw = Replace(Nw, ControlChars.Quote, ";")
         Nw = Replace(Nw, ",", ";")
         Nw = Replace(Nw, " ", ";")
 
@@ -101,7 +101,7 @@ Public Class FormMailEkle
         ' Gives the label a chance to repaint before the save blocks the UI thread.
         Threading.Thread.Sleep(10)
         Application.DoEvents()
-        DBConn.oFactory.Fc_Kaydet(Dt, 10, "Select * from TblMail_MailList Where KayitID=-1 And ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'")
+        DBConn.oFactory.Fc_Kaydet(Dt, Araclar.DBHelper.RecMode.InsUp, "Select * from TblMail_MailList Where KayitID=-1 And ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'")
         prgDurum.Visible = False
         txtMailList.Text = String.Empty
         txtEkleGrupAd.Text = String.Empty
@@ -109,7 +109,7 @@ Public Class FormMailEkle
 
 Hata:
         prgDurum.Visible = False
-        MsgBox("Hata oluştu : " & Err.Description, 16, "Hata Kodu : " & Err.Number.ToString)
+        MsgBox("Hata oluştu : " & Err.Description, MsgBoxStyle.Critical, "Hata Kodu : " & Err.Number.ToString)
     End Sub
     ''' <summary>
     ''' Each pasted line is split on tabs, and column i is stored in the field named by item i of
@@ -124,108 +124,105 @@ Hata:
             Exit Sub
         End If
         Dim LcTxt As String = txtMailList.Text
-        Using rdrX As New IO.StringReader(LcTxt)
-            Dim LcRow As String
-            Dim LcEMail As String = String.Empty
-            Dim LcSayac As Integer = 0
-            Using rdr As New IO.StringReader(LcTxt)
-                Dim LcInxGrup As Integer = -1
-                Dim lcinxad As Integer = -1, lcinxfirma As Integer = -1, lcinxmail As Integer = -1, lcinxozel1 As Integer = -1, lcinxozel2 As Integer = -1, lcinxozel3 As Integer = -1, lcinxozel4 As Integer = -1
-                Dim LcInxOzel5 As Integer = -1
-                Dim i As Integer = -1
-                ' An index of -1 means that field has no column. Items move between the two lists,
-                ' so each name appears at most once.
-                For i = 0 To ListSecilen.Items.Count - 1
-                    If ListSecilen.Items.Item(i) = "Mail" Then lcinxmail = i
-                    If ListSecilen.Items.Item(i) = "AdSoyad" Then lcinxad = i
-                    If ListSecilen.Items.Item(i) = "Firma" Then lcinxfirma = i
-                    If ListSecilen.Items.Item(i) = "Grup" Then LcInxGrup = i
-                    If ListSecilen.Items.Item(i) = "Ozelalan1" Then lcinxozel1 = i
-                    If ListSecilen.Items.Item(i) = "Ozelalan2" Then lcinxozel2 = i
-                    If ListSecilen.Items.Item(i) = "Ozelalan3" Then lcinxozel3 = i
-                    If ListSecilen.Items.Item(i) = "Ozelalan4" Then lcinxozel4 = i
-                    If ListSecilen.Items.Item(i) = "Ozelalan5" Then LcInxOzel5 = i
-                Next
-                Dim LcDt As DataTable
-                prgDurum.Visible = True
-                LcDt = DBConn.oFactory.DataAdapter(CommandType.Text, "Select * from TblMail_MailList Where  KayitID=-1  And ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'").Tables(0)
-                Do
-                    LcRow = rdr.ReadLine
-                    If LcRow Is Nothing Then Exit Do
-                    If LcRow = "" Then Continue Do
-                    Dim LcArray() As String
-                    LcArray = LcRow.Split(vbTab)
-                    ' Every line must have exactly as many columns as selected fields. Otherwise
-                    ' the import stops and none of the rows are saved.
-                    If LcArray.Length <> ListSecilen.Items.Count Then
-                        MsgBox("Aktarılacak veri alan sütun adeti ile, seçilmiş başlık adetleri birbirlerini tutmamaktadır. Lütfen kontrol ediniz." & vbCrLf & "Aktarılacak Veri Başlık Adeti : " & LcArray.Length.ToString & vbCrLf & "Seçilmiş Veri Başlık Adeti : " & ListSecilen.Items.Count.ToString)
-                        Exit Sub
-                    End If
-                    Application.DoEvents()
-                    Dim Drr As DataRow = LcDt.NewRow
-                    Drr("ApiKey") = GLCODE.GlApiKey
-                    If lcinxmail > -1 Then
-                        ' A mail cell shorter than three characters drops the whole row. Rows on
-                        ' this path are neither validated nor deduplicated.
-                        If LcArray(lcinxmail).ToString.Length < 3 Then Continue Do
-                        LcMail = FcMailDuzelt(LcArray(lcinxmail))
-                        If Not IsNothing(LcMail) Then Drr("EMailAdres") = LcMail
-                    End If
-                    If lcinxad > -1 Then
-                        If LcArray(lcinxad).Length > 0 Then Drr("AdSoyad") = LcArray(lcinxad)
-                    End If
-                    If lcinxfirma > -1 Then
-                        If LcArray(lcinxfirma).Length > 0 Then Drr("FirmaAd") = LcArray(lcinxfirma)
-                    End If
-                    ' A Grup column sets the group per row and overrides the form choice, and an
-                    ' empty cell leaves GrupAd unset.
-                    If LcInxGrup > -1 Then
-                        If LcArray(LcInxGrup).Length > 0 Then Drr("GrupAd") = LcArray(LcInxGrup)
+        Dim LcRow As String
+        Dim LcSayac As Integer = 0
+        Using rdr As New IO.StringReader(LcTxt)
+            Dim LcInxGrup As Integer = -1
+            Dim lcinxad As Integer = -1, lcinxfirma As Integer = -1, lcinxmail As Integer = -1, lcinxozel1 As Integer = -1, lcinxozel2 As Integer = -1, lcinxozel3 As Integer = -1, lcinxozel4 As Integer = -1
+            Dim LcInxOzel5 As Integer = -1
+            Dim i As Integer = -1
+            ' An index of -1 means that field has no column. Items move between the two lists,
+            ' so each name appears at most once.
+            For i = 0 To ListSecilen.Items.Count - 1
+                If ListSecilen.Items.Item(i) = "Mail" Then lcinxmail = i
+                If ListSecilen.Items.Item(i) = "AdSoyad" Then lcinxad = i
+                If ListSecilen.Items.Item(i) = "Firma" Then lcinxfirma = i
+                If ListSecilen.Items.Item(i) = "Grup" Then LcInxGrup = i
+                If ListSecilen.Items.Item(i) = "Ozelalan1" Then lcinxozel1 = i
+                If ListSecilen.Items.Item(i) = "Ozelalan2" Then lcinxozel2 = i
+                If ListSecilen.Items.Item(i) = "Ozelalan3" Then lcinxozel3 = i
+                If ListSecilen.Items.Item(i) = "Ozelalan4" Then lcinxozel4 = i
+                If ListSecilen.Items.Item(i) = "Ozelalan5" Then LcInxOzel5 = i
+            Next
+            Dim LcDt As DataTable
+            prgDurum.Visible = True
+            LcDt = DBConn.oFactory.DataAdapter(CommandType.Text, "Select * from TblMail_MailList Where  KayitID=-1  And ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'").Tables(0)
+            Do
+                LcRow = rdr.ReadLine
+                If LcRow Is Nothing Then Exit Do
+                If LcRow = "" Then Continue Do
+                Dim LcArray() As String
+                LcArray = LcRow.Split(vbTab)
+                ' Every line must have exactly as many columns as selected fields. Otherwise
+                ' the import stops and none of the rows are saved.
+                If LcArray.Length <> ListSecilen.Items.Count Then
+                    MsgBox("Aktarılacak veri alan sütun adeti ile, seçilmiş başlık adetleri birbirlerini tutmamaktadır. Lütfen kontrol ediniz." & vbCrLf & "Aktarılacak Veri Başlık Adeti : " & LcArray.Length.ToString & vbCrLf & "Seçilmiş Veri Başlık Adeti : " & ListSecilen.Items.Count.ToString)
+                    Exit Sub
+                End If
+                Application.DoEvents()
+                Dim Drr As DataRow = LcDt.NewRow
+                Drr("ApiKey") = GLCODE.GlApiKey
+                If lcinxmail > -1 Then
+                    ' A mail cell shorter than three characters drops the whole row. Rows on
+                    ' this path are neither validated nor deduplicated.
+                    If LcArray(lcinxmail).ToString.Length < 3 Then Continue Do
+                    LcMail = FcMailDuzelt(LcArray(lcinxmail))
+                    If Not IsNothing(LcMail) Then Drr("EMailAdres") = LcMail
+                End If
+                If lcinxad > -1 Then
+                    If LcArray(lcinxad).Length > 0 Then Drr("AdSoyad") = LcArray(lcinxad)
+                End If
+                If lcinxfirma > -1 Then
+                    If LcArray(lcinxfirma).Length > 0 Then Drr("FirmaAd") = LcArray(lcinxfirma)
+                End If
+                ' A Grup column sets the group per row and overrides the form choice, and an
+                ' empty cell leaves GrupAd unset.
+                If LcInxGrup > -1 Then
+                    If LcArray(LcInxGrup).Length > 0 Then Drr("GrupAd") = LcArray(LcInxGrup)
+                Else
+                    If txtEkleGrupCins.EditValue = 1 Then
+                        If IsNothing(txtEkleMailGrup.EditValue) OrElse IsDBNull(txtEkleMailGrup.EditValue) Then _
+                            MsgBox("Lütfen grup seçimi yapınız.", MsgBoxStyle.Information, "Uyarı") : txtEkleMailGrup.Focus() : Exit Sub
+                        Drr("GrupAd") = txtEkleMailGrup.EditValue
                     Else
-                        If txtEkleGrupCins.EditValue = 1 Then
-                            If IsNothing(txtEkleMailGrup.EditValue) OrElse IsDBNull(txtEkleMailGrup.EditValue) Then _
-                                MsgBox("Lütfen grup seçimi yapınız.", MsgBoxStyle.Information, "Uyarı") : txtEkleMailGrup.Focus() : Exit Sub
-                            Drr("GrupAd") = txtEkleMailGrup.EditValue
-                        Else
-                            ' Without a group name the import stops at the first data row and
-                            ' nothing is saved.
-                            If txtEkleGrupAd.Text.Length > 0 Then Drr("GrupAd") = txtEkleGrupAd.Text Else _
-                                MsgBox("Mail grup adı giriniz.", MsgBoxStyle.Information, "Uyarı") : txtEkleGrupAd.Focus() : Exit Sub
-                        End If
+                        ' Without a group name the import stops at the first data row and
+                        ' nothing is saved.
+                        If txtEkleGrupAd.Text.Length > 0 Then Drr("GrupAd") = txtEkleGrupAd.Text Else _
+                            MsgBox("Mail grup adı giriniz.", MsgBoxStyle.Information, "Uyarı") : txtEkleGrupAd.Focus() : Exit Sub
                     End If
-                    If lcinxozel1 > -1 Then
-                        If LcArray(lcinxozel1).Length > 0 Then Drr("OzelAlan1") = LcArray(lcinxozel1)
-                    End If
-                    If lcinxozel2 > -1 Then
-                        If LcArray(lcinxozel2).Length > 0 Then Drr("OzelAlan2") = LcArray(lcinxozel2)
-                    End If
-                    If lcinxozel3 > -1 Then
-                        If LcArray(lcinxozel3).Length > 0 Then Drr("OzelAlan3") = LcArray(lcinxozel3)
-                    End If
-                    If lcinxozel4 > -1 Then
-                        If LcArray(lcinxozel4).Length > 0 Then Drr("OzelAlan4") = LcArray(lcinxozel4)
-                    End If
-                    If LcInxOzel5 > -1 Then
-                        If LcArray(LcInxOzel5).Length > 0 Then Drr("OzelAlan5") = LcArray(LcInxOzel5)
-                    End If
-                    ' recin counts added rows and is reported by the error handler as the position
-                    ' reached.
-                    recin += 1
-                    LcDt.Rows.Add(Drr)
-                    LcSayac += 1
-                    prgDurum.Text = LcSayac.ToString & "  Kontrol Ediliyor..."
-                    Application.DoEvents()
-                Loop
-                DBConn.oFactory.Fc_Kaydet(LcDt, 10, "Select * from TblMail_MailList Where KayitID=-1 And ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'")
-                prgDurum.Visible = False
-                txtMailList.Text = String.Empty
-                txtEkleGrupAd.Text = String.Empty
-            End Using
+                End If
+                If lcinxozel1 > -1 Then
+                    If LcArray(lcinxozel1).Length > 0 Then Drr("OzelAlan1") = LcArray(lcinxozel1)
+                End If
+                If lcinxozel2 > -1 Then
+                    If LcArray(lcinxozel2).Length > 0 Then Drr("OzelAlan2") = LcArray(lcinxozel2)
+                End If
+                If lcinxozel3 > -1 Then
+                    If LcArray(lcinxozel3).Length > 0 Then Drr("OzelAlan3") = LcArray(lcinxozel3)
+                End If
+                If lcinxozel4 > -1 Then
+                    If LcArray(lcinxozel4).Length > 0 Then Drr("OzelAlan4") = LcArray(lcinxozel4)
+                End If
+                If LcInxOzel5 > -1 Then
+                    If LcArray(LcInxOzel5).Length > 0 Then Drr("OzelAlan5") = LcArray(LcInxOzel5)
+                End If
+                ' recin counts added rows and is reported by the error handler as the position
+                ' reached.
+                recin += 1
+                LcDt.Rows.Add(Drr)
+                LcSayac += 1
+                prgDurum.Text = LcSayac.ToString & "  Kontrol Ediliyor..."
+                Application.DoEvents()
+            Loop
+            DBConn.oFactory.Fc_Kaydet(LcDt, Araclar.DBHelper.RecMode.InsUp, "Select * from TblMail_MailList Where KayitID=-1 And ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'")
+            prgDurum.Visible = False
+            txtMailList.Text = String.Empty
+            txtEkleGrupAd.Text = String.Empty
         End Using
         Exit Sub
 
 ' After the message the import stops: nothing is saved and the pasted rows stay in the box.
-hata:   MsgBox("Hata Sırası : " & recin.ToString & vbCrLf & Err.Description, 16, "Hata Kodu : " & Err.Number.ToString)
+hata:   MsgBox("Hata Sırası : " & recin.ToString & vbCrLf & Err.Description, MsgBoxStyle.Critical, "Hata Kodu : " & Err.Number.ToString)
         prgDurum.Visible = False
     End Sub
 

@@ -71,8 +71,7 @@ Public Class FormUYSHataliMailKontrol
                 UyeRow("EMailAdres") = RegularExpressions.Regex.Replace(UyeRow("EMailAdres"), Desen, "", RegularExpressions.RegexOptions.IgnoreCase)
                 UyeRow("OzelAlan15") = Hatali
                 ' The length of what is left: under 5 characters no address remains.
-                Dim strMailKontrol = Len(UyeRow("EMailAdres"))
-                If strMailKontrol < 5 Then
+                If Len(UyeRow("EMailAdres")) < 5 Then
                     UyeRow("ChEmail") = 0
                 End If
             Next

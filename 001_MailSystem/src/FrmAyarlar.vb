@@ -172,20 +172,20 @@ Public Class FrmAyarlar
 
         Dim strOrgKontrol As String
         Dim strPost As String
-        Dim strSifre As String
+        Dim strCevap As String
         strOrgKontrol = "<?xml version='1.0' encoding='UTF-8'?><smsorig ka='" & txtSmsKullanici.Text & "' pwd='" & txtSmsSifre.Text & "'/>"
         strPost = GLCODE.XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtorgex", strOrgKontrol)
 
-        strSifre = FCOrjinatorlerKontrol(txtSmsKullanici.Text.ToString, txtSmsSifre.Text.ToString)
+        strCevap = FCOrjinatorlerKontrol(txtSmsKullanici.Text, txtSmsSifre.Text)
         ' No reply: XMLPOST has already shown why.
-        If strSifre Is Nothing Then Exit Sub
-        If strSifre.Length = 2 Then
-            MsgBox(Fc_SmsHataMesaji(strSifre))
+        If strCevap Is Nothing Then Exit Sub
+        If strCevap.Length = 2 Then
+            MsgBox(Fc_SmsHataMesaji(strCevap))
             Exit Sub
         End If
         Dim strBaslik As String
         strBaslik = String.Empty
-        Dim liste = CStr(strSifre).Split(vbTab)
+        Dim liste = strCevap.Split(vbTab)
         txtSmsDefaultBaslik.Properties.Items.Clear()
         For i = 0 To liste.Count - 1
 

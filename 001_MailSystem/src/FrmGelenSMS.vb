@@ -37,13 +37,13 @@ Public Class FrmGelenSMS
             End If
             ' Each non-empty line needs at least three tab-separated fields: date, mobile number,
             ' text. Extra fields are ignored, and AdSoyad and Firma stay empty.
-            Dim sADet() As String = sTxt.Split(vbTab)
+            Dim Alanlar() As String = sTxt.Split(vbTab)
             System.Windows.Forms.Application.DoEvents()
             Dim nrow As DataRow
             nrow = dt.NewRow
-            nrow("Tarih") = sADet(0)
-            nrow("CepTelefon") = sADet(1)
-            nrow("Mesaj") = sADet(2)
+            nrow("Tarih") = Alanlar(0)
+            nrow("CepTelefon") = Alanlar(1)
+            nrow("Mesaj") = Alanlar(2)
             dt.Rows.Add(nrow)
             System.Windows.Forms.Application.DoEvents()
         End While
@@ -57,28 +57,22 @@ Public Class FrmGelenSMS
         'SMS ayarlarından bir şey girilmemiş ise
         On Error GoTo H
         Dim sDizi As String = ModuleSmsGonder.Orjinatorler
-        Dim sTmp As String
         ' A two-character reply is an error code, not a list of titles.
         If sDizi.Length = 2 Then
             MsgBox(Fc_SmsHataMesaji(sDizi))
             Exit Sub
         End If
-        sTmp = String.Empty
 
-        Dim SDizoki() As String = sDizi.Split(vbTab)
+        Dim Basliklar() As String = sDizi.Split(vbTab)
         txtSmsDefaultBaslik.Properties.Items.Clear()
-        For x As Integer = 0 To SDizoki.Count - 1
-            If x = 0 Then
-                sTmp = SDizoki(x)
-            Else
-                sTmp = SDizoki(x)
-            End If
-            txtSmsDefaultBaslik.Properties.Items.Add(sTmp)
-            If sTmp.Length > 1 Then
+        For x As Integer = 0 To Basliklar.Count - 1
+            Dim Baslik As String = Basliklar(x)
+            txtSmsDefaultBaslik.Properties.Items.Add(Baslik)
+            If Baslik.Length > 1 Then
                 ' A title starting with "08" becomes the default. If several match, the last one
                 ' wins.
-                If sTmp.Substring(0, 2) = "08" Then
-                    txtSmsDefaultBaslik.EditValue = sTmp
+                If Baslik.Substring(0, 2) = "08" Then
+                    txtSmsDefaultBaslik.EditValue = Baslik
                 End If
             End If
         Next

@@ -64,7 +64,7 @@ Public Class FrmGirisKart
         End If
 
 Hata:
-        MsgBox("Hata oluştu : " & Err.Description, 16, "Hata Kodu : " & Err.Number.ToString)
+        MsgBox("Hata oluştu : " & Err.Description, MsgBoxStyle.Critical, "Hata Kodu : " & Err.Number.ToString)
     End Sub
 
     Public Function AdslIpAdres() As String
@@ -146,7 +146,7 @@ Hata:
             Dim Sonuc As String
             Mesaj = "Sayın ," & LcDt.Rows(0)("YetkiliKisi") & " Torrano TurboSMTP Toplu Mail Programi Sifreniz : " & LcDt.Rows(0)("Sifre")
 
-            Sonuc = FcSmsGonder(Mesaj.ToString, LcDt.Rows(0)("YetkiliCep"), FcDateTime(Now).ToString(), LcDt.Rows(0)("SmsDefaultBaslik"), FcDateTime(DateAdd(DateInterval.Day, 1, Now)).ToString, 1)
+            Sonuc = FcSmsGonder(Mesaj, LcDt.Rows(0)("YetkiliCep"), FcDateTime(Now), LcDt.Rows(0)("SmsDefaultBaslik"), FcDateTime(DateAdd(DateInterval.Day, 1, Now)), 1)
             ' No reply: XMLPOST has already shown why.
             If Sonuc Is Nothing Then Exit Sub
             If Sonuc.Substring(0, 1) <> "$" Then
@@ -159,7 +159,7 @@ Hata:
         Exit Sub
 
 Hata:
-        MsgBox("Hata oluştu : " & Err.Description, 16, "Hata Kodu : " & Err.Number.ToString)
+        MsgBox("Hata oluştu : " & Err.Description, MsgBoxStyle.Critical, "Hata Kodu : " & Err.Number.ToString)
     End Sub
 
     Private Sub FrmGirisKart_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

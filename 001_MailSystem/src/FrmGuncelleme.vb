@@ -11,7 +11,7 @@ Public Class FrmGuncelleme
         Application.DoEvents()
         If My.Computer.Network.IsAvailable = True Then
             lbAciklama.Text = "İnternet bağlı.Güncelleme Dosyası İndirilmeye Başlanıyor..."
-            Durum.Text = CInt(1)
+            Durum.Text = "1"
             Application.DoEvents()
             Threading.Thread.Sleep(3000)
         Else
@@ -80,7 +80,7 @@ Public Class FrmGuncelleme
         End If
     End Sub
     Private Sub cmdIptal_Click(sender As Object, e As EventArgs) Handles cmdIptal.Click
-        Durum.Text = CInt(0)
+        Durum.Text = "0"
 
     End Sub
 

@@ -24,7 +24,6 @@ Partial Public Class FrmMailGonder
     Dim dtGonderilenMailler As New DataTable
     Dim dtApiImza As New DataTable
     Dim dtGonderiList As New DataTable
-    Dim LcBorcTutar As Double = 0
 
     Public Shared GONDEREN As String = ""
     Public Shared GONDERENADI As String = ""
@@ -119,12 +118,11 @@ Partial Public Class FrmMailGonder
     End Function
 
     Private Sub cmdDosyaEkle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDosyaEkle.Click
-        Dim resim As String
         Dim dosyaYol As String
-        Dim file As String
+        Dim dosya As String
         Dim rw As DataRow
         Dim byt As Double
-        Dim stats1 As Boolean
+        Dim yuklendi As Boolean
 
 
         Dim dialog As New OpenFileDialog()
@@ -139,32 +137,31 @@ Partial Public Class FrmMailGonder
 
 
         If dialog.ShowDialog() = DialogResult.OK Then
-            For Each file In dialog.FileNames
-                resim = file
+            For Each dosya In dialog.FileNames
                 rw = dtDosyalar.NewRow()
-                rw("Dosyalar") = resim
+                rw("Dosyalar") = dosya
 
                 ' The size is kept in kilobytes. Math.Round rounds halves to even, so 1536 bytes
                 ' (1.5 KB) shows as 2 and 2560 bytes (2.5 KB) also shows as 2.
-                byt = (New IO.FileInfo(resim).Length / 1024)
+                byt = (New IO.FileInfo(dosya).Length / 1024)
                 rw("Boyut") = Math.Round(byt, 0)
                 ' The substring keeps the path separator, and Mid from position 2 drops it and caps the
                 ' name at 100 characters. For example, "docs" + the platform's path separator + "rapor.pdf"
                 ' gives "rapor.pdf".
-                rw("DosyaAd") = Mid(resim.Substring(resim.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100)
+                rw("DosyaAd") = Mid(dosya.Substring(dosya.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100)
 
                 ' Only the listed Turkish letters are replaced in the FTP name; other uppercase
                 ' letters stay as they are.
-                sVal = FcMailDuzelt(Mid(resim.Substring(resim.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100))
+                sVal = FcMailDuzelt(Mid(dosya.Substring(dosya.LastIndexOf(IO.Path.DirectorySeparatorChar)), 2, 100))
 
                 dosyaYol = "ftp://" & dtKullanici.Rows(0).Item("FtpHost") & "/" & dtKullanici.Rows(0).Item("FtpFolder") & "/" & sVal
 
-                stats1 = UploadFile(resim, dosyaYol, dtKullanici.Rows(0).Item("FtpKullaniciAd"), dtKullanici.Rows(0).Item("FtpSifre"))
+                yuklendi = UploadFile(dosya, dosyaYol, dtKullanici.Rows(0).Item("FtpKullaniciAd"), dtKullanici.Rows(0).Item("FtpSifre"))
                 rw("Ftp") = dosyaYol
                 rw("LinkYolu") = "<td><a href=""" & dtKullanici.Rows(0).Item("FtpWebSayfasi") & "/" & sVal & """>" & sVal & "</a></td>"
                 ' A file whose FTP upload fails is not added, so it is neither attached nor linked
                 ' nor logged.
-                If stats1 = True Then
+                If yuklendi Then
                     dtDosyalar.Rows.Add(rw)
                 End If
                 ' Keeps the form responsive between uploads when many files are chosen.
@@ -179,7 +176,7 @@ Partial Public Class FrmMailGonder
         ' SendEmail and PbGonderilenler read every row by index, and reading a deleted row throws.
         dtDosyalar.AcceptChanges()
     End Sub
-    
+
     Private Function FcMailDuzelt(ByVal LcMail As String) As String
         LcMail = Replace(LcMail, "ı", "i")
         LcMail = Replace(LcMail, "İ", "i")
@@ -262,17 +259,16 @@ Partial Public Class FrmMailGonder
             ' every field quoted.
             Dim sAlan As String = "#ToEmail#,#AdSoyad#,#FirmaAd#,#OzelAlan1#,#OzelAlan2#,#OzelAlan3#,#OzelAlan4#,#OzelAlan5#"
             Dim sKarakter As String
-            sKarakter = Chr(34)
+            sKarakter = ControlChars.Quote
             sAlan = Replace(sAlan, "#", sKarakter)
-            Dim Ls As String = String.Empty
 
 
             For Each rw In dtKisi.ToList
-                Dim EMailTosing As String = rw.EMailAdres.ToString
+                Dim Adresler As String = rw.EMailAdres.ToString
                 Dim i As Integer
-                'Use the Split function to seperate the words
-                Dim s As String() = EMailTosing.Split(New Char() {";"c})
-                'Count the number of words in "s" and perform a "For Loop" accordingly
+                ' A row may hold several addresses separated by semicolons; each gets its own line
+                ' with the row's fields.
+                Dim s As String() = Adresler.Split(New Char() {";"c})
                 For i = 0 To s.Count - 1
                     sAlan += vbNewLine & sKarakter & NzStrBosluk(s(i), " ") & sKarakter & ","
                     sAlan += sKarakter & NzStrBosluk(rw.AdSoyad, " ") & sKarakter & ","
@@ -293,7 +289,7 @@ Partial Public Class FrmMailGonder
             Dim ms As MemoryStream = New MemoryStream(Encoding.UTF8.GetBytes(sAlan))
             ' The CSV goes up like an attachment. The service's response text is then passed on as
             ' data_source.
-            Dim req As WebRequest = WebRequest.Create(Convert.ToString(My.Settings.MailApiAdresi & "/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=") & fileName)
+            Dim req As WebRequest = WebRequest.Create(My.Settings.MailApiAdresi & "/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=" & fileName)
             req.Method = "PUT"
             req.ContentLength = ms.Length
             Dim dStream As Stream = req.GetRequestStream()
@@ -366,7 +362,7 @@ Partial Public Class FrmMailGonder
         Dim filestream As FileStream = System.IO.File.OpenRead(filepath)
 
         Try
-            req = WebRequest.Create(Convert.ToString(My.Settings.MailApiAdresi & "/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=") & filename)
+            req = WebRequest.Create(My.Settings.MailApiAdresi & "/attachments/upload?username=" & GlApiKey & "&api_key=" & GlApiKey & "&file=" & filename)
             req.Method = "PUT"
             ' ContentLength has to be set before GetRequestStream, because the body is written with a
             ' fixed length.

@@ -24,7 +24,7 @@ Partial Public Class FrmMailGonder
         Dim dr2() As DataRow
         Dim count As Integer
         Dim Durum As String
-        Dim Adress As String
+        Dim AlanAdi As String
         Dim values As New Collections.Specialized.NameValueCollection()
         Dim result As Byte()
         Dim sql As String
@@ -34,15 +34,14 @@ Partial Public Class FrmMailGonder
 
         values.Add("username", GLCODE.GlApiKey)
         values.Add("api_key", GLCODE.GlApiKey)
- 
+
         url = My.Settings.MailApiAdresi & "/mailer/status/log?format=csv&compress=false&username=" & GLCODE.GlApiKey & "&api_key=" & GLCODE.GlApiKey & "&status=0&from=" & Me.KrBasTarih.EditValue & "&to=" & Me.KrBitTarih.EditValue
         result = webClient.UploadValues(url, values)
         str = System.Text.Encoding.UTF8.GetString(result)
 
         Using reader As New StringReader(str)
-            Dim reader1 As New StringReader(str)
             Do
-                line = reader1.ReadLine()
+                line = reader.ReadLine()
                 If line Is Nothing Then Exit Do
 
 
@@ -50,8 +49,7 @@ Partial Public Class FrmMailGonder
                 ' stripped from each field after the split.
                 Dim tokens As String() = line.Split(New Char() {","c})
                 ' The header row is recognised by its first field being "to" and is skipped.
-                If Replace(tokens(0), """", "") = "to" Then
-                Else
+                If Replace(tokens(0), """", "") <> "to" Then
                     Dim row As DataRow = dtGonderilenMailler.NewRow()
 
                     ' Later steps read Deger1 as the address, Deger2 as the delivery status and
@@ -69,7 +67,7 @@ Partial Public Class FrmMailGonder
                 End If
             Loop
         End Using
-        
+
         ' Only entries whose status is Error are candidates for the rejected list.
         dr2 = dtGonderilenMailler.Select("Deger2='Error'")
 
@@ -92,9 +90,9 @@ Partial Public Class FrmMailGonder
             ' on an Error row is stored, and its domain is stored with it.
             If Durum = "ConnectionTerminated" Or Durum = "Ignore" Or Durum = "Timeout" Or Durum = "Unknown" Or Durum = "GreyListed" Or Durum = "NotDelivered" Then
             Else
-                Dim arrList() As String = MailAdres.Split(CType("@", Char))
-                Adress = If(arrList.Length > 1, arrList(1), String.Empty)
-                sql = "Insert Into TblMail_RedLine(ApiKey,BouncedMail,BouncedDurum,BouncedDomain) Values('" & Replace(GLCODE.GlApiKey, "'", "''") & "','" & Replace(MailAdres, "'", "''") & "','" & Replace(Durum, "'", "''") & "','" & Replace(Adress, "'", "''") & "')"
+                Dim arrList() As String = MailAdres.Split("@"c)
+                AlanAdi = If(arrList.Length > 1, arrList(1), String.Empty)
+                sql = "Insert Into TblMail_RedLine(ApiKey,BouncedMail,BouncedDurum,BouncedDomain) Values('" & Replace(GLCODE.GlApiKey, "'", "''") & "','" & Replace(MailAdres, "'", "''") & "','" & Replace(Durum, "'", "''") & "','" & Replace(AlanAdi, "'", "''") & "')"
                 Dim _Parameters(2) As DBHelper.Parameters
                 _Parameters(0).ParamName = "@ApiKey" : _Parameters(0).ParamValue = GLCODE.GlApiKey
                 _Parameters(1).ParamName = "@BouncedMail" : _Parameters(1).ParamValue = MailAdres
@@ -362,8 +360,7 @@ Hata:
     ''' </summary>
     Private Sub cmdUyeListesi_Click(sender As System.Object, e As System.EventArgs) Handles cmdUyeListesi.Click
 
-        Dim dtKullanici As New DataTable
-        dtKullanici = DBConn.oFactory.DataAdapter(System.Data.CommandType.Text, "Select * from TblMail_Kullanici Where ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'").Tables(0)
+        Dim dtKullanici As DataTable = DBConn.oFactory.DataAdapter(System.Data.CommandType.Text, "Select * from TblMail_Kullanici Where ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'").Tables(0)
         If dtKullanici.Rows.Count = 0 Then
             MsgBox("Tanımlı kullanıcı bilginiz bulunmamaktadır.", MsgBoxStyle.Information, "Uyarı")
             Exit Sub
@@ -388,7 +385,6 @@ Hata:
         FrmFiltre.Width = Me.Width
         FrmFiltre.Height = Me.Height
         FrmFiltre.ShowDialog()
-        Dim foo As String = String.Empty
         If FrmFiltre.Soru = Windows.Forms.DialogResult.OK Then
             Dim sayac As Integer = 0
             For Each s As M_UyeKart In FrmFiltre.ListSecimUyeler
@@ -396,9 +392,7 @@ Hata:
                 ' Members with a missing or empty address are not added. OzelAlan5 is never filled
                 ' from this path.
                 If Not IsNothing(s.EMailAdres) Then
-
-                    foo = s.EMailAdres
-                    If foo.Length > 0 Then
+                    If s.EMailAdres.Length > 0 Then
                         Dim dr As DataRow = dtGonderiList.NewRow()
                         dr("KayitID") = sayac + 1
                         sayac += 1
@@ -466,7 +460,7 @@ Hata:
 
             Next
         End If
-            grdGonderiMail.DataSource = dtGonderiList
+        grdGonderiMail.DataSource = dtGonderiList
     End Sub
 
     ''' <summary>

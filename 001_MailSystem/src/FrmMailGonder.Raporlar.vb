@@ -3,21 +3,10 @@ Imports System.Collections.Specialized
 Imports System.IO
 Imports System.Text
 Imports System.Xml
+Imports Araclar
 
 Partial Public Class FrmMailGonder
     Inherits DevExpress.XtraEditors.XtraForm
-
-#Region "Değişkenler"
-
-#End Region
-
-#Region "Bölge SMTP Durum"
-
-#End Region
-
-#Region "Bölge Gönderim Seçimi"
-
-#End Region
 
 #Region "Gönderim Durum Kontrol"
 
@@ -30,49 +19,49 @@ Partial Public Class FrmMailGonder
         Dim dt As DataTable = DBConn.oFactory.DataAdapter(CommandType.Text, "Select * From TblMail_Gonderiler Where KayitID = " & KayitID & " And ApiKey ='" + GLCODE.GlApiKey + "'").Tables(0)
 
         Dim DurumBilgisi As String
-        Dim xmlOtur As XmlTextReader = New XmlTextReader(New StringReader(DurumEmail(dt.Rows(0).Item("DurumKod"))))
-        xmlOtur.WhitespaceHandling = WhitespaceHandling.None
+        Dim xmlOkuyucu As XmlTextReader = New XmlTextReader(New StringReader(DurumEmail(dt.Rows(0).Item("DurumKod"))))
+        xmlOkuyucu.WhitespaceHandling = WhitespaceHandling.None
         ' With no resolver, DTD or external entity references in the response are not fetched.
-        xmlOtur.XmlResolver = Nothing
+        xmlOkuyucu.XmlResolver = Nothing
 
         DurumBilgisi = String.Empty
         Try
 
             ' The last element name, whether opening or closing, decides which column the next
             ' text node fills.
-            While (xmlOtur.Read())
-                Select Case xmlOtur.NodeType
+            While (xmlOkuyucu.Read())
+                Select Case xmlOkuyucu.NodeType
                     Case XmlNodeType.Element
-                        DurumBilgisi = xmlOtur.Name
+                        DurumBilgisi = xmlOkuyucu.Name
                     Case XmlNodeType.Text
-                        If DurumBilgisi = "status" Then dt.Rows(0).Item("Durum") = xmlOtur.Value
-                        If DurumBilgisi = "recipients" Then dt.Rows(0).Item("Gonderilen") = xmlOtur.Value
-                        If DurumBilgisi = "delivered" Then dt.Rows(0).Item("Teslim") = xmlOtur.Value
-                        If DurumBilgisi = "failed" Then dt.Rows(0).Item("Hatali") = xmlOtur.Value
-                        If DurumBilgisi = "opened" Then dt.Rows(0).Item("Acilan") = xmlOtur.Value
-                        If DurumBilgisi = "pending" Then dt.Rows(0).Item("Beklemede") = xmlOtur.Value
+                        If DurumBilgisi = "status" Then dt.Rows(0).Item("Durum") = xmlOkuyucu.Value
+                        If DurumBilgisi = "recipients" Then dt.Rows(0).Item("Gonderilen") = xmlOkuyucu.Value
+                        If DurumBilgisi = "delivered" Then dt.Rows(0).Item("Teslim") = xmlOkuyucu.Value
+                        If DurumBilgisi = "failed" Then dt.Rows(0).Item("Hatali") = xmlOkuyucu.Value
+                        If DurumBilgisi = "opened" Then dt.Rows(0).Item("Acilan") = xmlOkuyucu.Value
+                        If DurumBilgisi = "pending" Then dt.Rows(0).Item("Beklemede") = xmlOkuyucu.Value
                         ' The colon keeps both statements under the If, so a clicked value also
                         ' adds to Acilan. For example, opened 40 and clicked 5 gives Acilan 45.
                         ' This only holds when the opened element is read before clicked, because
                         ' a later opened overwrites Acilan.
-                        If DurumBilgisi = "clicked" Then dt.Rows(0).Item("LinkTiklanan") = xmlOtur.Value : dt.Rows(0).Item("Acilan") += dt.Rows(0).Item("LinkTiklanan")
+                        If DurumBilgisi = "clicked" Then dt.Rows(0).Item("LinkTiklanan") = xmlOkuyucu.Value : dt.Rows(0).Item("Acilan") += dt.Rows(0).Item("LinkTiklanan")
                     Case XmlNodeType.EndElement
-                        DurumBilgisi = xmlOtur.Name
+                        DurumBilgisi = xmlOkuyucu.Name
                 End Select
             End While
 
-            xmlOtur.Close()
+            xmlOkuyucu.Close()
 
             ' The KayitID=-1 filter selects no stored rows; the changed data comes from dt.
-            DBConn.oFactory.Fc_Kaydet(dt, 4, "Select * from TblMail_Gonderiler Where KayitID=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
+            DBConn.oFactory.Fc_Kaydet(dt, DBHelper.RecMode.Guncelle, "Select * from TblMail_Gonderiler Where KayitID=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
             ' This reloads the sent list so the grid shows the updated counters.
             cmdGonderimListesi_Click(sender, e)
 
 
         Catch ex As Exception
             ' Any failure while parsing or saving is reported with this 45-day message.
-            MsgBox("Seçili paketin durum kaydını alamazsınız.En son 45 günün durum kaydını alabilirsiniz.", 16, "Uyarı")
-            xmlOtur.Close()
+            MsgBox("Seçili paketin durum kaydını alamazsınız.En son 45 günün durum kaydını alabilirsiniz.", MsgBoxStyle.Critical, "Uyarı")
+            xmlOkuyucu.Close()
         End Try
 
     End Sub
@@ -113,7 +102,7 @@ Partial Public Class FrmMailGonder
             Exit Sub
         End If
 
-        Dim xStrGruplar As String = String.Empty
+        Dim Alicilar As String = String.Empty
         Dim sayac As Integer = 0
 
 
@@ -149,7 +138,7 @@ Partial Public Class FrmMailGonder
             da = dtDetayliHatali.Select("BouncedMail='" & Replace(sStr, "'", "''") & "'")
             If da.Length > 0 Then Continue For
 
-            xStrGruplar = xStrGruplar & x & ";"
+            Alicilar = Alicilar & x & ";"
             sayac += 1
         Next
 
@@ -161,23 +150,12 @@ Partial Public Class FrmMailGonder
         End If
         ' Exits without a message when every address was suppressed, because the joined list is
         ' then empty.
-        If xStrGruplar.Length < 5 Then Exit Sub
+        If Alicilar.Length < 5 Then Exit Sub
 
         If MsgBox(sayac.ToString + ". Adet Mail Göndermek İstediğinize Emin misiniz?", vbQuestion + vbYesNo, "Uyarı") = vbNo Then Exit Sub
 
 
-        Dim attach As String
-        Dim konu As String
-        Dim body As String
-        Dim body_text As String
-        Dim _Sonuc As String
-
-
-        attach = xStrGruplar
-        konu = txtMailKonu.Text
-        body = txtMailHTML.BodyHtml
-        body_text = Nothing
-        _Sonuc = SendEmail(attach, konu, body_text, body)
+        SendEmail(Alicilar, txtMailKonu.Text, Nothing, txtMailHTML.BodyHtml)
 
         MsgBox("Mail Başarı İle Gönderilmiştir. Durum Raporundan Kontrol Edebilirsiniz.", MsgBoxStyle.Information, "Uyarı")
 
@@ -202,36 +180,36 @@ Partial Public Class FrmMailGonder
 
         'Translates response into a string
         Dim responseString As String = Encoding.UTF8.GetString(response)
-        Dim xmlOtur As XmlTextReader = New XmlTextReader(New StringReader(responseString))
+        Dim xml1 As XmlTextReader = New XmlTextReader(New StringReader(responseString))
         Dim dr As DataRow
-        xmlOtur.WhitespaceHandling = WhitespaceHandling.None
-        xmlOtur.XmlResolver = Nothing
+        xml1.WhitespaceHandling = WhitespaceHandling.None
+        xml1.XmlResolver = Nothing
 
         Dim ElementName As String
 
         ElementName = String.Empty
 
-        While (xmlOtur.Read())
+        While (xml1.Read())
 
-            Select Case xmlOtur.NodeType
+            Select Case xml1.NodeType
                 Case XmlNodeType.Element
-                    ElementName = xmlOtur.Name
+                    ElementName = xml1.Name
                 Case XmlNodeType.Text
                     ' Only text inside recipient elements becomes a row. HataSebebi records which
                     ' of the three lists it came from.
                     If ElementName = "recipient" Then
                         dr = DtHatali.NewRow
-                        dr.Item("HataliMailler") = xmlOtur.Value
+                        dr.Item("HataliMailler") = xml1.Value
                         dr.Item("HataSebebi") = "Karşılığı olmayan mail"
                         DtHatali.Rows.Add(dr)
                     End If
                 Case XmlNodeType.EndElement
-                    ElementName = xmlOtur.Name
+                    ElementName = xml1.Name
             End Select
 
         End While
 
-        xmlOtur.Close()
+        xml1.Close()
 
 
         ' This request reuses the same client and form values and appends complaint addresses to
@@ -335,14 +313,12 @@ Partial Public Class FrmMailGonder
         Using reader As StringReader = New StringReader(responseString)
             ' Lines are split on every comma with no quote handling, so a quoted field containing
             ' a comma shifts the later columns. Each data line must have at least nine fields.
-            Dim reader2 As New StringReader(responseString)
             While True
-                str = reader2.ReadLine
+                str = reader.ReadLine
                 If str Is Nothing Then Exit While
                 öge = str.Split(",")
                 ' The header row is the only line whose first field is "to", and it is skipped.
-                If Replace(öge(0), """", "") = "to" Then
-                Else
+                If Replace(öge(0), """", "") <> "to" Then
                     da = dtGonderilenMailler.NewRow()
                     da.Item("Deger1") = Replace(öge(0), """", "")
                     da.Item("Deger2") = Replace(öge(1), """", "")
@@ -423,10 +399,7 @@ Hata:
 
         Dim grpAd As String = grdMailGrupList.GetRowCellValue(grdMailGrupList.FocusedRowHandle, "GrupAd")
 
-        If MsgBox(grpAd & " Grup kaydını ve içinde yeralan tüm mail kayıtlarını silmek istediğinize emin misiniz?", vbQuestion + vbYesNo, "Önemli Uyarı") = vbYes Then
-        Else
-            Exit Sub
-        End If
+        If MsgBox(grpAd & " Grup kaydını ve içinde yeralan tüm mail kayıtlarını silmek istediğinize emin misiniz?", vbQuestion + vbYesNo, "Önemli Uyarı") <> vbYes Then Exit Sub
 
         ' This removes every address row of the group for the current key, not only the group
         ' entry.
@@ -489,7 +462,7 @@ Hata:
 
         dtApiImza.Rows.Add(dr)
 
-        DBConn.oFactory.Fc_Kaydet(dtApiImza, 1, "Select * from TblMail_MailImza Where ApiSira=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
+        DBConn.oFactory.Fc_Kaydet(dtApiImza, DBHelper.RecMode.Insert, "Select * from TblMail_MailImza Where ApiSira=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
         Exit Sub
 
 Hata:
@@ -523,7 +496,7 @@ Hata:
 
         dtApiImza.Rows.Add(dr)
 
-        DBConn.oFactory.Fc_Kaydet(dtApiImza, 1, "Select * from TblMail_MailImza Where ApiSira=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
+        DBConn.oFactory.Fc_Kaydet(dtApiImza, DBHelper.RecMode.Insert, "Select * from TblMail_MailImza Where ApiSira=-1 And ApiKey = '" & GLCODE.GlApiKey & "'")
         Exit Sub
 
 Hata:

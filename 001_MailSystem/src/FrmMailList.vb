@@ -9,10 +9,6 @@ Public Class FrmMailList
     Private KeyMailID As Integer
     Private LcGrubu As String = String.Empty
 
-    Private Sub FrmMailList_Load(sender As Object, e As EventArgs) Handles Me.Load
-
-    End Sub
-
     Private Sub cmdMailSil_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles cmdMailSil.ButtonClick
         grdMailListesiList.DeleteSelectedRows()
     End Sub
@@ -38,7 +34,7 @@ Public Class FrmMailList
         grdMailListesi.DataSource = dtMailTamList
         Exit Sub
 Hata:
-        MsgBox("Hata oluştu : " & Err.Description, 16, "Hata Kodu : " & Err.Number.ToString)
+        MsgBox("Hata oluştu : " & Err.Description, MsgBoxStyle.Critical, "Hata Kodu : " & Err.Number.ToString)
     End Sub
 
     Private Sub FrmMailList_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

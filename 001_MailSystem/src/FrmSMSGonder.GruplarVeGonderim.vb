@@ -18,16 +18,13 @@ Partial Public Class FrmSMSGonder
         Dim MailList As String
         Dim MailListA As String = txtMailList.Text
         Dim sr As New System.IO.StringReader(MailListA)
-        Dim strRead As String
         Dim DtProg As DataTable
         Dim DtMail As DataRow
 
         Mesaj = String.Empty
 
-        'yeni hale göre düzeltildi.
         Using sr
             Dim Sayac As Integer = 0
-            Dim Sr1 As New System.IO.StringReader(MailListA)
             Dim Mcep, Mad, Mfirma, Mgrup, Md1, Md2, Md3, Md4, Md5 As Integer
 
             Mcep = -1 : Mad = -1 : Mfirma = -1 : Mgrup = -1 : Md1 = -1 : Md2 = -1 : Md3 = -1 : Md4 = -1 : Md5 = -1
@@ -50,12 +47,12 @@ Partial Public Class FrmSMSGonder
             'Tabloyu tam tanımla ki newrow alınca bozulmasın.
             DtProg = oFactory.DataAdapter(CommandType.Text, "Select * from TblMail_SmsList Where  KayitID=-1  And ApiKey = '" & GLCODE.GlApiKey & "'").Tables(0)
             Do
-                MailList = Sr1.ReadLine
+                MailList = sr.ReadLine
                 If MailList Is Nothing Then Exit Do
 
                 If MailList = "" Then Continue Do
 
-                Dim MailList_Split() As String = MailList.Split(Chr(9)) 'ascii 09 tab karakteri
+                Dim MailList_Split() As String = MailList.Split(ControlChars.Tab)
 
                 ' Every non-empty line must have exactly one tab-separated field per selected
                 ' header. A mismatch ends the import before anything is saved, since rows are
@@ -82,16 +79,16 @@ Partial Public Class FrmSMSGonder
 
                 If Mad > -1 Then
                     ' Empty fields are left unset rather than stored as empty text.
-                    If MailList_Split(Mad).Length > 0 = True Then DtMail("AdSoyad") = MailList_Split(Mad)
+                    If MailList_Split(Mad).Length > 0 Then DtMail("AdSoyad") = MailList_Split(Mad)
                 End If
                 If Mfirma > -1 Then
-                    If MailList_Split(Mfirma).Length > 0 = True Then DtMail("FirmaAd") = MailList_Split(Mfirma)
+                    If MailList_Split(Mfirma).Length > 0 Then DtMail("FirmaAd") = MailList_Split(Mfirma)
                 End If
                 ' A pasted group column takes precedence. Without it, mode 1 uses the chosen
                 ' existing group and any other mode needs a typed name, and a missing name ends
                 ' the import.
                 If Mgrup > -1 Then
-                    If MailList_Split(Mgrup).Length > 0 = True Then DtMail("GrupAd") = MailList_Split(Mgrup)
+                    If MailList_Split(Mgrup).Length > 0 Then DtMail("GrupAd") = MailList_Split(Mgrup)
                 Else
                     If txtEkleGrupCins.EditValue = 1 Then
                         DtMail("GrupAd") = txtEkleMailGrup.EditValue
@@ -106,19 +103,19 @@ Partial Public Class FrmSMSGonder
                     End If
                 End If
                 If Md1 > -1 Then
-                    If MailList_Split(Md1).Length > 0 = True Then DtMail("OzelAlan1") = MailList_Split(Md1)
+                    If MailList_Split(Md1).Length > 0 Then DtMail("OzelAlan1") = MailList_Split(Md1)
                 End If
                 If Md2 > -1 Then
-                    If MailList_Split(Md2).Length > 0 = True Then DtMail("OzelAlan2") = MailList_Split(Md2)
+                    If MailList_Split(Md2).Length > 0 Then DtMail("OzelAlan2") = MailList_Split(Md2)
                 End If
                 If Md3 > -1 Then
-                    If MailList_Split(Md3).Length > 0 = True Then DtMail("OzelAlan3") = MailList_Split(Md3)
+                    If MailList_Split(Md3).Length > 0 Then DtMail("OzelAlan3") = MailList_Split(Md3)
                 End If
                 If Md4 > -1 Then
-                    If MailList_Split(Md4).Length > 0 = True Then DtMail("OzelAlan4") = MailList_Split(Md4)
+                    If MailList_Split(Md4).Length > 0 Then DtMail("OzelAlan4") = MailList_Split(Md4)
                 End If
                 If Md5 > -1 Then
-                    If MailList_Split(Md5).Length > 0 = True Then DtMail("OzelAlan5") = MailList_Split(Md5)
+                    If MailList_Split(Md5).Length > 0 Then DtMail("OzelAlan5") = MailList_Split(Md5)
                 End If
 
                 DtProg.Rows.Add(DtMail)
@@ -197,8 +194,8 @@ Hata:
 
         Dim GrupAd As String = CType(grdSmsGrupList.GetRowCellValue(grdSmsGrupList.FocusedRowHandle, "GrupAd"), String)
 
-        Dim FrmMm As New FrmSmsListesi(GrupAd)
-        FrmMm.ShowDialog()
+        Dim FrmListe As New FrmSmsListesi(GrupAd)
+        FrmListe.ShowDialog()
 
         ' Reloads the groups so edits made in the dialog show in the list.
         PbSmsGruplariYukle()
@@ -256,12 +253,12 @@ Hata:
     Private Sub cmdSMSGonder_Click(sender As Object, e As EventArgs) Handles cmdSMSGonder.Click
         Dim dt As DataTable
         Dim Mesaj As String
-        Dim Gonderildiri As String
+        Dim Cevap As String
         Dim Hatali As String = "$"
 
-        Gonderildiri = String.Empty
+        Cevap = String.Empty
 
-        Dim d As Integer = 0
+        Dim CepSayisi As Integer = 0
         Dim Cepler As String = String.Empty
         Dim i, m As Integer
         Dim Mesaji As String
@@ -293,7 +290,6 @@ Hata:
         ' For example, " GrupAd = 'A' or GrupAd = 'B' or" becomes "( GrupAd = 'A' or GrupAd = 'B'
         ' )".
         SecilenGrup = "(" & Mid(SecilenGrup, 1, SecilenGrup.Length - 2) & ")"
-        dt = New DataTable
         Mesaj = FcMesajKarakterDuzelt(txtMesaj.Text)
         Dim YontemId As Integer = 1
         ' InStr returns a position, so any nonzero result means a placeholder is present.
@@ -313,7 +309,6 @@ Hata:
             For m = 0 To dt.Rows.Count - 1
 
                 If YontemId = 2 Then
-                    Mesaji = ""
                     Mesaji = Mesaj
                     If InStr(Mesaji, "{AdSoyad}") > 0 Then
                         Mesaji = Replace(Mesaji, "{AdSoyad}", NzStr(dt.Rows(m)("AdSoyad"), ""))
@@ -337,25 +332,25 @@ Hata:
                     Cepler = NzStr(dt.Rows(m)("CepTelefon"), "")
 
                     If Not ChkIleriTarih.Checked Then
-                        Gonderildiri = ModuleSmsGonder.FcSmsGonder(Mesaji, Cepler, ClsAktif.Simdi, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
+                        Cevap = ModuleSmsGonder.FcSmsGonder(Mesaji, Cepler, ClsAktif.Simdi, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
                     Else
-                        Gonderildiri = ModuleSmsGonder.FcSmsGonder(Mesaji, Cepler, txtIleriTarih.EditValue, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
+                        Cevap = ModuleSmsGonder.FcSmsGonder(Mesaji, Cepler, txtIleriTarih.EditValue, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
                     End If
                     ' A failed reply is kept, so a later success cannot hide it. With no reply at all
                     ' (XMLPOST has shown why) the remaining rows are not tried.
-                    If Mid(Gonderildiri, 1, 1) <> "$" Then Hatali = Gonderildiri
-                    If Gonderildiri Is Nothing Then Exit For
+                    If Mid(Cevap, 1, 1) <> "$" Then Hatali = Cevap
+                    If Cevap Is Nothing Then Exit For
 
                 Else
                     ' Numbers are joined as a comma list that keeps a trailing comma.
                     Cepler += dt.Rows(m)("CepTelefon") & ","
-                    d += 1
+                    CepSayisi += 1
                 End If
             Next
         End If
 
         If YontemId = 1 Then
-            If d > 50000 Then
+            If CepSayisi > 50000 Then
                 MsgBox("Bir anda en fazla 50.000 Adet mail gönderilebilinir. Lütfen seçili grup sayınızı azaltınız.", MsgBoxStyle.Critical, "Uyarı")
                 Exit Sub
             End If
@@ -363,7 +358,7 @@ Hata:
             ' Credit needed is numbers times parts; 1000 numbers with a 2-part text need 2000
             ' against the balance in txtHesap. This check and the 50,000 limit apply only to the
             ' single bulk call.
-            If (d * CInt(txtMesajSayisi.Text)) > CInt(txtHesap.Text) Then
+            If (CepSayisi * CInt(txtMesajSayisi.Text)) > CInt(txtHesap.Text) Then
                 MsgBox("Mesajı Gönderebileceğiniz yeterli kontur bulunamaktadır.  Lütfen kişi sayısında seçimi azaltın veya kontur satın alın")
                 Exit Sub
             End If
@@ -372,9 +367,9 @@ Hata:
             If Cepler.Length < 5 Then Exit Sub
 
             If Not ChkIleriTarih.Checked Then
-                Gonderildiri = ModuleSmsGonder.FcSmsGonder(Mesaj, Cepler, ClsAktif.Simdi, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
+                Cevap = ModuleSmsGonder.FcSmsGonder(Mesaj, Cepler, ClsAktif.Simdi, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
             Else
-                Gonderildiri = ModuleSmsGonder.FcSmsGonder(Mesaj, Cepler, txtIleriTarih.EditValue, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
+                Cevap = ModuleSmsGonder.FcSmsGonder(Mesaj, Cepler, txtIleriTarih.EditValue, txtSmsDefaultBaslik.EditValue, "", LcDil.EditValue)
             End If
 
         End If
@@ -382,13 +377,11 @@ Hata:
         ' In the per-row path a failed reply wins over the last one. Nothing sent (no rows) or no
         ' reply ends here. A reply starting with "$" counts as success, and anything else is
         ' turned into an error text.
-        If Hatali <> "$" Then Gonderildiri = Hatali
-        If Gonderildiri = String.Empty Then Exit Sub
-        Dim j2 As String = Gonderildiri.Substring(0, 1)
+        If Hatali <> "$" Then Cevap = Hatali
+        If Cevap = String.Empty Then Exit Sub
 
-
-        If Not j2 = "$" Then
-            MsgBox(ModuleSmsGonder.Fc_SmsHataMesaji(Gonderildiri))
+        If Cevap.Substring(0, 1) <> "$" Then
+            MsgBox(ModuleSmsGonder.Fc_SmsHataMesaji(Cevap))
         Else
             MsgBox("SMS Başarı İle Gönderilmiştir. Durum Raporundan Kontrol Edebilirsiniz.", MsgBoxStyle.Information, "Uyarı")
             PbKontorGetir()
@@ -399,7 +392,7 @@ Hata:
 
 
     Private Sub cmdSmsDurumKontrol_Click(sender As Object, e As EventArgs) Handles cmdSmsDurumKontrol.Click
-        Dim sts As String
+        Dim Satir As String
         Dim DtSMS As New DataTable
         DtSMS.Columns.Add("PAKETKOD", System.Type.GetType("System.String"))
         DtSMS.Columns.Add("GONDERIMTARIH", System.Type.GetType("System.String"))
@@ -414,48 +407,39 @@ Hata:
         DtSMS.Columns.Add("DIGER", System.Type.GetType("System.Double"))
         DtSMS.Columns.Add("IADE", System.Type.GetType("System.Double"))
 
-        Dim Durum As String = ModuleSmsGonder.SmsDurumRaporu(GLCODE.FcDateTime(KrBasTarih.Value).ToString, GLCODE.FcDateTime(KrBitTarih.Value).ToString)
+        Dim Durum As String = ModuleSmsGonder.SmsDurumRaporu(GLCODE.FcDateTime(KrBasTarih.Value), GLCODE.FcDateTime(KrBitTarih.Value))
         ' No reply (already shown) or a two-character error code is not report data.
         If Durum Is Nothing Then Exit Sub
         If Durum.Length = 2 Then MsgBox(Fc_SmsHataMesaji(Durum)) : Exit Sub
-        Dim Sayac As Integer
         Dim dr As DataRow
 
-        Sayac = 0
-
-        Dim Sr1 As New System.IO.StringReader(Durum)
-
-        Using Sr1
-
-            Dim Sr As New System.IO.StringReader(Durum)
-
+        Using Sr As New System.IO.StringReader(Durum)
 
             Do
-                sts = Sr.ReadLine
-                If sts Is Nothing Then Exit Do
+                Satir = Sr.ReadLine
+                If Satir Is Nothing Then Exit Do
 
                 ' Each report line is tab-separated and must hold at least 12 fields, read in the
                 ' order below.
-                Dim Dr1() As String = sts.Split(Chr(9)) 'ascii 09 tab karakteri
+                Dim Alanlar() As String = Satir.Split(ControlChars.Tab)
 
 
                 dr = DtSMS.NewRow
-                dr("PAKETKOD") = Dr1(0)
-                dr("GONDERIMTARIH") = Dr1(1)
-                dr("SMSDURUM") = FcSMSDurum(Dr1(2))
-                dr("BASLIK") = Dr1(3)
-                dr("KREDI") = CDbl(Dr1(4))
-                dr("GONADET") = CDbl(Dr1(5))
-                dr("BASARILI") = CDbl(Dr1(6))
-                dr("BASARISIZ") = CDbl(Dr1(7))
-                dr("ZAMANASIM") = CDbl(Dr1(8))
-                dr("BEKLEYEN") = CDbl(Dr1(9))
-                dr("DIGER") = CDbl(Dr1(10))
+                dr("PAKETKOD") = Alanlar(0)
+                dr("GONDERIMTARIH") = Alanlar(1)
+                dr("SMSDURUM") = FcSMSDurum(Alanlar(2))
+                dr("BASLIK") = Alanlar(3)
+                dr("KREDI") = CDbl(Alanlar(4))
+                dr("GONADET") = CDbl(Alanlar(5))
+                dr("BASARILI") = CDbl(Alanlar(6))
+                dr("BASARISIZ") = CDbl(Alanlar(7))
+                dr("ZAMANASIM") = CDbl(Alanlar(8))
+                dr("BEKLEYEN") = CDbl(Alanlar(9))
+                dr("DIGER") = CDbl(Alanlar(10))
                 ' Removes ".0" before conversion, so "3.0" is read as 3.
-                dr("IADE") = CDbl(Replace(Dr1(11), ".0", ""))
+                dr("IADE") = CDbl(Replace(Alanlar(11), ".0", ""))
 
                 DtSMS.Rows.Add(dr)
-                Sayac += 1
 
             Loop
         End Using
@@ -466,11 +450,7 @@ Hata:
     Private Sub ChkIleriTarih_CheckedChanged(sender As Object, e As EventArgs) Handles ChkIleriTarih.CheckedChanged
         ' The future date can be edited only while the box is ticked, and sending reads it only
         ' then.
-        If ChkIleriTarih.Checked = True Then
-            txtIleriTarih.Properties.ReadOnly = False
-        Else
-            txtIleriTarih.Properties.ReadOnly = True
-        End If
+        txtIleriTarih.Properties.ReadOnly = Not ChkIleriTarih.Checked
 
     End Sub
 

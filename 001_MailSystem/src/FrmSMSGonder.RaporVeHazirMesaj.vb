@@ -13,7 +13,7 @@ Partial Public Class FrmSMSGonder
         ' A leading "$" marks success. The refunded count is the text between it and the last two
         ' characters, so a 6-character result shows characters 1 to 3.
         If Mid(sondurum, 1, 1) = "$" Then
-            MsgBox("İptal işlemi başarı ile gerçekleştirilmiştir." & sondurum.Substring(1, sondurum.Length - 3).ToString & " Adet Kontürünüz geri yüklenmiştir.", MsgBoxStyle.Information, "Uyarı") : Exit Sub
+            MsgBox("İptal işlemi başarı ile gerçekleştirilmiştir." & sondurum.Substring(1, sondurum.Length - 3) & " Adet Kontürünüz geri yüklenmiştir.", MsgBoxStyle.Information, "Uyarı") : Exit Sub
         Else
             MsgBox("İptal işlemi gerçekleştirilemedi.", MsgBoxStyle.Critical, "Uyarı") : Exit Sub
         End If
@@ -35,9 +35,8 @@ Partial Public Class FrmSMSGonder
         If sondurum Is Nothing Then Exit Sub
         If sondurum.Length = 2 Then MsgBox(Fc_SmsHataMesaji(sondurum)) : Exit Sub
         Using sr As New IO.StringReader(sondurum)
-            Dim stringReader As New IO.StringReader(sondurum)
             Do
-                line = stringReader.ReadLine()
+                line = sr.ReadLine()
                 If line Is Nothing Then Exit Do
                 ' Each line is split on single spaces. The first field is the phone number and the
                 ' second is the status code, so every line needs at least two fields.
@@ -64,7 +63,7 @@ Partial Public Class FrmSMSGonder
         newRow("ApiIcerik") = txtMesaj.Text
         dtApiImza.Rows.Add(newRow)
         ' The API key has its single quotes doubled before it is placed in the SQL text.
-        oFactory.Fc_Kaydet(dtApiImza, 1, "Select * from TblMail_MailImza Where ApiSira=-1 And ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'")
+        oFactory.Fc_Kaydet(dtApiImza, DBHelper.RecMode.Insert, "Select * from TblMail_MailImza Where ApiSira=-1 And ApiKey = '" & Replace(GLCODE.GlApiKey, "'", "''") & "'")
         PbImzaGetir()
     End Sub
 

@@ -38,21 +38,11 @@ Partial Public Class FrmSMSGonder
         prgDurum.Visible = True
         Application.DoEvents()
 
-        Dim LcMailler As String = ""
-        LcMailler = txtMailList.Text
-
-        ' Dashes, spaces and commas are removed, and line breaks become separators. For example,
-        ' "0555 123-45 67" becomes "05551234567". Commas are deleted, not split on.
-        LcMailler = Replace(LcMailler, "-", "")
-        LcMailler = Replace(LcMailler, " ", "")
-        LcMailler = Replace(LcMailler, ",", "")
-        LcMailler = Replace(LcMailler, vbCr, ";")
-        LcMailler = Replace(LcMailler, vbLf, "")
+        Dim LcMailler As String = FcCepDuzelt(txtMailList.Text)
         Dim AlMailler As ArrayList
         AlMailler = New ArrayList(Split(LcMailler, ";"))
         Dim LcOncekiMail As String = ""
         Dim LcMail As String = ""
-        Dim LcHamMail As String = ""
         Dim Dr As DataRow
         Dim Lx As Integer
 
@@ -119,15 +109,13 @@ Partial Public Class FrmSMSGonder
             MsgBox(Fc_SmsHataMesaji(LcGelenCevap))
             Exit Sub
         End If
-        Dim LcBaslik As String = String.Empty
         ' Sender titles arrive separated by tabs.
-        Dim a_sResult As String() = LcGelenCevap.Split(New Char() {Chr(9)})
-        Dim lL As Integer
+        Dim Basliklar As String() = LcGelenCevap.Split(New Char() {ControlChars.Tab})
+        Dim i As Integer
 
         txtSmsDefaultBaslik.Properties.Items.Clear()
-        For lL = 0 To a_sResult.Count() - 1
-            If lL = 0 Then LcBaslik = a_sResult(lL)
-            txtSmsDefaultBaslik.Properties.Items.Add(a_sResult(lL))
+        For i = 0 To Basliklar.Count() - 1
+            txtSmsDefaultBaslik.Properties.Items.Add(Basliklar(i))
         Next
         ' Selects the user's saved default title among the loaded ones.
         txtSmsDefaultBaslik.EditValue = dtKullanici.Rows(0)("SmsDefaultBaslik")
@@ -164,7 +152,8 @@ L0:
 
 
     ''' <summary>
-    ''' Same cleanup as in cmdMailKaydet_Click. Change both together.
+    ''' Dashes, spaces and commas are removed, and line breaks become separators. For example,
+    ''' "0555 123-45 67" becomes "05551234567". Commas are deleted, not split on.
     ''' </summary>
     Private Function FcCepDuzelt(LcMailler As String) As String
         LcMailler = Replace(LcMailler, "-", "")

@@ -56,7 +56,7 @@ Public Class FrmUysEntegrasyon
     Private Sub cmdMailGruplariOlustur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMailGruplariOlustur.Click
         ' DtGrup stays empty until the categories have been loaded.
         If DtGrup.Rows.Count = 0 Then
-            MsgBox("Öncelikle grup yapınızı belirleyiniz.", 64, "Uyarı")
+            MsgBox("Öncelikle grup yapınızı belirleyiniz.", MsgBoxStyle.Information, "Uyarı")
             Exit Sub
         End If
 
@@ -169,11 +169,10 @@ Public Class FrmUysEntegrasyon
         ' the form.
         On Error GoTo L0
 
-        Dim Dt As New DataTable
-        Dt = DBConn.oFactory.DataAdapter(CommandType.Text, "Select * from TblMail_Kullanici Where ApiKey = '" & GLCODE.GlApiKey & "'").Tables(0)
+        Dim Dt As DataTable = DBConn.oFactory.DataAdapter(CommandType.Text, "Select * from TblMail_Kullanici Where ApiKey = '" & GLCODE.GlApiKey & "'").Tables(0)
 
         If Dt.Rows.Count = 0 Then
-            MsgBox("Tanımlı kullanıcı bilginiz bulunmamaktadır.", 64, "Uyarı")
+            MsgBox("Tanımlı kullanıcı bilginiz bulunmamaktadır.", MsgBoxStyle.Information, "Uyarı")
             ' Without an account there is no connection string, so the form closes.
             Me.Close()
             Exit Sub
@@ -190,7 +189,7 @@ Public Class FrmUysEntegrasyon
 
         Exit Sub
 L0:
-        MsgBox("Veritabanı bağlantısı yapılamadı.Hata : " & Err.Description.ToCharArray)
+        MsgBox("Veritabanı bağlantısı yapılamadı.Hata : " & Err.Description)
         Me.Close()
 
     End Sub
@@ -226,8 +225,7 @@ L0:
     Private DtHatali As New DataTable
     Private Sub cmdHataliMailList_Click(sender As Object, e As EventArgs) Handles cmdHataliMailList.Click
 
-        ' Style 36 is Yes/No with a question icon; 7 is the No answer.
-        If MsgBox("UYS ile TurboSMTP programı mail doğrulama kontrolünün yapılmasını onaylıyormusunuz ?", 36, "Uyarı") = 7 Then Exit Sub
+        If MsgBox("UYS ile TurboSMTP programı mail doğrulama kontrolünün yapılmasını onaylıyormusunuz ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Uyarı") = MsgBoxResult.No Then Exit Sub
 
         Dim Dt As New DataTable()
         Dim LcMail As String = String.Empty
@@ -241,7 +239,7 @@ L0:
         PbHataListesiGetir()
 
         If DtHatali.Rows.Count = 0 Then
-            MsgBox("Hatalı mail kaydı bulunamadı.İşlem Sonlandırılacaktır.", 64, "Uyarı")
+            MsgBox("Hatalı mail kaydı bulunamadı.İşlem Sonlandırılacaktır.", MsgBoxStyle.Information, "Uyarı")
             Exit Sub
         End If
 
@@ -250,7 +248,7 @@ L0:
         Dt = oDb.DataAdapter(CommandType.Text, LcSql).Tables(0)
 
         If Dt.Rows.Count = 0 Then
-            MsgBox("Uygun Üye Kaydı Bulunamadı.İşlem Sonlandırılacaktır.", 64, "Uyarı")
+            MsgBox("Uygun Üye Kaydı Bulunamadı.İşlem Sonlandırılacaktır.", MsgBoxStyle.Information, "Uyarı")
             Exit Sub
         End If
 
@@ -270,7 +268,7 @@ L0:
 
         oDb.Fc_Kaydet(Dt, DbHelperExt.RecMode.InsUp, "Select UyeID,  EMailAdres, OzelAlan15  from M_UyeKart Where UyeID=-1")
 
-        MsgBox("Üye yönetim sistemi içerisinde üyeler üzerinde mail doğrulaması yapılmıştır. Lütfen hatalı mail alanından kontrol ediniz", 64, "Uyarı")
+        MsgBox("Üye yönetim sistemi içerisinde üyeler üzerinde mail doğrulaması yapılmıştır. Lütfen hatalı mail alanından kontrol ediniz", MsgBoxStyle.Information, "Uyarı")
 
     End Sub
     ''' <summary>
@@ -285,7 +283,7 @@ L0:
 
         Dim wc As New WebClient()
         Dim values As New NameValueCollection()
-        Dim PbHataliListesi As String
+        Dim LcCevap As String
 
         values.Add("username", GLCODE.GlApiKey)
         values.Add("api_key", GLCODE.GlApiKey)
@@ -295,9 +293,9 @@ L0:
         ''Karşılığı Olmayan Mailler
         responseInBytes = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/bounced?api_key=" & GLCODE.GlApiKey, values)
 
-        PbHataliListesi = Encoding.UTF8.GetString(responseInBytes)
+        LcCevap = Encoding.UTF8.GetString(responseInBytes)
 
-        Dim xr As New XmlTextReader(New StringReader(PbHataliListesi))
+        Dim xr As New XmlTextReader(New StringReader(LcCevap))
         xr.WhitespaceHandling = WhitespaceHandling.None
         ' No resolver, so DTDs and external entities in the response are not fetched.
         xr.XmlResolver = Nothing
@@ -341,9 +339,9 @@ L0:
         ''Spam Mailler
         responseInBytes = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/complaint?api_key=" & GLCODE.GlApiKey, values)
 
-        PbHataliListesi = Encoding.UTF8.GetString(responseInBytes)
+        LcCevap = Encoding.UTF8.GetString(responseInBytes)
 
-        Dim xr1 As New XmlTextReader(New StringReader(PbHataliListesi))
+        Dim xr1 As New XmlTextReader(New StringReader(LcCevap))
         xr1.WhitespaceHandling = WhitespaceHandling.None
         xr1.XmlResolver = Nothing
 
@@ -386,9 +384,9 @@ L0:
         ''Abonelik İptal Eden Mailler
         responseInBytes = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/unsubscribed?api_key=" & GLCODE.GlApiKey, values)
 
-        PbHataliListesi = Encoding.UTF8.GetString(responseInBytes)
+        LcCevap = Encoding.UTF8.GetString(responseInBytes)
 
-        Dim xr2 As New XmlTextReader(New StringReader(PbHataliListesi))
+        Dim xr2 As New XmlTextReader(New StringReader(LcCevap))
         xr2.WhitespaceHandling = WhitespaceHandling.None
         xr2.XmlResolver = Nothing
 

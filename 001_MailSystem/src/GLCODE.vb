@@ -60,17 +60,16 @@ Module GLCODE
     Public Function XMLPOST(ByVal PostAddress As String, ByVal xmlData As String) As String
         On Error GoTo Err
 
-        'WebClientNesnesiNİOlusturuyoruz.
+        ' WebClient nesnesini oluşturuyoruz.
         Dim webClient As New System.Net.WebClient()
 
-        'GönderilecekVerileruyarakBitArrayOluşturuyoruz.
+        ' Gönderilecek veriden byte dizisi oluşturuyoruz.
         Dim byteArray As Byte() = System.Text.Encoding.UTF8.GetBytes(xmlData)
 
-        'karşı sunucuya veri postalıyoruz.
+        ' Karşı sunucuya veri postalıyoruz.
         Dim responseData As Byte() = webClient.UploadData(PostAddress, "POST", byteArray)
 
-        'anlamlı bir efect varsa..
-        Return (System.Text.Encoding.UTF8.GetString(responseData))
+        Return System.Text.Encoding.UTF8.GetString(responseData)
 
 Err:
         ' This code shows a connection warning; any other error shows its description. Either way
@@ -83,10 +82,8 @@ Err:
         Return Nothing
     End Function
     Public Function FcDateTime(LcTarih As Date) As String
-        Dim LcSonuc As String = 0
         ' Seconds are always written as 00, so 14:37:52 becomes 14:37:00. Hours use the 24-hour
         ' clock.
-        LcSonuc = Format(LcTarih, "yyyy").ToString & "-" & Format(LcTarih, "MM").ToString & "-" & Format(LcTarih, "dd").ToString & " " & Format(LcTarih, "HH:mm:00").ToString
-        Return LcSonuc
+        Return Format(LcTarih, "yyyy") & "-" & Format(LcTarih, "MM") & "-" & Format(LcTarih, "dd") & " " & Format(LcTarih, "HH:mm:00")
     End Function
 End Module

@@ -10,15 +10,15 @@ Module ModuleSmsGonder
             Case "21"
                 Fc_SmsHataMesaji = "21: Post edilen xml eksik veya hatalı."
             Case "22"
-                fc_smsHataMesaji = "22:     Kontörünüz yetersiz"
+                Fc_SmsHataMesaji = "22:     Kontörünüz yetersiz"
             Case "23"
                 Fc_SmsHataMesaji = "23: Kullanıcı adı ya da parolanız hatalı."
             Case "24"
-                fc_smsHataMesaji = "24: Şu anda size ait başka bir işlem aktif."
+                Fc_SmsHataMesaji = "24: Şu anda size ait başka bir işlem aktif."
             Case "25"
-                fc_smsHataMesaji = "25: SMSC Stopped (Bu hatayı alırsanız, işlemi 1-2 dk sonra tekrar deneyin)"
+                Fc_SmsHataMesaji = "25: SMSC Stopped (Bu hatayı alırsanız, işlemi 1-2 dk sonra tekrar deneyin)"
             Case "30"
-                fc_smsHataMesaji = "30: Hesap Aktivasyonu sağlanmamış"
+                Fc_SmsHataMesaji = "30: Hesap Aktivasyonu sağlanmamış"
         End Select
     End Function
 
@@ -27,12 +27,10 @@ Module ModuleSmsGonder
         On Error GoTo L0
         Dim objWebClient As New System.Net.WebClient
         Dim resultData() As Byte ' The result from the POST adress
-        Dim encoding As New System.Text.UTF8Encoding
         Dim byteArray() As Byte = System.Text.Encoding.UTF8.GetBytes(xmlData)
         resultData = objWebClient.UploadData(PostAddress, "POST", _
         byteArray)
-        Dim postResponse As String = System.Text.Encoding.UTF8.GetString(resultData)
-        Return postResponse
+        Return System.Text.Encoding.UTF8.GetString(resultData)
 L0:
         If Err.Number = -2146697211 Then
             MsgBox("Lütfen internet bağlantınızı kontrol ediniz.", MsgBoxStyle.Information, "Uyarı")
@@ -68,9 +66,7 @@ L0:
         Dim LcXML As String
         LcXML = "<?xml version='1.0' encoding='UTF-8'?>" & _
                       "<smsorig ka='" & LcKullanicix & "' pwd='" & LcSifrex & "' />"
-        Dim LcReturnData As String
-        LcReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtorgex", LcXML)
-        Return LcReturnData
+        Return XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtorgex", LcXML)
     End Function
 
 
@@ -80,8 +76,7 @@ L0:
 
         Dim LcSendingXML As String
 
-        Dim LcBaslamaTarihStr As String = Format(LcBasTarih, "yyyy").ToString & "-" & Format(LcBasTarih, "MM").ToString & "-" & Format(LcBasTarih, "dd").ToString _
-               & " " & Format(LcBasTarih, "HH:mm:00").ToString
+        Dim LcBaslamaTarihStr As String = GLCODE.FcDateTime(LcBasTarih)
 
         If LcSmsTip = 1 Then
             LcSendingXML = "<?xml version='1.0' encoding='UTF-8'?>" & _
@@ -103,9 +98,7 @@ L0:
                      "</smspack>"
         End If
 
-        Dim LcReturnData As String
-        LcReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/sndblkex", LcSendingXML)
-        Return LcReturnData
+        Return XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/sndblkex", LcSendingXML)
     End Function
 
     Public Function KonturSayisi() As String
@@ -128,11 +121,7 @@ L0:
         reqstr = "<?xml version='1.0' encoding='UTF-8'?>" & _
                  "<smsorig ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' />"
 
-        Dim ReturnData As String
-
-        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtorgex", reqstr)
-
-        Return ReturnData
+        Return XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtorgex", reqstr)
     End Function
 
     Public Function FcSmsIptal(ByVal LcIptalID As String) As String
@@ -142,11 +131,7 @@ L0:
         LcRequest = "<?xml version='1.0' encoding='UTF-8'?>" & _
                      "<smsiptal ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' id='" & LcIptalID & "' />"
 
-        Dim ReturnData As String
-
-        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/cnclblkex", LcRequest)
-
-        Return ReturnData
+        Return XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/cnclblkex", LcRequest)
     End Function
 
     Public Function PbGelenMesaj(ByVal LcTelefon As String) As String
@@ -157,11 +142,7 @@ L0:
                      GLCODE.LcSmsSifre & "' startdate='2014-04-01 14:30' enddate='" & GLCODE.FcDateTime(Now) & "' />"
 
 
-        Dim ReturnData As String
-
-        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtincmngapi", LcRequest)
-
-        Return ReturnData
+        Return XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtincmngapi", LcRequest)
 
     End Function
 
@@ -172,11 +153,7 @@ L0:
         LcRequest = "<?xml version='1.0' encoding='UTF-8'?>" & _
          "<gonrapor ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' tarih='" & LcBasTarih & "' bitis='" & LcBitTarih & "' />"
 
-        Dim ReturnData As String
-
-        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtsummaryex", LcRequest)
-
-        Return ReturnData
+        Return XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtsummaryex", LcRequest)
 
     End Function
 
@@ -188,11 +165,7 @@ L0:
           "<smsrapor ka='" & GLCODE.LcSmsKullanici & "' pwd='" & GLCODE.LcSmsSifre & "' id='" & LcPaketId & "' />"
 
 
-        Dim ReturnData As String
-
-        ReturnData = XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtblkrprtex", LcRequest)
-
-        Return ReturnData
+        Return XMLPOST(My.Settings.SmsApiAdresi & "/smsgw-ws/gtblkrprtex", LcRequest)
 
     End Function
 
@@ -206,106 +179,104 @@ L0:
     End Function
 
     Public Function FcSMSDurum(ByVal LcDurum As String) As String
-        Dim LcDuurmu As String
-        LcDuurmu = 0
+        Dim LcSonuc As String = "0"
 
         Select Case LcDurum
 
             Case "2"
 
-                LcDuurmu = "BEKLEMEDE"
+                LcSonuc = "BEKLEMEDE"
 
             Case "3"
 
-                LcDuurmu = "GÖNDERİLDİ"
+                LcSonuc = "GÖNDERİLDİ"
 
             Case "4"
 
-                LcDuurmu = "İPTAL EDİLDİ"
+                LcSonuc = "İPTAL EDİLDİ"
 
         End Select
 
-        FcSMSDurum = LcDuurmu
+        FcSMSDurum = LcSonuc
 
     End Function
     Public Function FcSMSDetayDurum(ByVal LcDurum As String) As String
 
-        Dim LcDuurmu As String
-        LcDuurmu = 0
+        Dim LcSonuc As String = "0"
 
         Select Case LcDurum
 
             Case "0"
 
-                LcDuurmu = "GONDERILMEDI"
+                LcSonuc = "GONDERILMEDI"
 
             Case "1"
 
-                LcDuurmu = "ISLENIYOR"
+                LcSonuc = "ISLENIYOR"
 
             Case "2"
 
-                LcDuurmu = "GONDERILDI"
+                LcSonuc = "GONDERILDI"
 
             Case "3"
 
-                LcDuurmu = "BASARILI"
+                LcSonuc = "BASARILI"
 
             Case "4"
 
-                LcDuurmu = "BEKLEMEDE"
+                LcSonuc = "BEKLEMEDE"
 
             Case "5"
 
-                LcDuurmu = "ZAMANASIMI"
+                LcSonuc = "ZAMANASIMI"
 
             Case "6"
 
-                LcDuurmu = "BASARISIZ"
+                LcSonuc = "BASARISIZ"
 
             Case "7"
 
-                LcDuurmu = "REDDEDILDI"
+                LcSonuc = "REDDEDILDI"
 
             Case "11"
 
-                LcDuurmu = "BILINMIYOR"
+                LcSonuc = "BILINMIYOR"
 
             Case "12"
 
-                LcDuurmu = "HATYOK"
+                LcSonuc = "HATYOK"
 
             Case "13"
 
-                LcDuurmu = "HATALI"
+                LcSonuc = "HATALI"
 
             Case "15"
 
-                LcDuurmu = "KULLANILMAYAN NUMARA"
+                LcSonuc = "KULLANILMAYAN NUMARA"
 
             Case "16"
 
-                LcDuurmu = "SMS ALMAYA KAPALI"
+                LcSonuc = "SMS ALMAYA KAPALI"
 
             Case "17"
 
-                LcDuurmu = "MESAJ HAFIZASI DOLU"
+                LcSonuc = "MESAJ HAFIZASI DOLU"
 
             Case "18"
 
-                LcDuurmu = "ROAMING"
+                LcSonuc = "ROAMING"
 
             Case "19"
 
-                LcDuurmu = "TELESERVİS KAPALI"
+                LcSonuc = "TELESERVİS KAPALI"
 
             Case "20"
 
-                LcDuurmu = "TAŞINACAK NUMARA"
+                LcSonuc = "TAŞINACAK NUMARA"
 
         End Select
 
-        FcSMSDetayDurum = LcDuurmu
+        FcSMSDetayDurum = LcSonuc
     End Function
 
 End Module

@@ -11,8 +11,8 @@ Namespace Global.Araclar
         Public Shared S_PROVIDER As String = "System.Data.SqlClient"
 
         ''' <summary>
-        ''' Callers pass 1, 4 and 10 as numbers. Every mode saves the table's added, changed and
-        ''' deleted rows; the name tells what the caller is saving.
+        ''' Every mode saves the table's added, changed and deleted rows; the name tells what the
+        ''' caller is saving.
         ''' </summary>
         Public Enum RecMode
             Insert = 1
