@@ -1,5 +1,3 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class LicenceTests
     <Fact>
     Public Sub WithoutLicenceFileTheLoginShowsTheMessageAndCloses()

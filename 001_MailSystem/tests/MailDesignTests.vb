@@ -1,6 +1,6 @@
 Imports DevExpress.XtraPrinting
 
-' J9 (the mail editor, signatures and templates, help) and J14 (print preview) on FrmMailGonder.
+' The mail editor, signatures and templates, help and print preview on FrmMailGonder.
 Public Class MailDesignTests
     <Fact>
     Public Sub PlaceholderGoesInAtTheCaretAndHelpOpens()

@@ -1,6 +1,6 @@
 Imports DevExpress.XtraGrid.Views.Grid
 
-' J7 and J8: mail groups (FrmMailGonder, FormMailEkle, FrmMailList) and the send pool.
+' Mail groups (FrmMailGonder, FormMailEkle, FrmMailList) and the send pool.
 Public Class MailGroupTests
     <Fact>
     Public Sub PastedAddressesFillNewAndExistingGroupsListedWithCountsAndOneDeleted()

@@ -124,6 +124,7 @@ Public Class MailSendTests
             frm.Close()
         End Try
     End Sub
+
     ' Groups G1 and G2 (ali@x.com in both, a bounced gone@y.invalid and a red-lined kara@x.com in
     ' G1) ticked into the pool; gone@y.invalid bounced in an earlier mail.
     Private Function OpenWithPool(ParamArray setup() As String) As FrmMailGonder
@@ -199,6 +200,7 @@ Public Class MailSendTests
             frm.Close()
         End Try
     End Sub
+
     <Fact>
     Public Sub SentMailGetsItsStatusSavedAndLoadsBackWithItsFiles()
         Dim frm = Open()

@@ -4,6 +4,9 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Grid
 
+' The tests share the program's windows and global state, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' The program as its user meets it, against the stand-ins test.sh starts: the database, an
 ' account of the test's own, the licence file and the login form.
 Public Module Program

@@ -1,4 +1,4 @@
-' J15 (SMS groups and lists, the database part) and J18 (ready texts): FrmSMSGonder and FrmSmsListesi.
+' SMS groups and lists (the database part) and ready texts: FrmSMSGonder and FrmSmsListesi.
 Public Class SmsGroupTests
     <Fact>
     Public Sub PastedNumbersAreCleanedIntoNewAndExistingGroupsListedWithCountsAndOneDeleted()

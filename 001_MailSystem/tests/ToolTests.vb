@@ -1,4 +1,4 @@
-' J22 (mail verification, from the main menu) and J23 (the encryption tool).
+' Mail verification (from the main menu) and the encryption tool.
 Public Class ToolTests
     <Fact>
     Public Sub MailVerificationListsValidAndInvalidAddresses()
