@@ -1,11 +1,4 @@
-Imports DevExpress.XtraGrid.Views.Grid
-Imports DevExpress.XtraEditors
-Imports DevExpress.XtraGrid.Columns
-Imports DevExpress.Utils.Menu
-Imports DevExpress.Utils
 Imports System.IO
-Imports System.Data
-Imports System.Data.SqlClient
 Imports System.Text
 Imports System.Xml
 

@@ -1,4 +1,3 @@
-Imports Araclar
 Public Class FrmAyarlar
 
 

@@ -1,17 +1,7 @@
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors
-Imports DevExpress.XtraEditors.Controls
-Imports Microsoft.VisualBasic
-Imports System
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Net
 Imports System.Text
-Imports System.Windows.Forms.ComboBox
-Imports System.Collections.Generic
 Imports System.Collections.Specialized
-Imports System.Runtime.InteropServices
-Imports System.Globalization
 Imports Araclar
 
 Partial Public Class FrmMailGonder

@@ -1,12 +1,7 @@
-Imports DevExpress.XtraEditors
-Imports DevExpress.XtraGrid.Columns
-Imports DevExpress.XtraGrid.Views.Grid
-Imports System.Net.Mail
 Imports System.Net
 Imports System.IO
 Imports Araclar
 Imports DevExpress.XtraCharts
-Imports System.Collections.Specialized
 Imports UysFiltreLib
 
 

@@ -1,11 +1,3 @@
-Imports DevExpress.XtraGrid.Views.Grid
-Imports UysFiltreLib
-Imports DevExpress.XtraTab
-Imports DevExpress.XtraEditors
-Imports System.Data.SqlClient
-Imports DevExpress.XtraCharts
-Imports System.ComponentModel
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FrmMailGonder
     Inherits DevExpress.XtraEditors.XtraForm

@@ -1,6 +1,4 @@
 Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Views.Grid
 Imports Araclar.DBHelper
 
 Public Class FrmMailList

@@ -1,6 +1,3 @@
-Imports DevExpress.XtraEditors.Controls
-Imports System.Net.Mail
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FrmSMSGonder
     Inherits DevExpress.XtraEditors.XtraForm

@@ -1,13 +1,10 @@
 Imports Araclar.DBHelper
-Imports Araclar
 Imports System.Text
 Imports System.Text.RegularExpressions
 Imports System.IO
 Imports System.Xml
 Imports System.Net
 Imports System.Collections.Specialized
-Imports DevExpress.Utils
-Imports System.Net.Mail
 
 Public Class FrmUysEntegrasyon
 

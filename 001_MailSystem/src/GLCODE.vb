@@ -1,8 +1,3 @@
-Imports System.Data
-Imports System.Data.SqlClient
-Imports System.IO.Path
-Imports System.Text.RegularExpressions
-
 Module GLCODE
 
     Public GlApiKey As String = String.Empty

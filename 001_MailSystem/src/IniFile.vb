@@ -1,6 +1,4 @@
 Imports System.Text
-Imports System.Windows.Forms
-Imports System.Data.Common
 
 Public Class IniFile
     'Hangi dizinden okuma yazma yapılacağı belirtiliyor

@@ -1,5 +1,3 @@
-Imports System.Xml
-
 Module ModuleSmsGonder
     Public Function Fc_SmsHataMesaji(ByVal lcKod As String) As String
         Fc_SmsHataMesaji = String.Empty

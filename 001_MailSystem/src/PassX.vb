@@ -1,6 +1,3 @@
-Imports System.Security.Cryptography
-Imports System.Text
-
 Module PassX
     Public Function XValvitorSifrele(ByVal input As String, ByVal pass As String) As String
         Dim AES As New System.Security.Cryptography.RijndaelManaged
