@@ -89,16 +89,16 @@ Public Class FormUYSHataliMailKontrol
         ' clicks do not duplicate entries.
         DtHatali.Clear()
         Dim coll As Specialized.NameValueCollection ' Post parameters for the request.
-        Dim Syn As System.Net.WebClient        ' Client for sending and receiving requests.
+        Dim wc As System.Net.WebClient        ' Client for sending and receiving requests.
 
         ' Create a WebClient object.
-        Syn = New System.Net.WebClient()
+        wc = New System.Net.WebClient()
         ' Add post parameters.
         coll = New Specialized.NameValueCollection()
         coll.Add("username", GLCODE.GlApiKey)
         coll.Add("api_key", GLCODE.GlApiKey)
         ' Send HTTP request.
-        Dim resp As Byte() = Syn.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/bounced?api_key=" & GLCODE.GlApiKey, coll)
+        Dim resp As Byte() = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/bounced?api_key=" & GLCODE.GlApiKey, coll)
         Dim result As String = System.Text.Encoding.UTF8.GetString(resp)
         ' Parse XML.
         Dim reader As XmlTextReader = New XmlTextReader(New StringReader(result))
@@ -132,7 +132,7 @@ Public Class FormUYSHataliMailKontrol
         reader.Close()
         ' The same client and parameters are reused. All three lists go into one table, so an
         ' address found in two lists appears twice with different reasons.
-        Dim resp1 As Byte() = Syn.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/complaint?api_key=" & GLCODE.GlApiKey, coll)
+        Dim resp1 As Byte() = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/complaint?api_key=" & GLCODE.GlApiKey, coll)
         Dim result1 As String = System.Text.Encoding.UTF8.GetString(resp1)
         ' Parse XML.
         Dim reader1 As XmlTextReader = New XmlTextReader(New StringReader(result1))
@@ -163,7 +163,7 @@ Public Class FormUYSHataliMailKontrol
         End While
         reader1.Close()
         grdHataliMailList.DataSource = DtHatali
-        Dim resp2 As Byte() = Syn.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/unsubscribed?api_key=" & GLCODE.GlApiKey, coll)
+        Dim resp2 As Byte() = wc.UploadValues(My.Settings.MailApiAdresi & "/mailer/list/unsubscribed?api_key=" & GLCODE.GlApiKey, coll)
         Dim result2 As String = System.Text.Encoding.UTF8.GetString(resp2)
         ' Parse XML.
         Dim reader2 As XmlTextReader = New XmlTextReader(New StringReader(result2))

@@ -299,8 +299,8 @@ Partial Public Class FrmMailGonder
             ' DosyaCalismaTip 1 sends files as uploaded attachments. Any other value puts the FTP
             ' links into the body instead.
             If dtKullanici.Rows(0).Item("DosyaCalismaTip") = 1 Then
-                Dim an As String = FcKarakterDuzelt(dtDosyalar.Rows(i).Item("DosyaAd"))
-                sVal = UploadAttachment(dtDosyalar.Rows(i).Item("Dosyalar"), an)
+                Dim ekAdi As String = FcKarakterDuzelt(dtDosyalar.Rows(i).Item("DosyaAd"))
+                sVal = UploadAttachment(dtDosyalar.Rows(i).Item("Dosyalar"), ekAdi)
                 ' Attachment references are joined with semicolons, with a trailing one after the
                 ' last.
                 sDosya += sVal & ";"

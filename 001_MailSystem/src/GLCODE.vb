@@ -7,15 +7,15 @@ Module GLCODE
     Public LcSmsSifre As String = String.Empty
 
     Function FcMailDogrula(email As String) As Boolean
-        Dim EMailOblgConformed As Boolean
+        Dim Gecerli As Boolean
         ' A Nothing address raises ArgumentNullException, which this catch takes, so the result is
         ' False. IgnoreCase lets [A-Z]{2} accept any two-letter ending.
         Try
             ' Uses a regular expression to determine if the e-mail address is well - formed.
-            EMailOblgConformed = System.Text.RegularExpressions.Regex.IsMatch(email, "\A(?:[a-z0-9!#$%&'*+/=?^_`{|}~-]+(?:\.[a-z0-9!#$%&'*+/=?^_`{|}~-]+)*@(?:[a-z0-9](?:[a-z0-9-]*[a-z0-9])?\.)+(?:[A-Z]{2}|com|edu|org|net|gov|mil|biz|info|mobi|name|aero|jobs|museum)\b)\Z", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Gecerli = System.Text.RegularExpressions.Regex.IsMatch(email, "\A(?:[a-z0-9!#$%&'*+/=?^_`{|}~-]+(?:\.[a-z0-9!#$%&'*+/=?^_`{|}~-]+)*@(?:[a-z0-9](?:[a-z0-9-]*[a-z0-9])?\.)+(?:[A-Z]{2}|com|edu|org|net|gov|mil|biz|info|mobi|name|aero|jobs|museum)\b)\Z", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         Catch Ex As ArgumentException
         End Try
-        Return EMailOblgConformed
+        Return Gecerli
     End Function
     Public Function Nz(Value As Object, Optional Defaultr As Object = 0) As Object
         ' Only Nothing and DBNull are replaced, so an empty string passes through. The result is
