@@ -1,4 +1,6 @@
 Imports System.Text
+Imports System.Windows.Forms
+Imports System.Data.Common
 
 Public Class IniFile
     'Hangi dizinden okuma yazma yapılacağı belirtiliyor
@@ -29,7 +31,7 @@ Public Class IniFile
         Dim SB As New StringBuilder(255)
         ' Values longer than 254 characters come back cut short, and a missing key, section or
         ' file yields an empty string.
-        GetPrivateProfileString(section, key, "", SB, 255, Path)
+        Dim intCharCount = GetPrivateProfileString(section, key, "", SB, 255, Path)
         Return SB.ToString()
     End Function
     Public Sub WriteValue(ByVal section As String, ByVal key As String, ByVal value As String)
