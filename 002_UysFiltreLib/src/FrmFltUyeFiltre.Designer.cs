@@ -855,10 +855,10 @@ namespace UysFiltreLib
             this.Firmalar.EditValue = "";
             this.Firmalar.Location = new System.Drawing.Point(725, 3);
             this.Firmalar.Name = "Firmalar";
-            this.InitializeComponentPart2();
-            this.InitializeComponentPart3();
-            this.InitializeComponentPart4();
-            this.InitializeComponentPart5();
+            this.InitializeUyelikIletisimFirmaTabs();
+            this.InitializeNufusOzelAlanlarTabs();
+            this.InitializeEgitimKategorilerTabsAndGrids();
+            this.InitializeGridColumnsAndEndLayout();
         }
 
         #endregion

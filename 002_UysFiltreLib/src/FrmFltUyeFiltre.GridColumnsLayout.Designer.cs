@@ -25,7 +25,7 @@ namespace UysFiltreLib
         /// Final layout step: the EndInit and ResumeLayout calls must stay after all column, button
         /// and menu settings.
         /// </summary>
-        private void InitializeComponentPart5()
+        private void InitializeGridColumnsAndEndLayout()
         {
             this.colIsAdresiSemt.Name = "colIsAdresiSemt";
             //

@@ -4,7 +4,7 @@ namespace UysFiltreLib
 {
     partial class FrmFltUyeFiltre
     {
-        private void InitializeComponentPart2()
+        private void InitializeUyelikIletisimFirmaTabs()
         {
             DevExpress.XtraEditors.Controls.EditorButton[] editorButtonArray;
             DevExpress.XtraEditors.Controls.ImageComboBoxItem[] imageComboBoxItemArray;

@@ -12,7 +12,7 @@ namespace UysFiltreLib
 {
     public partial class FrmFltUyeFiltre : System.Windows.Forms.Form
     {
-        private void InitializeComponentPart4()
+        private void InitializeEgitimKategorilerTabsAndGrids()
         {
             System.ComponentModel.ComponentResourceManager resources = new System.ComponentModel.ComponentResourceManager(typeof(FrmFltUyeFiltre));
             DevExpress.XtraGrid.StyleFormatCondition styleFormatCondition1 = new DevExpress.XtraGrid.StyleFormatCondition();

@@ -16,8 +16,8 @@ namespace UysFiltreLib
 {
     partial class FrmFltUyeFiltre : Form
     {
-        #region InitializeComponentPart3
-        private void InitializeComponentPart3()
+        #region InitializeNufusOzelAlanlarTabs
+        private void InitializeNufusOzelAlanlarTabs()
         {
             #region var
 
