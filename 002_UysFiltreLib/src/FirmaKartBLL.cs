@@ -76,13 +76,13 @@ namespace UysFiltreLib
                             // when a ParentId matches no sector in BelekSektorler, so the chain
                             // must reach such an id.
                             P_FirmaSektorler qParentItem = null;
-                            int ParentSektorId = Convert.ToInt32(SektorItem.ParentId);
+                            int ParentSektorId = SektorItem.ParentId;
                             do
                             {
                                 qParentItem = BelekSektorler.Where(q => q.SektorId == ParentSektorId).FirstOrDefault();
                                 if (qParentItem != null)
                                 {
-                                    ParentSektorId = Convert.ToInt32(qParentItem.ParentId);
+                                    ParentSektorId = qParentItem.ParentId;
                                     P_FirmaSektorler PackItem2 = TumSecSektorler.Where(q => q.SektorId == qParentItem.SektorId).FirstOrDefault();
                                     if (PackItem2 == null)
                                         TumSecSektorler.Add(qParentItem);

@@ -66,11 +66,10 @@ namespace UysFiltreLib
                         qa.Operands.Add(qaHzArm);
                     }
 
-                    string st = Firmalar.Text;
                     // A ';' in the text marks a multi-selection. The filter then uses the selected
                     // companies' FirmaID values, not the text. With no selected companies, no
                     // company filter is added.
-                    if (st.IndexOf(';') != -1)
+                    if (Firmalar.Text.IndexOf(';') != -1)
                     {
                         //Çoklu seçimde direkt girdi girilmiş
                         if (objUyeFiltreFirmalar != null && objUyeFiltreFirmalar.ItemsSeciliFirmalar.Count > 0)

@@ -132,15 +132,12 @@ namespace UysFiltreLib
             // holds them. The list therefore follows the order the query returned; only the
             // association query sorts, by DernekAd.
             DataRow[] dr = dt.Select("", "", DataViewRowState.CurrentRows);
-            // Shared by all six loops; it only points at the current row.
-            DataRow r;
             foreach (DataRow row in dr)
             {
-                r = row;
                 // Each item stores the row's ID as its value and shows the name as its caption. A
                 // null name gives an empty caption, because DBNull.ToString() returns an empty
                 // string. Two rows with the same name appear as two items with different values.
-                UyeDurumId.Properties.Items.Add(r["UyeDurumID"], r["UyeDurumAd"].ToString());
+                UyeDurumId.Properties.Items.Add(row["UyeDurumID"], row["UyeDurumAd"].ToString());
             }
 
             // Same pattern: the value comes from UyeGorevID and the caption from UyeGorevAd.
@@ -148,8 +145,7 @@ namespace UysFiltreLib
             dr = dt.Select("", "", DataViewRowState.CurrentRows);
             foreach (DataRow row in dr)
             {
-                r = row;
-                UyeGorevId.Properties.Items.Add(r["UyeGorevID"], r["UyeGorevAd"].ToString());
+                UyeGorevId.Properties.Items.Add(row["UyeGorevID"], row["UyeGorevAd"].ToString());
             }
 
             // Same pattern: the value comes from UyeGrupID and the caption from UyeGrupAd.
@@ -157,8 +153,7 @@ namespace UysFiltreLib
             dr = dt.Select("", "", DataViewRowState.CurrentRows);
             foreach (DataRow row in dr)
             {
-                r = row;
-                UyeGrupId.Properties.Items.Add(r["UyeGrupID"], r["UyeGrupAd"].ToString());
+                UyeGrupId.Properties.Items.Add(row["UyeGrupID"], row["UyeGrupAd"].ToString());
             }
 
             // Same pattern for education status: the value comes from EgtDurumID and the caption
@@ -167,8 +162,7 @@ namespace UysFiltreLib
             dr = dt.Select("", "", DataViewRowState.CurrentRows);
             foreach (DataRow row in dr)
             {
-                r = row;
-                EgtDurumId.Properties.Items.Add(r["EgtDurumID"], r["EgtDurumAd"].ToString());
+                EgtDurumId.Properties.Items.Add(row["EgtDurumID"], row["EgtDurumAd"].ToString());
             }
 
             // Same pattern for branches: the value comes from SubeID and the caption from SubeAd.
@@ -176,8 +170,7 @@ namespace UysFiltreLib
             dr = dt.Select("", "", DataViewRowState.CurrentRows);
             foreach (DataRow row in dr)
             {
-                r = row;
-                Sube.Properties.Items.Add(r["SubeID"], r["SubeAd"].ToString());
+                Sube.Properties.Items.Add(row["SubeID"], row["SubeAd"].ToString());
             }
 
             // Sorted in the query, so the association list is alphabetical by DernekAd. None of
@@ -186,8 +179,7 @@ namespace UysFiltreLib
             dr = dt.Select("", "", DataViewRowState.CurrentRows);
             foreach (DataRow row in dr)
             {
-                r = row;
-                DernekID.Properties.Items.Add(r["DernekID"], r["DernekAd"].ToString());
+                DernekID.Properties.Items.Add(row["DernekID"], row["DernekAd"].ToString());
             }
             // Called last, after every editor is wired and every list is filled.
             InitColumnVisibleTrue();
