@@ -85,17 +85,17 @@ namespace UysFiltreLib
         {
             for (int i = 0; i < KriterOp.Operands.Count; i++)
             {
-                int firstCounter = KriterOp.Operands[i].ToString().IndexOf("]");
-                if (firstCounter != -1)
+                int kapanisIndex = KriterOp.Operands[i].ToString().IndexOf("]");
+                if (kapanisIndex != -1)
                 {
-                    string quoteCounterStr = KriterOp.Operands[i].ToString();
-                    if (quoteCounterStr != string.Empty)
+                    string alanAd = KriterOp.Operands[i].ToString();
+                    if (alanAd != string.Empty)
                     {
-                        int startCounter = quoteCounterStr.IndexOf("[") + 1;
-                        quoteCounterStr = quoteCounterStr.Substring(startCounter, firstCounter - startCounter);
-                        if (!string.IsNullOrEmpty(quoteCounterStr) && !GridColumnVisibleTrue.Contains(quoteCounterStr))
+                        int acilisIndex = alanAd.IndexOf("[") + 1;
+                        alanAd = alanAd.Substring(acilisIndex, kapanisIndex - acilisIndex);
+                        if (!string.IsNullOrEmpty(alanAd) && !GridColumnVisibleTrue.Contains(alanAd))
                         {
-                            GridColumnVisibleTrue.Add(quoteCounterStr);
+                            GridColumnVisibleTrue.Add(alanAd);
                             AlanDegisti = true;
                         }
                     }

@@ -28,7 +28,7 @@ namespace UysFiltreLib
                 if (!(objBasNo.Text.IndexOf(";") == -1))
                 {
                     InOperator OpInNos = new InOperator(DBAlanAd);
-                    foreach (string Nos in objBasNo.Text.ToString().Split(';'))
+                    foreach (string Nos in objBasNo.Text.Split(';'))
                     {
                         OpInNos.Operands.Add(new OperandValue(Nos));
                     }
@@ -323,31 +323,31 @@ namespace UysFiltreLib
         {
             // A value of 1 means the row was ticked, and any other integer unticks it. int.Parse
             // throws if the value is null or not an integer.
-            int UyeId = int.Parse(e.Value.ToString());
+            int Secim = int.Parse(e.Value.ToString());
 
-            if (UyeId == 1)
+            if (Secim == 1)
             {
                 // Row values are read from the focused row, so this relies on the edited row being
                 // the focused one. UyeNo falls back to 0 when GetDecimal yields null.
-                M_UyeKart objEskiXdanGelenKart = new M_UyeKart()
+                M_UyeKart objUye = new M_UyeKart()
                 {
                     Isim = (gridView1.GetFocusedRowCellValue("Isim")).ToString(),
                     UyeId = Convert.ToDecimal(gridView1.GetFocusedRowCellValue("UyeID")),
                     UyeNo = TryParse.GetDecimal(gridView1.GetFocusedRowCellValue("UyeNo")) ?? 0
                 };
 
-                if (gridView1.GetFocusedRowCellValue("EMailAdres") != null) objEskiXdanGelenKart.EMailAdres = (gridView1.GetFocusedRowCellValue("EMailAdres")).ToString();
-                if (gridView1.GetFocusedRowCellValue("CepTelefon") != null) objEskiXdanGelenKart.CepTelefon = (gridView1.GetFocusedRowCellValue("CepTelefon")).ToString();
+                if (gridView1.GetFocusedRowCellValue("EMailAdres") != null) objUye.EMailAdres = (gridView1.GetFocusedRowCellValue("EMailAdres")).ToString();
+                if (gridView1.GetFocusedRowCellValue("CepTelefon") != null) objUye.CepTelefon = (gridView1.GetFocusedRowCellValue("CepTelefon")).ToString();
                 
                 // Adding does not look for an existing entry. Unticking removes every entry with
                 // that UyeID, so repeated adds are all dropped together.
-                this.ListSecimUyeler.Add(objEskiXdanGelenKart);
+                this.ListSecimUyeler.Add(objUye);
 
             }
             else
             {
-                List<M_UyeKart> List3 = (from q in this.ListSecimUyeler where q.UyeId == Convert.ToDecimal(gridView1.GetFocusedRowCellValue("UyeID")) select q).ToList<M_UyeKart>();
-                foreach (M_UyeKart q1 in List3) this.ListSecimUyeler.Remove(q1);
+                List<M_UyeKart> SecimdenCikanlar = (from q in this.ListSecimUyeler where q.UyeId == Convert.ToDecimal(gridView1.GetFocusedRowCellValue("UyeID")) select q).ToList<M_UyeKart>();
+                foreach (M_UyeKart objUye in SecimdenCikanlar) this.ListSecimUyeler.Remove(objUye);
             }
 
             // ToList hands the grid a new list each time, so it rebinds to the current selection.

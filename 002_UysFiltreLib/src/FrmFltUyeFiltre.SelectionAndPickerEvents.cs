@@ -260,10 +260,10 @@ namespace UysFiltreLib
             DataTable tbl = DBFunctions.GetDataTable(sqlFirma);
             // An empty filter and sort return all current rows in table order.
             DataRow[] rows = tbl.Select("", "", DataViewRowState.CurrentRows);
-            foreach (DataRow primaryKeyRow in rows)
+            foreach (DataRow row in rows)
             {
                 M_Secim objSecim = new M_Secim();
-                objSecim.AlanAd = primaryKeyRow["Deger"].ToString();
+                objSecim.AlanAd = row["Deger"].ToString();
                 Liste.Add(objSecim);
             }
             return Liste;

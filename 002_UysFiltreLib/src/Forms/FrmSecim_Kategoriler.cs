@@ -151,17 +151,17 @@ namespace UysFiltreLib.Forms
 
         private string Fc_GrupKodAc()
         {
-            string strXmlAc = string.Empty;
+            string strKodlar = string.Empty;
 
             // DiziGrupKod is static, so every instance shares it. It must be set before OK is
             // clicked, or the foreach throws.
             foreach (string Eleman in DiziGrupKod)
-                strXmlAc = strXmlAc + ";" + Eleman;
+                strKodlar = strKodlar + ";" + Eleman;
 
-            if (strXmlAc.Trim().Length == 0)
-                return strXmlAc;
+            if (strKodlar.Trim().Length == 0)
+                return strKodlar;
             else
-                return strXmlAc.Substring(1, strXmlAc.Length - 1);
+                return strKodlar.Substring(1, strKodlar.Length - 1);
         }
 
         /// <summary>
@@ -228,7 +228,7 @@ namespace UysFiltreLib.Forms
                 {
                     string[] GrpKodlar = GrupKod.Split(Convert.ToChar(";"));
                     foreach (string Eleman in GrpKodlar)
-                        if (Eleman.ToString().Length > 0)
+                        if (Eleman.Length > 0)
                             DiziGrupKod.Add(Eleman);
 
                     // Nodes whose "A"-prefixed code is in the list are ticked and all others
