@@ -6,12 +6,8 @@ namespace UysFiltreLib
     {
         private void InitializeUyelikIletisimFirmaTabs()
         {
-            DevExpress.XtraEditors.Controls.EditorButton[] editorButtonArray;
-            DevExpress.XtraEditors.Controls.ImageComboBoxItem[] imageComboBoxItemArray;
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection1 = this.Firmalar.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection1.AddRange(editorButtonArray);
+            this.Firmalar.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.Firmalar.Properties.PopupControl = this.popupContainerFirmalar;
             this.Firmalar.Properties.PopupFormSize = new System.Drawing.Size(500, 500);
             this.Firmalar.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard;
@@ -33,10 +29,8 @@ namespace UysFiltreLib
             this.KararNo.Location = new System.Drawing.Point(368, 52);
             this.KararNo.MenuManager = this.BarMenu;
             this.KararNo.Name = "KararNo";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection2 = this.KararNo.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection2.AddRange(editorButtonArray);
+            this.KararNo.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.KararNo.Size = new System.Drawing.Size(100, 20);
             this.KararNo.TabIndex = 241;
             this.KararNo.Tag = "KararNo";
@@ -62,10 +56,8 @@ namespace UysFiltreLib
             this.Meslek.Location = new System.Drawing.Point(725, 91);
             this.Meslek.MenuManager = this.BarMenu;
             this.Meslek.Name = "Meslek";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection3 = this.Meslek.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection3.AddRange(editorButtonArray);
+            this.Meslek.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.Meslek.Size = new System.Drawing.Size(259, 20);
             this.Meslek.TabIndex = 234;
             this.Meslek.Tag = "Meslek";
@@ -83,10 +75,8 @@ namespace UysFiltreLib
             this.AkademikKariyer.Location = new System.Drawing.Point(725, 69);
             this.AkademikKariyer.MenuManager = this.BarMenu;
             this.AkademikKariyer.Name = "AkademikKariyer";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection4 = this.AkademikKariyer.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection4.AddRange(editorButtonArray);
+            this.AkademikKariyer.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.AkademikKariyer.Size = new System.Drawing.Size(259, 20);
             this.AkademikKariyer.TabIndex = 232;
             this.AkademikKariyer.Tag = "AkademikKariyer";
@@ -104,10 +94,8 @@ namespace UysFiltreLib
             this.ReferansUye.Location = new System.Drawing.Point(725, 47);
             this.ReferansUye.MenuManager = this.BarMenu;
             this.ReferansUye.Name = "ReferansUye";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection5 = this.ReferansUye.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection5.AddRange(editorButtonArray);
+            this.ReferansUye.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.ReferansUye.Size = new System.Drawing.Size(259, 20);
             this.ReferansUye.TabIndex = 230;
             this.ReferansUye.Tag = "ReferansUye";
@@ -125,10 +113,8 @@ namespace UysFiltreLib
             this.YerlesimYer.Location = new System.Drawing.Point(725, 25);
             this.YerlesimYer.MenuManager = this.BarMenu;
             this.YerlesimYer.Name = "YerlesimYer";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection6 = this.YerlesimYer.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection6.AddRange(editorButtonArray);
+            this.YerlesimYer.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.YerlesimYer.Size = new System.Drawing.Size(259, 20);
             this.YerlesimYer.TabIndex = 228;
             this.YerlesimYer.Tag = "YerlesimYer";
@@ -147,14 +133,10 @@ namespace UysFiltreLib
             this.BitKararTarih.Location = new System.Drawing.Point(474, 74);
             this.BitKararTarih.MenuManager = this.BarMenu;
             this.BitKararTarih.Name = "BitKararTarih";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection7 = this.BitKararTarih.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection7.AddRange(editorButtonArray);
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection8 = this.BitKararTarih.Properties.CalendarTimeProperties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection8.AddRange(editorButtonArray);
+            this.BitKararTarih.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
+            this.BitKararTarih.Properties.CalendarTimeProperties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.BitKararTarih.Size = new System.Drawing.Size(100, 20);
             this.BitKararTarih.TabIndex = 226;
             //
@@ -172,14 +154,10 @@ namespace UysFiltreLib
             this.BasKararTarih.Location = new System.Drawing.Point(368, 74);
             this.BasKararTarih.MenuManager = this.BarMenu;
             this.BasKararTarih.Name = "BasKararTarih";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection9 = this.BasKararTarih.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection9.AddRange(editorButtonArray);
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection10 = this.BasKararTarih.Properties.CalendarTimeProperties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection10.AddRange(editorButtonArray);
+            this.BasKararTarih.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
+            this.BasKararTarih.Properties.CalendarTimeProperties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.BasKararTarih.Size = new System.Drawing.Size(100, 20);
             this.BasKararTarih.TabIndex = 224;
             //
@@ -189,14 +167,10 @@ namespace UysFiltreLib
             this.BitUyeDurumTarih.Location = new System.Drawing.Point(474, 30);
             this.BitUyeDurumTarih.MenuManager = this.BarMenu;
             this.BitUyeDurumTarih.Name = "BitUyeDurumTarih";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection11 = this.BitUyeDurumTarih.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection11.AddRange(editorButtonArray);
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection12 = this.BitUyeDurumTarih.Properties.CalendarTimeProperties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection12.AddRange(editorButtonArray);
+            this.BitUyeDurumTarih.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
+            this.BitUyeDurumTarih.Properties.CalendarTimeProperties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.BitUyeDurumTarih.Size = new System.Drawing.Size(100, 20);
             this.BitUyeDurumTarih.TabIndex = 223;
             //
@@ -214,14 +188,10 @@ namespace UysFiltreLib
             this.BasUyeDurumTarih.Location = new System.Drawing.Point(368, 30);
             this.BasUyeDurumTarih.MenuManager = this.BarMenu;
             this.BasUyeDurumTarih.Name = "BasUyeDurumTarih";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection13 = this.BasUyeDurumTarih.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection13.AddRange(editorButtonArray);
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection14 = this.BasUyeDurumTarih.Properties.CalendarTimeProperties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection14.AddRange(editorButtonArray);
+            this.BasUyeDurumTarih.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
+            this.BasUyeDurumTarih.Properties.CalendarTimeProperties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.BasUyeDurumTarih.Size = new System.Drawing.Size(100, 20);
             this.BasUyeDurumTarih.TabIndex = 221;
             //
@@ -231,14 +201,10 @@ namespace UysFiltreLib
             this.BitUyeTarih.Location = new System.Drawing.Point(474, 8);
             this.BitUyeTarih.MenuManager = this.BarMenu;
             this.BitUyeTarih.Name = "BitUyeTarih";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection15 = this.BitUyeTarih.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection15.AddRange(editorButtonArray);
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection16 = this.BitUyeTarih.Properties.CalendarTimeProperties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection16.AddRange(editorButtonArray);
+            this.BitUyeTarih.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
+            this.BitUyeTarih.Properties.CalendarTimeProperties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.BitUyeTarih.Size = new System.Drawing.Size(100, 20);
             this.BitUyeTarih.TabIndex = 220;
             //
@@ -256,14 +222,10 @@ namespace UysFiltreLib
             this.BasUyeTarih.Location = new System.Drawing.Point(368, 8);
             this.BasUyeTarih.MenuManager = this.BarMenu;
             this.BasUyeTarih.Name = "BasUyeTarih";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection17 = this.BasUyeTarih.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection17.AddRange(editorButtonArray);
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection18 = this.BasUyeTarih.Properties.CalendarTimeProperties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection18.AddRange(editorButtonArray);
+            this.BasUyeTarih.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
+            this.BasUyeTarih.Properties.CalendarTimeProperties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.BasUyeTarih.Size = new System.Drawing.Size(100, 20);
             this.BasUyeTarih.TabIndex = 218;
             //
@@ -288,10 +250,8 @@ namespace UysFiltreLib
             this.UyeGrupId.EditValue = "";
             this.UyeGrupId.Location = new System.Drawing.Point(82, 98);
             this.UyeGrupId.Name = "UyeGrupId";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection19 = this.UyeGrupId.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection19.AddRange(editorButtonArray);
+            this.UyeGrupId.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.UyeGrupId.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric;
             this.UyeGrupId.Properties.DisplayMember = "UyeGrupAd";
             this.UyeGrupId.Properties.DropDownRows = 15;
@@ -308,10 +268,8 @@ namespace UysFiltreLib
             //
             this.UyeGorevId.Location = new System.Drawing.Point(82, 121);
             this.UyeGorevId.Name = "UyeGorevId";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection20 = this.UyeGorevId.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection20.AddRange(editorButtonArray);
+            this.UyeGorevId.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.UyeGorevId.Properties.DisplayMember = "UyeGorevAd";
             this.UyeGorevId.Properties.PopupFormSize = new System.Drawing.Size(300, 400);
             this.UyeGorevId.Properties.SelectAllItemCaption = "(Tümünü Seç)";
@@ -333,10 +291,8 @@ namespace UysFiltreLib
             this.UyeDurumId.EditValue = "";
             this.UyeDurumId.Location = new System.Drawing.Point(82, 75);
             this.UyeDurumId.Name = "UyeDurumId";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection21 = this.UyeDurumId.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection21.AddRange(editorButtonArray);
+            this.UyeDurumId.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.UyeDurumId.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric;
             this.UyeDurumId.Properties.DisplayMember = "UyeDurumAd";
             this.UyeDurumId.Properties.DropDownRows = 15;
@@ -354,10 +310,8 @@ namespace UysFiltreLib
             this.Soyad.Location = new System.Drawing.Point(82, 52);
             this.Soyad.MenuManager = this.BarMenu;
             this.Soyad.Name = "Soyad";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection22 = this.Soyad.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection22.AddRange(editorButtonArray);
+            this.Soyad.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.Soyad.Size = new System.Drawing.Size(192, 20);
             this.Soyad.TabIndex = 122;
             this.Soyad.Tag = "Soyad";
@@ -375,10 +329,8 @@ namespace UysFiltreLib
             this.Ad.Location = new System.Drawing.Point(82, 30);
             this.Ad.MenuManager = this.BarMenu;
             this.Ad.Name = "Ad";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection23 = this.Ad.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection23.AddRange(editorButtonArray);
+            this.Ad.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.Ad.Size = new System.Drawing.Size(192, 20);
             this.Ad.TabIndex = 120;
             this.Ad.Tag = "Ad";
@@ -404,10 +356,8 @@ namespace UysFiltreLib
             this.UyeNo.Location = new System.Drawing.Point(82, 8);
             this.UyeNo.MenuManager = this.BarMenu;
             this.UyeNo.Name = "UyeNo";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection24 = this.UyeNo.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection24.AddRange(editorButtonArray);
+            this.UyeNo.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.UyeNo.Size = new System.Drawing.Size(86, 20);
             this.UyeNo.TabIndex = 117;
             //
@@ -458,17 +408,13 @@ namespace UysFiltreLib
             this.EmailVarYok.Location = new System.Drawing.Point(900, 37);
             this.EmailVarYok.MenuManager = this.BarMenu;
             this.EmailVarYok.Name = "EmailVarYok";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection25 = this.EmailVarYok.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection25.AddRange(editorButtonArray);
+            this.EmailVarYok.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.EmailVarYok.Properties.DropDownRows = 20;
-            DevExpress.XtraEditors.Controls.ImageComboBoxItemCollection imageComboBoxItemCollection1 = this.EmailVarYok.Properties.Items;
-            imageComboBoxItemArray = new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
+            this.EmailVarYok.Properties.Items.AddRange(new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("", null, -1),
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Olanlar", 1, -1),
-            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Olmayanlar", 0, -1)};
-            imageComboBoxItemCollection1.AddRange(imageComboBoxItemArray);
+            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Olmayanlar", 0, -1)});
             this.EmailVarYok.Size = new System.Drawing.Size(90, 20);
             this.EmailVarYok.TabIndex = 260;
             //
@@ -485,17 +431,13 @@ namespace UysFiltreLib
             this.CepTelVarYok.Location = new System.Drawing.Point(900, 14);
             this.CepTelVarYok.MenuManager = this.BarMenu;
             this.CepTelVarYok.Name = "CepTelVarYok";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection26 = this.CepTelVarYok.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection26.AddRange(editorButtonArray);
+            this.CepTelVarYok.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.CepTelVarYok.Properties.DropDownRows = 20;
-            DevExpress.XtraEditors.Controls.ImageComboBoxItemCollection imageComboBoxItemCollection2 = this.CepTelVarYok.Properties.Items;
-            imageComboBoxItemArray = new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
+            this.CepTelVarYok.Properties.Items.AddRange(new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("", null, -1),
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Olanlar", 1, -1),
-            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Olmayanlar", 0, -1)};
-            imageComboBoxItemCollection2.AddRange(imageComboBoxItemArray);
+            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Olmayanlar", 0, -1)});
             this.CepTelVarYok.Size = new System.Drawing.Size(90, 20);
             this.CepTelVarYok.TabIndex = 258;
             //
@@ -512,17 +454,13 @@ namespace UysFiltreLib
             this.ChMektup.Location = new System.Drawing.Point(731, 81);
             this.ChMektup.MenuManager = this.BarMenu;
             this.ChMektup.Name = "ChMektup";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection27 = this.ChMektup.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection27.AddRange(editorButtonArray);
+            this.ChMektup.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.ChMektup.Properties.DropDownRows = 20;
-            DevExpress.XtraEditors.Controls.ImageComboBoxItemCollection imageComboBoxItemCollection3 = this.ChMektup.Properties.Items;
-            imageComboBoxItemArray = new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
+            this.ChMektup.Properties.Items.AddRange(new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("", null, -1),
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Evet", 1, -1),
-            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Hayır", 0, -1)};
-            imageComboBoxItemCollection3.AddRange(imageComboBoxItemArray);
+            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Hayır", 0, -1)});
             this.ChMektup.Size = new System.Drawing.Size(90, 20);
             this.ChMektup.TabIndex = 256;
             //
@@ -539,17 +477,13 @@ namespace UysFiltreLib
             this.ChEmail.Location = new System.Drawing.Point(731, 58);
             this.ChEmail.MenuManager = this.BarMenu;
             this.ChEmail.Name = "ChEmail";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection28 = this.ChEmail.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection28.AddRange(editorButtonArray);
+            this.ChEmail.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.ChEmail.Properties.DropDownRows = 20;
-            DevExpress.XtraEditors.Controls.ImageComboBoxItemCollection imageComboBoxItemCollection4 = this.ChEmail.Properties.Items;
-            imageComboBoxItemArray = new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
+            this.ChEmail.Properties.Items.AddRange(new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("", null, -1),
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Evet", 1, -1),
-            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Hayır", 0, -1)};
-            imageComboBoxItemCollection4.AddRange(imageComboBoxItemArray);
+            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Hayır", 0, -1)});
             this.ChEmail.Size = new System.Drawing.Size(90, 20);
             this.ChEmail.TabIndex = 254;
             //
@@ -566,17 +500,13 @@ namespace UysFiltreLib
             this.ChSms.Location = new System.Drawing.Point(731, 36);
             this.ChSms.MenuManager = this.BarMenu;
             this.ChSms.Name = "ChSms";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection29 = this.ChSms.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection29.AddRange(editorButtonArray);
+            this.ChSms.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.ChSms.Properties.DropDownRows = 20;
-            DevExpress.XtraEditors.Controls.ImageComboBoxItemCollection imageComboBoxItemCollection5 = this.ChSms.Properties.Items;
-            imageComboBoxItemArray = new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
+            this.ChSms.Properties.Items.AddRange(new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("", null, -1),
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Evet", 1, -1),
-            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Hayır", 0, -1)};
-            imageComboBoxItemCollection5.AddRange(imageComboBoxItemArray);
+            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Hayır", 0, -1)});
             this.ChSms.Size = new System.Drawing.Size(90, 20);
             this.ChSms.TabIndex = 252;
             //
@@ -601,17 +531,13 @@ namespace UysFiltreLib
             this.KatalogGozuksun.Location = new System.Drawing.Point(731, 14);
             this.KatalogGozuksun.MenuManager = this.BarMenu;
             this.KatalogGozuksun.Name = "KatalogGozuksun";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection30 = this.KatalogGozuksun.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)};
-            editorButtonCollection30.AddRange(editorButtonArray);
+            this.KatalogGozuksun.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)});
             this.KatalogGozuksun.Properties.DropDownRows = 20;
-            DevExpress.XtraEditors.Controls.ImageComboBoxItemCollection imageComboBoxItemCollection6 = this.KatalogGozuksun.Properties.Items;
-            imageComboBoxItemArray = new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
+            this.KatalogGozuksun.Properties.Items.AddRange(new DevExpress.XtraEditors.Controls.ImageComboBoxItem[] {
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("", null, -1),
             new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Evet", 1, -1),
-            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Hayır", 0, -1)};
-            imageComboBoxItemCollection6.AddRange(imageComboBoxItemArray);
+            new DevExpress.XtraEditors.Controls.ImageComboBoxItem("Hayır", 0, -1)});
             this.KatalogGozuksun.Size = new System.Drawing.Size(90, 20);
             this.KatalogGozuksun.TabIndex = 248;
             //
@@ -622,10 +548,8 @@ namespace UysFiltreLib
             this.IsAdresiSemt.Name = "IsAdresiSemt";
             this.IsAdresiSemt.Properties.Appearance.BackColor = System.Drawing.Color.White;
             this.IsAdresiSemt.Properties.Appearance.Options.UseBackColor = true;
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection31 = this.IsAdresiSemt.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection31.AddRange(editorButtonArray);
+            this.IsAdresiSemt.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.IsAdresiSemt.Size = new System.Drawing.Size(180, 20);
             this.IsAdresiSemt.TabIndex = 165;
             this.IsAdresiSemt.Tag = "IsAdresiSemt";
@@ -645,10 +569,8 @@ namespace UysFiltreLib
             this.IsAdresiIlce.Name = "IsAdresiIlce";
             this.IsAdresiIlce.Properties.Appearance.BackColor = System.Drawing.Color.White;
             this.IsAdresiIlce.Properties.Appearance.Options.UseBackColor = true;
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection32 = this.IsAdresiIlce.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection32.AddRange(editorButtonArray);
+            this.IsAdresiIlce.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.IsAdresiIlce.Size = new System.Drawing.Size(180, 20);
             this.IsAdresiIlce.TabIndex = 163;
             this.IsAdresiIlce.Tag = "IsAdresiIlce";
@@ -668,10 +590,8 @@ namespace UysFiltreLib
             this.IsAdresiIl.Name = "IsAdresiIl";
             this.IsAdresiIl.Properties.Appearance.BackColor = System.Drawing.Color.White;
             this.IsAdresiIl.Properties.Appearance.Options.UseBackColor = true;
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection33 = this.IsAdresiIl.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection33.AddRange(editorButtonArray);
+            this.IsAdresiIl.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.IsAdresiIl.Size = new System.Drawing.Size(180, 20);
             this.IsAdresiIl.TabIndex = 161;
             this.IsAdresiIl.Tag = "IsAdresiIl";
@@ -689,10 +609,8 @@ namespace UysFiltreLib
             this.IsAdres.Location = new System.Drawing.Point(368, 14);
             this.IsAdres.MenuManager = this.BarMenu;
             this.IsAdres.Name = "IsAdres";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection34 = this.IsAdres.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection34.AddRange(editorButtonArray);
+            this.IsAdres.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.IsAdres.Size = new System.Drawing.Size(180, 20);
             this.IsAdres.TabIndex = 159;
             this.IsAdres.Tag = "IsAdres";
@@ -712,10 +630,8 @@ namespace UysFiltreLib
             this.EvAdresiSemt.Name = "EvAdresiSemt";
             this.EvAdresiSemt.Properties.Appearance.BackColor = System.Drawing.Color.White;
             this.EvAdresiSemt.Properties.Appearance.Options.UseBackColor = true;
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection35 = this.EvAdresiSemt.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection35.AddRange(editorButtonArray);
+            this.EvAdresiSemt.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.EvAdresiSemt.Size = new System.Drawing.Size(180, 20);
             this.EvAdresiSemt.TabIndex = 157;
             this.EvAdresiSemt.Tag = "EvAdresiSemt";
@@ -735,10 +651,8 @@ namespace UysFiltreLib
             this.EvAdresiIlce.Name = "EvAdresiIlce";
             this.EvAdresiIlce.Properties.Appearance.BackColor = System.Drawing.Color.White;
             this.EvAdresiIlce.Properties.Appearance.Options.UseBackColor = true;
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection36 = this.EvAdresiIlce.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection36.AddRange(editorButtonArray);
+            this.EvAdresiIlce.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.EvAdresiIlce.Size = new System.Drawing.Size(180, 20);
             this.EvAdresiIlce.TabIndex = 155;
             this.EvAdresiIlce.Tag = "EvAdresiIlce";
@@ -758,10 +672,8 @@ namespace UysFiltreLib
             this.EvAdresiIl.Name = "EvAdresiIl";
             this.EvAdresiIl.Properties.Appearance.BackColor = System.Drawing.Color.White;
             this.EvAdresiIl.Properties.Appearance.Options.UseBackColor = true;
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection37 = this.EvAdresiIl.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection37.AddRange(editorButtonArray);
+            this.EvAdresiIl.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.EvAdresiIl.Size = new System.Drawing.Size(180, 20);
             this.EvAdresiIl.TabIndex = 153;
             this.EvAdresiIl.Tag = "EvAdresiIl";
@@ -779,10 +691,8 @@ namespace UysFiltreLib
             this.EvAdres.Location = new System.Drawing.Point(93, 14);
             this.EvAdres.MenuManager = this.BarMenu;
             this.EvAdres.Name = "EvAdres";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection38 = this.EvAdres.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection38.AddRange(editorButtonArray);
+            this.EvAdres.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.EvAdres.Size = new System.Drawing.Size(180, 20);
             this.EvAdres.TabIndex = 151;
             this.EvAdres.Tag = "EvAdres";
@@ -817,10 +727,8 @@ namespace UysFiltreLib
             this.UyelikKategorisi.Location = new System.Drawing.Point(607, 100);
             this.UyelikKategorisi.MenuManager = this.BarMenu;
             this.UyelikKategorisi.Name = "UyelikKategorisi";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection39 = this.UyelikKategorisi.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection39.AddRange(editorButtonArray);
+            this.UyelikKategorisi.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.UyelikKategorisi.Size = new System.Drawing.Size(377, 20);
             this.UyelikKategorisi.TabIndex = 151;
             this.UyelikKategorisi.Tag = "UyelikKategorisi";
@@ -839,10 +747,8 @@ namespace UysFiltreLib
             this.Yapisi.Location = new System.Drawing.Point(607, 77);
             this.Yapisi.MenuManager = this.BarMenu;
             this.Yapisi.Name = "Yapisi";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection40 = this.Yapisi.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection40.AddRange(editorButtonArray);
+            this.Yapisi.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.Yapisi.Size = new System.Drawing.Size(377, 20);
             this.Yapisi.TabIndex = 149;
             this.Yapisi.Tag = "Yapisi";
@@ -861,10 +767,8 @@ namespace UysFiltreLib
             this.Olcek.Location = new System.Drawing.Point(607, 54);
             this.Olcek.MenuManager = this.BarMenu;
             this.Olcek.Name = "Olcek";
-            DevExpress.XtraEditors.Controls.EditorButtonCollection editorButtonCollection41 = this.Olcek.Properties.Buttons;
-            editorButtonArray = new DevExpress.XtraEditors.Controls.EditorButton[] {
-            new DevExpress.XtraEditors.Controls.EditorButton()};
-            editorButtonCollection41.AddRange(editorButtonArray);
+            this.Olcek.Properties.Buttons.AddRange(new DevExpress.XtraEditors.Controls.EditorButton[] {
+            new DevExpress.XtraEditors.Controls.EditorButton()});
             this.Olcek.Size = new System.Drawing.Size(377, 20);
             this.Olcek.TabIndex = 147;
             this.Olcek.Tag = "Olcek";
